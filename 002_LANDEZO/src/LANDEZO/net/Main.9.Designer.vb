@@ -1,0 +1,73 @@
+Namespace LANDEZO.net
+Partial Class Main
+    Inherits DevComponents.DotNetBar.Office2007RibbonForm
+
+    Friend WithEvents TabControlPanel17 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents tab_Yearlist As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel16 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents tab_Genrelist As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel15 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents tab_Artistlist As DevComponents.DotNetBar.TabItem
+    Friend WithEvents imgPlayer As System.Windows.Forms.ImageList
+    Friend WithEvents containerDBFilelists As System.Windows.Forms.SplitContainer
+    Friend WithEvents PanelEx15 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents lvDBFiles As System.Windows.Forms.ListView
+    Friend WithEvents colTitle As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colArist As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colAlbum As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colGenre As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colYear As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colFile As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colDir As System.Windows.Forms.ColumnHeader
+    Friend WithEvents containerDBListsAlbum As System.Windows.Forms.SplitContainer
+    Friend WithEvents picPAlbum As System.Windows.Forms.PictureBox
+    Friend WithEvents lvAlbumlist As System.Windows.Forms.ListView
+    Friend WithEvents col_Album As System.Windows.Forms.ColumnHeader
+    Friend WithEvents containerDBListsArtist As System.Windows.Forms.SplitContainer
+    Friend WithEvents picPArtist As System.Windows.Forms.PictureBox
+    Friend WithEvents lvArtistlist As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader28 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents containerDBListsFav As System.Windows.Forms.SplitContainer
+    Friend WithEvents picPFavorites As System.Windows.Forms.PictureBox
+    Friend WithEvents lvFavoriteslist As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader31 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents containerDBListsYear As System.Windows.Forms.SplitContainer
+    Friend WithEvents picPYear As System.Windows.Forms.PictureBox
+    Friend WithEvents lvYearlist As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader30 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents containerDBListsGenre As System.Windows.Forms.SplitContainer
+    Friend WithEvents picPGenre As System.Windows.Forms.PictureBox
+    Friend WithEvents lvGenrelist As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader29 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents txtDB_Time As System.Windows.Forms.TextBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents txtDB_Format As System.Windows.Forms.TextBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents txtDB_Comment As System.Windows.Forms.TextBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents txtDB_Size As System.Windows.Forms.TextBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents txtDB_Genre As System.Windows.Forms.TextBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents txtDB_Title As System.Windows.Forms.TextBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents txtDB_Album As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents txtDB_Artist As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_AlbumList As System.Windows.Forms.Label
+    Friend WithEvents _tbbLanguageEditor As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemContainer1 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ItemContainer2 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ItemContainer3 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ButtonItem2 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem3 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem4 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem5 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem6 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem7 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemContainer4 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents labelItem8 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ItemContainer5 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents btnStyle_Options As DevComponents.DotNetBar.ButtonItem
+End Class
+End Namespace

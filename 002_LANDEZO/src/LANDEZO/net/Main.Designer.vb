@@ -1,0 +1,70 @@
+Namespace LANDEZO.net
+Partial Class Main
+    Inherits DevComponents.DotNetBar.Office2007RibbonForm
+
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddDirectoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddPlaylistToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RemoveSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WebToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnAddFile As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnOpenDir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnOpenPlaylist As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnRemoveFiles As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnAbout As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnExit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnProps As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mnuTask As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents contextWindowShow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents contextSep2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents contextWindowExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenFiles As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents btnStart As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnStop As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnPlay As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnPause As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnPlayStop As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents InfoStrip As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MarkAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectNoneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SearchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblCPULoad As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents btnPlayPrev As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnPlayNext As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents btnFileInfo_Info As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnFileInfo_Tag As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnFileInfo_Picture As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ImageList2 As System.Windows.Forms.ImageList
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RefreshToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _mnuContext_EncoderStop As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _mnuContext_Remove As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _mnuContext_SelectAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _mnuContext_SelectNone As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _mnuContext_ChangeFormat As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _mnuContext_ChangeDir As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _mnuContext_FileInfo As System.Windows.Forms.ToolStripMenuItem
+End Class
+End Namespace

@@ -1,0 +1,73 @@
+Namespace LANDEZO.net
+Partial Class Properties
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chkLoadDirectory As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSavePosition As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox18 As System.Windows.Forms.GroupBox
+    Friend WithEvents optGrabberStartUp_Request As System.Windows.Forms.RadioButton
+    Friend WithEvents optGrabberStartUp_OnlyAudioCD As System.Windows.Forms.RadioButton
+    Friend WithEvents optGrabberStartUp_Load As System.Windows.Forms.RadioButton
+    Friend WithEvents optGrabberStartUp_Not As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkNetworkDrivesLoad As System.Windows.Forms.CheckBox
+    Friend WithEvents txtGrabberPath As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents btnGrabberPath As System.Windows.Forms.Button
+    Friend WithEvents groupFormat As System.Windows.Forms.GroupBox
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents cmbFormat As System.Windows.Forms.ComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents groupNaming As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents optFile4 As System.Windows.Forms.RadioButton
+    Friend WithEvents optFile3 As System.Windows.Forms.RadioButton
+    Friend WithEvents optFile2 As System.Windows.Forms.RadioButton
+    Friend WithEvents optFile1 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbSuffix As System.Windows.Forms.ComboBox
+    Friend WithEvents groupPathes As System.Windows.Forms.GroupBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents txtDebugPath As System.Windows.Forms.TextBox
+    Friend WithEvents chkInputAsOutput As System.Windows.Forms.CheckBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents txtTempPath As System.Windows.Forms.TextBox
+    Friend WithEvents txtOutputPath As System.Windows.Forms.TextBox
+    Friend WithEvents txtInputPath As System.Windows.Forms.TextBox
+    Friend WithEvents groupTags As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkRenamerTestmode As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkWMA As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAPENone As System.Windows.Forms.CheckBox
+    Friend WithEvents chkOgg As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFlac As System.Windows.Forms.CheckBox
+    Friend WithEvents chkID3v2None As System.Windows.Forms.CheckBox
+    Friend WithEvents chkID3v1None As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkPicture As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAPE As System.Windows.Forms.CheckBox
+    Friend WithEvents chkID3v2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkID3v1 As System.Windows.Forms.CheckBox
+    Friend WithEvents optCoverSearch4 As System.Windows.Forms.RadioButton
+    Friend WithEvents optCoverSearch3 As System.Windows.Forms.RadioButton
+    Friend WithEvents optCoverSearch2 As System.Windows.Forms.RadioButton
+    Friend WithEvents optCoverSearch1 As System.Windows.Forms.RadioButton
+    Friend WithEvents ExplorerBar1 As DevComponents.DotNetBar.ExplorerBar
+    Friend WithEvents ExplorerBarGroupItem1 As DevComponents.DotNetBar.ExplorerBarGroupItem
+    Friend WithEvents btnStartup As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnLayout As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPathes As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnFormat As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnNaming As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnTags As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnGrabber As DevComponents.DotNetBar.ButtonItem
+End Class
+End Namespace
