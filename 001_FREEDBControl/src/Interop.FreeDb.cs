@@ -181,5 +181,6 @@ namespace FREEDBControl
         [DispId(0x60030054)]
         [return: MarshalAs(UnmanagedType.BStr)]
         public virtual extern string GetCdRoms();
+        public virtual extern event __uFREEDB_ProtocolErrorEventHandler ProtocolError;
     }
 }

@@ -90,7 +90,7 @@ namespace FREEDBControl
 		/// </summary>
 		[IndexerName("GetTrackName")]
 		[DispId(1745027130)]
-		string this[[In][Out] ref short idx]
+		string this[[In][Out] short idx]
 		{
 			[MethodImpl(MethodImplOptions.InternalCall)]
 			[return: MarshalAs(UnmanagedType.BStr)]

@@ -154,6 +154,9 @@ Partial Public Class Main
                         Dim albumName, ArtistName, discdata, albumGenre, albumYear As String, tracks As Long, j As Integer
                         ActivateGUI(False)
                         SetEvent("Querry freedb server ...", 1)
+                        Me.freeDB.CDDBServer = My.Settings.Grabber_FreeDBServer
+                        Me.freeDB.AppName = My.Settings.Grabber_AppName
+                        Me.freeDB.EmailAddress = My.Settings.Grabber_EMailAdress
                         ' The drive letter is the first character of the root path, e.g. "D" from
                         ' "D:\".
                         discdata = Me.freeDB.GetMediaTOC(Mid(dirName.ToString, 1, 1)) ' media ToC
