@@ -1,5 +1,5 @@
 // Stand-in for the FREEDB ActiveX control (there is no COM here): compiled into FREEDBControl and created
-// by AxFREEDBControl.AxuFREEDB. It reads the TOC of the stand-in CD drive (folder $CD_DRIVE, file "toc"),
+// by AxFREEDBControl.AxuFREEDB. It reads the TOC of the stand-in CD drive (folder $BASSCD_DRIVE, file "toc"),
 // works out the CDDB disc id, asks the CDDB server (CDDBServer setting) with "cddb query" and
 // "cddb read" over HTTP and keeps the xmcd answer. Members LANDEZO does not use are not supported.
 namespace FREEDBControl
@@ -70,7 +70,7 @@ namespace FREEDBControl
         public short GetServerSites() => throw new NotSupportedException();
 
         public string GetMediaTOC(string DriveLetter) =>
-            File.ReadAllText(Path.Combine(Environment.GetEnvironmentVariable("CD_DRIVE") ?? "", "toc")).Trim();
+            File.ReadAllText(Path.Combine(Environment.GetEnvironmentVariable("BASSCD_DRIVE") ?? "", "toc")).Trim();
 
         // An exact match is read at once; of several matches the first is read.
         public uCDDBMatchCode LookupMediaByToc(string MediaTOC)

@@ -19,7 +19,7 @@ Public Class FreeDbTests
             "DTITLE=The Artist / The Album" & vbLf & "DYEAR=1999" & vbLf & "DGENRE=Rock" & vbLf & "TTITLE0=One" & vbLf & _
             "TTITLE1=Two, first half " & vbLf & "TTITLE1=and second" & vbLf & "TTITLE2=Three" & vbLf)
         File.WriteAllText(Path.Combine(dir, "toc"), Toc & vbLf)
-        Environment.SetEnvironmentVariable("CD_DRIVE", dir)
+        Environment.SetEnvironmentVariable("BASSCD_DRIVE", dir)
         Dim server = CDDBServer.Start(18880, Path.Combine(dir, "db"))
         Try
             Dim freeDB As New AxFREEDBControl.AxuFREEDB()
