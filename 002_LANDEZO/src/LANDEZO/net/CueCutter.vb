@@ -121,7 +121,7 @@ Public Class CueCutter
 
         Dim Returnedbytes, SamplesPerSecs, iStartPosition As Integer
         Dim sExt As String = ""
-        Dim fi As FileInfo
+        Dim fi As System.IO.FileInfo
         Dim lFileLenght As Long
         Dim sInputExt As String = ""
 

@@ -6,7 +6,7 @@ Partial Public Class Encoder
 #Region "Save All"
 
 
-    Private Sub btnSaveExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveExit.Click
+    Private Sub btnSaveExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveExit.Click, btnSave.Click
         ' On Error GoTo 0 turns off error handling here, so a failing assignment throws out of the
         ' handler. Settings already assigned stay changed in memory, but Save and Close are never
         ' reached.
@@ -143,7 +143,8 @@ Partial Public Class Encoder
         ' on exit.
         My.Settings.Save()
         Main.InfoStrip.Text = "Settings saved ..."
-        Me.Close()
+        ' Save keeps the window open; Save & Exit closes it.
+        If sender Is btnSaveExit Then Me.Close()
     End Sub
 
     Private Sub sldrAACBitrate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -562,7 +563,37 @@ Partial Public Class Encoder
     End Sub
 
     Private Sub tvEncoder_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvEncoder.AfterSelect
+        ' The encoder nodes come in the order of these pages; the root node shows the Encoder/Decoder
+        ' page.
+        Dim frames() As Control = {frameAAC, frameALS, frameFLAC, frameLA, frameLPAC, frameAPE, frameMP2, frameLame, frameMPC, frameOGG, frameOFR, frameRKA, frameSHN, frameSpeex, frameTAK, frameTTA, frameWV, frameWMA}
+        frameEncoder.Visible = e.Node.Parent Is Nothing
+        For i As Integer = 0 To frames.Length - 1
+            frames(i).Visible = e.Node.Parent IsNot Nothing AndAlso e.Node.Index = i
+        Next
+    End Sub
 
+    Private Sub Encoder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LoadSPXSettings()
+        LoadRKASettings()
+        LoadWMASettings()
+        LoadALSSettings()
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+
+    'Lame: constant bitrate, variable bitrate, VBR quality and preset exclude each other
+    Private Sub chkLameMode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCBR.CheckedChanged, chkVBR.CheckedChanged, chkVBRQuality.CheckedChanged, chkPreset.CheckedChanged
+        If sender.Checked = False Then Exit Sub
+        For Each chk As CheckBox In New CheckBox() {chkCBR, chkVBR, chkVBRQuality, chkPreset}
+            If chk IsNot sender Then chk.Checked = False
+        Next
+    End Sub
+
+    'WavPack
+    Private Sub sldrWVHybridCompression_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sldrWVHybridCompression.Scroll, sldrWVHybridCompression.ValueChanged
+        lblkbps.Text = sldrWVHybridCompression.Value
     End Sub
 End Class
 End Namespace

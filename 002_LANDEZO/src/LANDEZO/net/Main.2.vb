@@ -191,6 +191,68 @@ Partial Public Class Main
         Process.Start("http://www.vendor.example")
     End Sub
 
+    ''' <summary>
+    ''' The web tab's browser buttons and the link buttons, which open their page in WWW.
+    ''' </summary>
+    Private Sub btnWeb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWeb_WebHome.Click, btnWeb_Home.Click, btnWeb_Forum.Click, btnWeb_Downloads.Click, btnWeb_Audio1.Click, btnWeb_Audio2.Click, btnWeb_Audio3.Click, btn_MP3.Click, btn_MP2.Click, btn_MPC.Click, btn_FLAC.Click, btn_APE.Click, btn_WV.Click, btn_TTA.Click, btn_WMA.Click, btn_MP4ALS.Click, btn_LPAC.Click, btn_Tak.Click
+        Select Case sender.Name
+            Case "btnWeb_WebHome", "btnWeb_Home" : WWW.Navigate("http://www.vendor.example")
+            Case "btnWeb_Forum" : WWW.Navigate("http://www.vendor.example/forum")
+            Case "btnWeb_Downloads" : WWW.Navigate("http://www.vendor.example/downloads")
+            Case "btnWeb_Audio1" : WWW.Navigate("https://hydrogenaud.io")
+            Case "btnWeb_Audio2" : WWW.Navigate("https://wiki.hydrogenaud.io")
+            Case "btnWeb_Audio3" : WWW.Navigate("https://www.un4seen.com")
+            Case "btn_MP3" : WWW.Navigate("https://lame.sourceforge.io")
+            Case "btn_MP2" : WWW.Navigate("https://www.twolame.org")
+            Case "btn_MPC" : WWW.Navigate("https://www.musepack.net")
+            Case "btn_FLAC" : WWW.Navigate("https://xiph.org/flac")
+            Case "btn_APE" : WWW.Navigate("https://www.monkeysaudio.com")
+            Case "btn_WV" : WWW.Navigate("https://www.wavpack.com")
+            Case "btn_TTA" : WWW.Navigate("https://sourceforge.net/projects/tta")
+            Case "btn_WMA" : WWW.Navigate("https://www.microsoft.com/windows/windowsmedia")
+            Case "btn_MP4ALS" : WWW.Navigate("https://en.wikipedia.org/wiki/Audio_Lossless_Coding")
+            Case "btn_LPAC" : WWW.Navigate("https://en.wikipedia.org/wiki/Lossless_Predictive_Audio_Compression")
+            Case "btn_Tak" : WWW.Navigate("http://www.thbeck.de/Tak/Tak.html")
+        End Select
+    End Sub
+
+    Private Sub btnWeb_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWeb_Back.Click
+        WWW.GoBack()
+    End Sub
+
+    Private Sub btnWeb_Forward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWeb_Forward.Click
+        WWW.GoForward()
+    End Sub
+
+    Private Sub btnWeb_Refresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWeb_Refresh.Click
+        WWW.Refresh()
+    End Sub
+
+    Private Sub _tbbHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _tbbHelp.Click
+        Help.ShowHelp(Me, My.Application.Info.DirectoryPath & "\help\LANDEZO.chm")
+    End Sub
+
+    Private Sub _tbbAutoUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _tbbAutoUpdate.Click, tbbRunAutoUpdate.Click
+        Dim AutoUpdate As New cAutoUpdate
+        AutoUpdate.RunAutoUpdate()
+    End Sub
+
+    ''' <summary>
+    ''' The colour scheme chosen in the Style menu is kept in m_BaseColorScheme and applied to the form.
+    ''' </summary>
+    Private Sub btnStyle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStyle_Blue.Click, btnStyle_Silver.Click, btnStyle_Black.Click
+        If sender Is btnStyle_Blue Then m_BaseColorScheme = DevComponents.DotNetBar.Rendering.eOffice2007ColorScheme.Blue
+        If sender Is btnStyle_Silver Then m_BaseColorScheme = DevComponents.DotNetBar.Rendering.eOffice2007ColorScheme.Silver
+        If sender Is btnStyle_Black Then m_BaseColorScheme = DevComponents.DotNetBar.Rendering.eOffice2007ColorScheme.Black
+        DevComponents.DotNetBar.RibbonPredefinedColorSchemes.ChangeOffice2007ColorTable(Me, m_BaseColorScheme)
+    End Sub
+
+    Private Sub contextWindowShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles contextWindowShow.Click
+        Me.Show()
+        Me.WindowState = FormWindowState.Normal
+        Me.Activate()
+    End Sub
+
     Private Sub ButtonItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem3.Click
     End Sub
 
@@ -211,13 +273,13 @@ Partial Public Class Main
         PausePlayer()
     End Sub
 
-    Private Sub _tbbStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _tbbStop.Click
+    Private Sub _tbbStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _tbbStop.Click, contextPlayStop.Click
         ' Stop raises flgStop before StopPlayer runs. Play stops without setting it.
         flgStop = True
         StopPlayer()
     End Sub
 
-    Private Sub _tbbPlay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _tbbPlay.Click
+    Private Sub _tbbPlay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _tbbPlay.Click, contextPlayPlay.Click
         ' dbPlayer is cleared first so playback uses this list, and any current track stops before
         ' StartPlay.
         dbPlayer = False
@@ -241,13 +303,13 @@ Partial Public Class Main
     ''' End stops the process without raising FormClosing. Settings are saved here first, but the
     ''' layout ratios and the AURun reset in Main_FormClosing are skipped on this path.
     ''' </summary>
-    Private Sub _tbbExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _tbbExit.Click
+    Private Sub _tbbExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _tbbExit.Click, btnStyle_Exit.Click, contextWindowExit.Click
         StopPlayer()
         saveSettings()
         End
     End Sub
 
-    Private Sub _tbbSetting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _tbbSetting.Click
+    Private Sub _tbbSetting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _tbbSetting.Click, btnStyle_Settings.Click, btnStyle_Options.Click
         ' isProps works like isAbout: only one Properties window can be open at a time.
         If Not isProps Then
             frmProp = New Properties
@@ -256,15 +318,15 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub _tbbNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _tbbNext.Click
+    Private Sub _tbbNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _tbbNext.Click, contextPlayNext.Click
         PlayNext()
     End Sub
 
-    Private Sub _tbbPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _tbbPrev.Click
+    Private Sub _tbbPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _tbbPrev.Click, contextPlayPrev.Click
         PlayPrevious()
     End Sub
 
-    Private Sub _tbbEncodeStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _tbbEncode.Click
+    Private Sub _tbbEncodeStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _tbbEncodeStop.Click
         ' Only the flag is set here. Encoding ends when the code that checks flgCancel sees it.
         flgCancel = True
     End Sub

@@ -62,7 +62,7 @@ Partial Public Class Main
         btnRadioRecord.Enabled = False
         InitVisual()
         netPlayerActive = False
-        Dim fi As FileInfo
+        Dim fi As System.IO.FileInfo
         Dim strFilter As String
         Dim arrList() As String
         If Me.dbPlayer = False Then

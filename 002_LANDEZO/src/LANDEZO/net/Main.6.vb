@@ -478,9 +478,7 @@ Partial Public Class Main
             End If
             sDirname = GetDirname(sTempFilename)
             sFileName2 = GetFileName(sTempFilename)
-            ' Only the part after the last backslash is passed on. A path without a backslash
-            ' yields "".
-            LoadFileToList(sFileName2, "")
+            LoadFileToList(sTempFilename, "")
             System.Windows.Forms.Application.DoEvents()
         Next i
         Exit Function
@@ -551,7 +549,7 @@ eh:
                 System.Windows.Forms.Application.DoEvents()
                 sDirname = GetDirname(sTempFilename)
                 sFileName2 = GetFileName(sTempFilename)
-                LoadFileToList(sFileName2, "")
+                LoadFileToList(sTempFilename, "")
             End While
         Else 'old M3U type, just a list of filenames.
             ' The first line was already used up by the header check, so the file is reopened to
@@ -572,7 +570,7 @@ eh:
                 End If
                 sDirname = GetDirname(sTempFilename)
                 sFileName2 = GetFileName(sTempFilename)
-                LoadFileToList(sFileName2, "")
+                LoadFileToList(sTempFilename, "")
             End While
         End If
         'Close file.

@@ -621,6 +621,7 @@ Bam:    Me.Cursor = System.Windows.Forms.Cursors.Default
             ' Song';StreamUrl='';" in lpstrResult. The ";" is at position 15, and taking 15 - 2 =
             ' 13 characters drops the closing quote, giving "Artist - Song".
             TmpNameHold = Mid(lpstrResult, 1, InStr(lpstrResult, ";") - 2)
+            txtNetRadio_Title.Text = TmpNameHold
             ' TmpNameHold2 keeps the last title seen. A repeat of the same title changes nothing;
             ' only a new title closes an open file and clears GotHeader and DownloadStarted.
             If (TmpNameHold = TmpNameHold2) Then
@@ -664,16 +665,37 @@ Bam:    Me.Cursor = System.Windows.Forms.Cursors.Default
         WriteDataToScreen(tmpResult)
     End Function
     Private Sub mDownloadProc(ByVal nBuffer As IntPtr, ByVal nLength As Integer, ByVal nUser As Integer)
+        If DoDownload = False Then Exit Sub
+        ' An empty buffer marks the end of the stream.
+        If nBuffer = IntPtr.Zero Then
+            If FileIsOpen = True Then CloseFile()
+        Else
+            If FileIsOpen = False Then CreateFile(DlOutput)
+            WriteToFile(nBuffer, nLength, nUser)
+        End If
     End Sub
 
 
     Public Sub CloseFile()
-       
+        _fs.Close()
+        FileIsOpen = False
     End Sub
     Private Sub CreateFile(ByVal dlOutput As String)
-       
+        ' The recording goes to the NetRadio folder of the settings.
+        _fs = New System.IO.FileStream(My.Settings.RadioPath & "\" & dlOutput, System.IO.FileMode.Create)
+        FileIsOpen = True
+        DownloadStarted = True
+        txtRecordFile.Text = dlOutput
     End Sub
     Private Sub WriteToFile(ByVal nBuffer As IntPtr, ByVal nLength As Integer, ByVal nUser As Integer)
+        Dim data(nLength - 1) As Byte
+        System.Runtime.InteropServices.Marshal.Copy(nBuffer, data, 0, nLength)
+        _fs.Write(data, 0, nLength)
+    End Sub
+    Private Sub btnRadioRecord_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRadioRecord.Click
+        ' Until the stream sends a title, the file is named after the station.
+        If DlOutput = "" Then DlOutput = RemoveSpecialChar(txtNetRadio_Station.Text) & ".mp3"
+        DoDownload = True
     End Sub
     Private Sub btnRadioPlay_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRadioPlay.Click
         startNetRadio()
@@ -682,6 +704,7 @@ Bam:    Me.Cursor = System.Windows.Forms.Cursors.Default
 
         If netPlayerActive = True Then
             btnRadioRecord.Enabled = False
+            DoDownload = False
             ' Any failure while flushing or closing _fs is ignored, so stopping always reaches
             ' stopRadioPlay.
             Try
@@ -764,6 +787,71 @@ Bam:    Me.Cursor = System.Windows.Forms.Cursors.Default
                 item.ImageIndex = 0
             End If
         Next
+    End Sub
+
+    Private Sub btnRadioDelBookmark_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRadioDelBookmark.Click
+        For Each item As ListViewItem In lRadioList.SelectedItems
+            If item.ImageIndex = 0 Then item.ImageIndex = -1
+        Next
+    End Sub
+
+    Private Sub btnRadioBlacklist_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRadioBlacklist.Click
+        ' ImageIndex 2 is the blacklist mark that startNetRadio refuses to play.
+        For Each item As ListViewItem In lRadioList.SelectedItems
+            item.ImageIndex = 2
+        Next
+    End Sub
+
+    Private Sub btnRadioDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRadioDelete.Click
+        For i As Integer = lRadioList.Items.Count - 1 To 0 Step -1
+            If lRadioList.Items(i).Selected Then lRadioList.Items(i).Remove()
+        Next
+    End Sub
+
+    Private Sub btnRadioAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRadioAdd.Click
+        Dim url As String = InputBox("Stream URL:", "Add station", "http://")
+        If url = "" Then Exit Sub
+        ' Twelve columns, as SaveRadioList writes them: title, URL, genre, bitrate, type, rating, ...
+        Dim item As ListViewItem = lRadioList.Items.Add("")
+        item.SubItems.AddRange(New String() {InputBox("Station name:", "Add station"), url, "", "", "", "", "", "", "", "", ""})
+    End Sub
+
+    Private Sub btnRadioEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRadioEdit.Click
+        If lRadioList.SelectedItems.Count = 0 Then Exit Sub
+        With lRadioList.SelectedItems(0)
+            .SubItems(1).Text = InputBox("Station name:", "Edit station", .SubItems(1).Text)
+            .SubItems(2).Text = InputBox("Stream URL:", "Edit station", .SubItems(2).Text)
+        End With
+    End Sub
+
+    Private Sub btnRadioSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRadioSave.Click
+        Dim cRadio As New cRadioList
+        cRadio.SaveRadioList()
+    End Sub
+
+    Private Sub btnRadioLoadFromFile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRadioLoadFromFile.Click
+        OpenFiles.Filter = "PLS Playlist (*.pls)|*.pls"
+        If OpenFiles.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
+        Dim cRadio As New cRadioList
+        cRadio.ReadPLS(OpenFiles.FileName)
+    End Sub
+
+    Private Sub btnRadioImport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRadioImport.Click
+        OpenFiles.Filter = "All files|*.*"
+        If OpenFiles.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
+        Dim cRadio As New cRadioList
+        cRadio.Import224(OpenFiles.FileName)
+    End Sub
+
+    Private Sub lRadioList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lRadioList.DoubleClick
+        startNetRadio()
+    End Sub
+
+    Private Sub tvRadio_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tvRadio.DoubleClick
+        ' A value node lists the stations whose field, named by its branch, has that value.
+        If tvRadio.SelectedNode Is Nothing OrElse tvRadio.SelectedNode.Parent Is Nothing Then Exit Sub
+        Dim cRadio As New cRadioList
+        cRadio.LoadSelected(tvRadio.SelectedNode.Text, Replace(Mid(tvRadio.SelectedNode.Parent.Name, 3), "Status", "Rating"))
     End Sub
 
 #End Region

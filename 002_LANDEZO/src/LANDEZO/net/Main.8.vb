@@ -123,11 +123,11 @@ Partial Public Class Main
     Private Sub btnDBPlayer_StepForward_Click(sender As Object, e As EventArgs) Handles btnDBPlayer_StepForward.Click
         PlayNext()
     End Sub
-    Private Sub ColumnClick(o As Object, e As System.Windows.Forms.ColumnClickEventArgs)
+    Private Sub ColumnClick(o As Object, e As System.Windows.Forms.ColumnClickEventArgs) Handles lvDBFiles.ColumnClick, lRadioList.ColumnClick
         ' Set the ListViewItemSorter property to a new ListViewItemComparer
         ' object. Setting this property immediately sorts the 
         ' ListView using the ListViewItemComparer object.
-        lvDBFiles.ListViewItemSorter = New ListViewItemComparer(e.Column)
+        o.ListViewItemSorter = New ListViewItemComparer(e.Column)
     End Sub
     Private Sub SortColumn(ByVal iColumn As Integer)
 
@@ -217,7 +217,7 @@ Partial Public Class Main
     Private Sub btnDBPlayer_Random_Click(sender As Object, e As EventArgs) Handles btnDBPlayer_Random.Click
         flgPlayType = PlayTypes.Random
     End Sub
-    Private Sub btnDBPlayer_Refresh_Click(sender As Object, e As EventArgs) Handles btnDBPlayer_Refresh.Click
+    Private Sub btnDBPlayer_Refresh_Click(sender As Object, e As EventArgs) Handles btnDBPlayer_Refresh.Click, btnDBPlayer_OpenDatabase.Click
         Dim objDB As New cDB
         objDB.ReloadDB()
     End Sub
@@ -273,6 +273,25 @@ Partial Public Class Main
         SetEvent(sReturn, 1)
 
 
+        objDB.ReloadDB()
+    End Sub
+    Private Sub btnDBPlayer_DBCreate_Click(sender As Object, e As EventArgs) Handles btnDBPlayer_DBCreate.Click
+        Dim objDB As New cDB
+        SetEvent(objDB.CreateDB(), 1)
+        objDB.ReloadDB()
+    End Sub
+    Private Sub btnDBPlayer_AddDirToDatabase_Click(sender As Object, e As EventArgs) Handles btnDBPlayer_AddDirToDatabase.Click
+        Dim objDirs As New cReadDirs
+        objDirs.SelectRootDir()
+        Dim objDB As New cDB
+        objDB.ReloadDB()
+    End Sub
+    Private Sub btnDBPlayer_AddFileToDatabase_Click(sender As Object, e As EventArgs) Handles btnDBPlayer_AddFileToDatabase.Click
+        OpenFiles.Filter = strFilter
+        If OpenFiles.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
+        Dim objDirs As New cReadDirs
+        objDirs.getFiles(New IO.DirectoryInfo(IO.Path.GetDirectoryName(OpenFiles.FileName)), IO.Path.GetFileName(OpenFiles.FileName))
+        Dim objDB As New cDB
         objDB.ReloadDB()
     End Sub
 
@@ -860,6 +879,23 @@ Partial Public Class Main
 
 #Region " Treeview1 "
     Private Sub tvPlayer_AfterSelect(sender As Object, e As System.Windows.Forms.TreeViewEventArgs) Handles tvPlayer.AfterSelect
+        ' A value node lists its files; the branch key names the field, e.g. "tAlbum" gives "Album",
+        ' and the "tFav" branch holds the ratings.
+        If e.Node.Parent Is Nothing Then Exit Sub
+        Dim objDB As New cDB
+        SetEvent(objDB.FindFilterData(e.Node.Text, Replace(Mid(e.Node.Parent.Name, 2), "Fav", "Rating")), 1)
+    End Sub
+    Private Sub lvAlbumlist_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvAlbumlist.SelectedIndexChanged, lvArtistlist.SelectedIndexChanged, lvGenrelist.SelectedIndexChanged, lvYearlist.SelectedIndexChanged, lvFavoriteslist.SelectedIndexChanged
+        Dim lv As ListView = sender
+        If lv.SelectedItems.Count = 0 Then Exit Sub
+        ' The favourites list holds the ratings.
+        Dim strType As String = "Rating"
+        If lv Is lvAlbumlist Then strType = "Album"
+        If lv Is lvArtistlist Then strType = "Artist"
+        If lv Is lvGenrelist Then strType = "Genre"
+        If lv Is lvYearlist Then strType = "Year"
+        Dim objDB As New cDB
+        SetEvent(objDB.FindFilterData(lv.SelectedItems(0).Text, strType), 1)
     End Sub
 #End Region
 

@@ -399,7 +399,7 @@ Partial Public Class Properties
         Dim EncoderForm As New Encoder
         EncoderForm.Show(Me)
     End Sub
-    Private Sub cmbLanguage_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbLanguage_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbLanguage.SelectedIndexChanged
         ' VB compares Nothing as an empty string. So before any language has been applied, an
         ' empty selection counts as unchanged and nothing is reloaded.
         If cmbLanguage.Text <> myLan1 Then
@@ -444,6 +444,24 @@ Partial Public Class Properties
         End If
 
         txtRadioPath.Text = DirPath
+    End Sub
+    Private Sub btnGrabberPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGrabberPath.Click
+        Dim FBD As New FolderBrowserDialog
+        FBD.ShowDialog()
+
+        If Len(FBD.SelectedPath) <> 0 Then
+            txtGrabberPath.Text = FBD.SelectedPath
+        End If
+    End Sub
+    Private Sub chkAutoResizeColumns_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkAutoResizeColumns.CheckedChanged
+        If chkAutoResizeColumns.Checked Then Main.ResizeColumns()
+    End Sub
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        My.Settings.Save()
+        Main.InfoStrip.Text = "Settings saved ..."
+    End Sub
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        Me.Close()
     End Sub
     Private Sub btnDBPlayer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDBPlayer.Click
         groupStartup.Visible = False

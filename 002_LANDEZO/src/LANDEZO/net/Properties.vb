@@ -93,7 +93,7 @@ Partial Public Class Properties
     ''' <summary>
     ''' Clearing Main.isProps is how the main window learns that this dialog is no longer open.
     ''' </summary>
-    Private Sub Properties_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Properties_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Main.isProps = False
     End Sub
 End Class

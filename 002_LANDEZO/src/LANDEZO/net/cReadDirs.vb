@@ -34,6 +34,7 @@ Public Class cReadDirs
         ' Any exception here ends this folder's walk without a message, including its remaining
         ' subfolders.
         Try
+            If getFileNames Then getFiles(dirInfo)
             '---- Unterordner auserkundschaften
             SubDir = dirInfo.GetDirectories
             ' Each subfolder is searched in full before its own files are added, so the deepest
@@ -57,7 +58,7 @@ Public Class cReadDirs
     ''' Bestimmte Dateien suchen
     ''' </summary>
     ''' <param name="dirName">Zu durchsuchender Ordner</param>
-    Sub getFiles(ByVal dirName As IO.DirectoryInfo)
+    Sub getFiles(ByVal dirName As IO.DirectoryInfo, Optional ByVal strPattern As String = "*")
         Dim Fil1 As IO.FileInfo()
         Dim InPath As String
         Dim InFile As String
@@ -65,7 +66,7 @@ Public Class cReadDirs
         Dim i As Integer
         Dim exists As Boolean = False
 
-        Fil1 = dirName.GetFiles()
+        Fil1 = dirName.GetFiles(strPattern)
 
 
         For Each File_0 As IO.FileInfo In Fil1

@@ -16,8 +16,8 @@ Public Class clsDirLoader
         ' Get the file names for each sub directory.
         Dim di As DirectoryInfo = New DirectoryInfo(sName)
         ' Only files directly in sName are loaded. Subfolders are handled by GetSubDirectoryNodes.
-        Dim FI As FileInfo() = di.GetFiles()
-        Dim File As FileInfo
+        Dim FI As System.IO.FileInfo() = di.GetFiles()
+        Dim File As System.IO.FileInfo
         For Each File In FI
             Main.LoadFileToList(File.FullName, "")
         Next
@@ -52,8 +52,8 @@ Public Class clsDirLoader
     Public Sub LoadFiles1(ByVal sName As String, Optional ByVal mRootDir As String = "")
         ' Get the file names for each sub directory.
         Dim di As DirectoryInfo = New DirectoryInfo(sName)
-        Dim FI As FileInfo() = di.GetFiles()
-        Dim File As FileInfo
+        Dim FI As System.IO.FileInfo() = di.GetFiles()
+        Dim File As System.IO.FileInfo
         For Each File In FI
             If mRootDir = "" Then
                 Main.LoadFileToList(File.FullName, "")
