@@ -195,7 +195,7 @@ Partial Public Class Main
     ''' The web tab's browser buttons and the link buttons, which open their page in WWW.
     ''' </summary>
     Private Sub btnWeb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWeb_WebHome.Click, btnWeb_Home.Click, btnWeb_Forum.Click, btnWeb_Downloads.Click, btnWeb_Audio1.Click, btnWeb_Audio2.Click, btnWeb_Audio3.Click, btn_MP3.Click, btn_MP2.Click, btn_MPC.Click, btn_FLAC.Click, btn_APE.Click, btn_WV.Click, btn_TTA.Click, btn_WMA.Click, btn_MP4ALS.Click, btn_LPAC.Click, btn_Tak.Click
-        Select Case sender.Name
+        Select Case CStr(sender.Name)
             Case "btnWeb_WebHome", "btnWeb_Home" : WWW.Navigate("http://www.vendor.example")
             Case "btnWeb_Forum" : WWW.Navigate("http://www.vendor.example/forum")
             Case "btnWeb_Downloads" : WWW.Navigate("http://www.vendor.example/downloads")

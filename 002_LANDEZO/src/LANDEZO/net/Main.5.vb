@@ -34,7 +34,7 @@ Partial Public Class Main
                 'Must be disk ready
                 If drive.IsReady = True Then
 
-                    rootNode = New TreeNode(drive.Name)
+                    rootNode = New TreeNode(If(drive.Name = "/", "/.", drive.Name)) ' "/." keeps node paths such as "/.\tmp" from reading as "//tmp"
                     info = New DirectoryInfo(drive.Name)  'create information object to obtain infos from the drive
                     ' The result is thrown away; the call only has to succeed. If it throws, the
                     ' outer Catch ends the loop and no later drives are listed.

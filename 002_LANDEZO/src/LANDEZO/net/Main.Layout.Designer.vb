@@ -26,6 +26,8 @@ Partial Class Main
             Dim o As Object = Activator.CreateInstance(f.FieldType)
             If TypeOf o Is Control OrElse TypeOf o Is ToolStripItem OrElse TypeOf o Is ColumnHeader OrElse TypeOf o Is DevComponents.DotNetBar.BaseItem Then o.Name = a.PropertyName
             If Not TypeOf o Is Control AndAlso f.FieldType.GetProperty("Text") IsNot Nothing Then o.Text = Caption(a.PropertyName)
+            ' Containers start larger than the window, so no splitter in them is squeezed before the form's layout.
+            If TypeOf o Is Panel OrElse TypeOf o Is SplitContainer OrElse TypeOf o Is GroupBox OrElse TypeOf o Is Control AndAlso f.FieldType.Namespace = "DevComponents.DotNetBar" Then o.Size = New System.Drawing.Size(2000, 2000)
             GetType(Main).GetProperty(a.PropertyName, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).SetValue(Me, o, Nothing)
         Next
         Me.SuspendLayout()
@@ -93,9 +95,9 @@ Partial Class Main
         '
         'Transcoder window: folder tree and info panes | file list, player sliders and tag tabs
         '
-        SplitIn(Me.SplitContainer1, System.Windows.Forms.Orientation.Vertical, 25, Me.SplitContainer3, Me.SplitContainer12)
-        SplitIn(Me.SplitContainer3, System.Windows.Forms.Orientation.Horizontal, 50, Me.sysTree, Me.NavigationPane1)
-        SplitIn(Me.SplitContainer12, System.Windows.Forms.Orientation.Horizontal, 55, Me.lView, Me.TabControl2)
+        SplitIn(Me.SplitContainer1, System.Windows.Forms.Orientation.Vertical, 260, Me.SplitContainer3, Me.SplitContainer12)
+        SplitIn(Me.SplitContainer3, System.Windows.Forms.Orientation.Horizontal, 250, Me.sysTree, Me.NavigationPane1)
+        SplitIn(Me.SplitContainer12, System.Windows.Forms.Orientation.Horizontal, 300, Me.lView, Me.TabControl2)
         Me.SplitContainer12.Panel1.Controls.Add(Me.PanelEx4)
         Me.PanelEx4.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.PanelEx4.Height = 45
@@ -121,7 +123,7 @@ Partial Class Main
         Columns(Me.fileView, "", Me.vDesc, Me.vValue)
         Columns(Me.tagList, "Tag|Value", Me.ColumnHeader1, Me.ColumnHeader2)
         Me.picTag.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        SplitIn(Me.SplitContainer15, System.Windows.Forms.Orientation.Horizontal, 8, Me.cmbVisuals, Me.picVisual)
+        SplitIn(Me.SplitContainer15, System.Windows.Forms.Orientation.Horizontal, 25, Me.cmbVisuals, Me.picVisual)
         Me.cmbVisuals.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Tab(Me.TabControl2, Me.TabItem6, Me.TabControlPanel9, "Tags", Me.PanelEx1, Me.Bar3)
         Tab(Me.TabControl2, Me.TabItem7, Me.TabControlPanel10, "Picture", Me.PanelEx8, Me.Bar4)
@@ -157,9 +159,9 @@ Partial Class Main
         Me.PanelEx14.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelEx14.Height = 28
         Pairs(Me.PanelEx14, Me.txtSearch, Me.Label38)
-        SplitIn(Me.SplitContainer19, System.Windows.Forms.Orientation.Horizontal, 55, Me.SplitContainer18, Me.SplitContainer20)
-        SplitIn(Me.SplitContainer18, System.Windows.Forms.Orientation.Vertical, 20, Me.tvRadio, Me.lRadioList)
-        SplitIn(Me.SplitContainer20, System.Windows.Forms.Orientation.Vertical, 50, Me.GroupBox1, Me.GroupBox3)
+        SplitIn(Me.SplitContainer19, System.Windows.Forms.Orientation.Horizontal, 300, Me.SplitContainer18, Me.SplitContainer20)
+        SplitIn(Me.SplitContainer18, System.Windows.Forms.Orientation.Vertical, 200, Me.tvRadio, Me.lRadioList)
+        SplitIn(Me.SplitContainer20, System.Windows.Forms.Orientation.Vertical, 450, Me.GroupBox1, Me.GroupBox3)
         ' The branches cRadioList fills by their keys.
         Me.tvRadio.Nodes.Add("_vGenre", "Genre")
         Me.tvRadio.Nodes.Add("_vBitrate", "Bitrate")
@@ -176,9 +178,9 @@ Partial Class Main
         'Player window: library tree and record details | files of the library, lists, search and equalizer
         '
         Fill(Me.PanelDockContainer5, Me.conatinerDBPlayer)
-        SplitIn(Me.conatinerDBPlayer, System.Windows.Forms.Orientation.Vertical, 25, Me.SplitContainer21, Me.containerDBFilelists)
-        SplitIn(Me.SplitContainer21, System.Windows.Forms.Orientation.Horizontal, 45, Me.tvPlayer, Me.PanelEx15)
-        SplitIn(Me.containerDBFilelists, System.Windows.Forms.Orientation.Horizontal, 50, Me.lvDBFiles, Me.tab_Equalizer)
+        SplitIn(Me.conatinerDBPlayer, System.Windows.Forms.Orientation.Vertical, 250, Me.SplitContainer21, Me.containerDBFilelists)
+        SplitIn(Me.SplitContainer21, System.Windows.Forms.Orientation.Horizontal, 250, Me.tvPlayer, Me.PanelEx15)
+        SplitIn(Me.containerDBFilelists, System.Windows.Forms.Orientation.Horizontal, 280, Me.lvDBFiles, Me.tab_Equalizer)
         Me.tvPlayer.ImageList = Images(Me.imgPlayer, 5)
         Pairs(Me.PanelEx15, Me.txtDB_Title, Me.Label29, Me.txtDB_Artist, Me.lbl_AlbumList, Me.txtDB_Album, Me.Label23, Me.txtDB_Genre, Me.Label30, Me.txtDB_Size, Me.Label34, Me.txtDB_Comment, Me.Label33, Me.txtDB_Format, Me.Label32, Me.txtDB_Time, Me.Label31)
         Columns(Me.lvDBFiles, "", Me.colRating, Me.colTitle, Me.colArist, Me.colAlbum, Me.colTrack, Me.colGenre, Me.colYear, Me.colLastPlayed, Me.colPlayCount, Me.colFile, Me.colDir, Me.colGUID)
@@ -191,11 +193,11 @@ Partial Class Main
         Tab(Me.tab_Equalizer, Me.tab_Favlist, Me.TabControlPanel18, "Rating", Me.containerDBListsFav)
         Tab(Me.tab_Equalizer, Me.tab_Search, Me.TabControlPanel19, "Search", Me.PanelEx13)
         Tab(Me.tab_Equalizer, Me.tab_SoundControl, Me.TabControlPanel20, "Equalizer", Me.mixerPanel)
-        SplitIn(Me.containerDBListsAlbum, System.Windows.Forms.Orientation.Vertical, 30, Me.picPAlbum, Me.lvAlbumlist)
-        SplitIn(Me.containerDBListsArtist, System.Windows.Forms.Orientation.Vertical, 30, Me.picPArtist, Me.lvArtistlist)
-        SplitIn(Me.containerDBListsGenre, System.Windows.Forms.Orientation.Vertical, 30, Me.picPGenre, Me.lvGenrelist)
-        SplitIn(Me.containerDBListsYear, System.Windows.Forms.Orientation.Vertical, 30, Me.picPYear, Me.lvYearlist)
-        SplitIn(Me.containerDBListsFav, System.Windows.Forms.Orientation.Vertical, 30, Me.picPFavorites, Me.lvFavoriteslist)
+        SplitIn(Me.containerDBListsAlbum, System.Windows.Forms.Orientation.Vertical, 120, Me.picPAlbum, Me.lvAlbumlist)
+        SplitIn(Me.containerDBListsArtist, System.Windows.Forms.Orientation.Vertical, 120, Me.picPArtist, Me.lvArtistlist)
+        SplitIn(Me.containerDBListsGenre, System.Windows.Forms.Orientation.Vertical, 120, Me.picPGenre, Me.lvGenrelist)
+        SplitIn(Me.containerDBListsYear, System.Windows.Forms.Orientation.Vertical, 120, Me.picPYear, Me.lvYearlist)
+        SplitIn(Me.containerDBListsFav, System.Windows.Forms.Orientation.Vertical, 120, Me.picPFavorites, Me.lvFavoriteslist)
         Columns(Me.lvAlbumlist, "", Me.col_Album)
         Columns(Me.lvArtistlist, "Artist", Me.ColumnHeader28)
         Columns(Me.lvGenrelist, "Genre", Me.ColumnHeader29)
@@ -333,11 +335,11 @@ Partial Class Main
         c(0).Dock = System.Windows.Forms.DockStyle.Fill
     End Sub
 
-    Private Sub SplitIn(ByVal s As System.Windows.Forms.SplitContainer, ByVal o As System.Windows.Forms.Orientation, ByVal percent As Integer, ByVal one As System.Windows.Forms.Control, ByVal two As System.Windows.Forms.Control)
+    Private Sub SplitIn(ByVal s As System.Windows.Forms.SplitContainer, ByVal o As System.Windows.Forms.Orientation, ByVal distance As Integer, ByVal one As System.Windows.Forms.Control, ByVal two As System.Windows.Forms.Control)
         s.Dock = System.Windows.Forms.DockStyle.Fill
         s.Orientation = o
-        s.Size = New System.Drawing.Size(1000, 1000)
-        s.SplitterDistance = percent * 10
+        s.FixedPanel = System.Windows.Forms.FixedPanel.Panel1
+        s.SplitterDistance = distance
         Fill(s.Panel1, one)
         Fill(s.Panel2, two)
     End Sub

@@ -1,0 +1,43 @@
+Imports System.Reflection
+
+' The running LANDEZO as the program makes it: the default instance of Main (My.Forms.Main), shown,
+' which runs its start-up (Main_Load). A closed window gives a new one on the next call.
+Public Module Program
+
+    Public Function MainForm() As LANDEZO.net.Main
+        Dim forms As Object = GetType(LANDEZO.net.Main).Assembly.GetType("My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        Dim main As LANDEZO.net.Main = forms.GetType().GetProperty("Main").GetValue(forms)
+        If Not main.Visible Then main.Show()
+        System.Windows.Forms.Application.DoEvents()
+        Return main
+    End Function
+
+    ' The program's folder (My.Application.Info.DirectoryPath).
+    Public ReadOnly Property AppDir As String = Path.GetDirectoryName(GetType(LANDEZO.net.Main).Assembly.Location)
+
+    ' A 16-bit stereo 44.1 kHz WAV of a tone, made by ffmpeg; other extensions give that format.
+    Public Function MakeAudio(ByVal file As String, Optional ByVal seconds As Double = 1, Optional ByVal extraArgs As String = "") As String
+        Directory.CreateDirectory(Path.GetDirectoryName(file))
+        Dim p = Process.Start(New ProcessStartInfo("ffmpeg", "-loglevel error -y -f lavfi -i sine=frequency=440:duration=" & seconds.ToString(Globalization.CultureInfo.InvariantCulture) & " -ac 2 -ar 44100 " & extraArgs & " """ & file & """") With {.UseShellExecute = False})
+        p.WaitForExit()
+        Return file
+    End Function
+
+    ' A user's click on a ribbon/menu item of the DotNetBar stand-in: runs the handlers joined to it.
+    Public Sub Click(ByVal item As Object)
+        item.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, Type.EmptyTypes, Nothing).Invoke(item, Nothing)
+    End Sub
+
+    ' Runs action and closes each modal window (message box) it opens, as the user's OK would.
+    Public Sub ClosingDialogs(ByVal action As Action)
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub() System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form)().Where(Function(f) f.Modal).ToList().ForEach(Sub(f) f.Close())
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Dispose()
+        End Try
+    End Sub
+
+End Module
