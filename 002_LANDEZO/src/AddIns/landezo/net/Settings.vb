@@ -137,7 +137,7 @@ Public Class Settings
         chkLastDirectory.Checked = My.Settings.SaveLastDir
         PopulatePluginList()
 
-        Dim dec As New gx_decoder.Decoder
+        Dim dec As New clsDecoder
         ' Both DLLs are read from the application folder. GetVersionInfo throws
         ' FileNotFoundException if a file is absent, which stops the rest of Load.
         Dim fvi As FileVersionInfo = FileVersionInfo.GetVersionInfo(My.Application.Info.DirectoryPath & "\gx_decoder.dll")

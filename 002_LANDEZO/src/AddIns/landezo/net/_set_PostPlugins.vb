@@ -1,5 +1,5 @@
 Imports AddIns.Interfaces
-Imports PluginServices
+Imports AddIns.landezo.net.PluginServices
 
 Namespace AddIns.landezo.net
 ''' <summary>

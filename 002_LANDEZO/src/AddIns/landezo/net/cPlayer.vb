@@ -184,6 +184,7 @@ Public Sub StartPlay()
         If isPaused Then
             Bass.BASS_ChannelPlay(strm, False)
             isPaused = False
+            main.Timer1.Enabled = True
 
         Else
             Bass.BASS_ChannelPause(strm)

@@ -32,7 +32,7 @@ Namespace AddIns.landezo.net
         Public Function ReadTW() As oAuthVars
             Dim o As New oAuthVars
             Dim sp = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\GXT\gxt_default.xml"
-            Dim xSettings As New Settings(sp)
+            Dim xSettings As New XmlSettings.Settings(sp)
             ' The key written from cTokenSecret fills cToken, and the key written from cToken
             ' fills cTokenSecret. PostTweet is written for this pairing, so change both together.
             o.cToken = xSettings.GetValue("Twitter", "TokenSecret")
@@ -48,7 +48,7 @@ Namespace AddIns.landezo.net
         Public Function WriteTW(ByVal oAVars As oAuthVars) As Boolean
 
             Dim sp = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\GXT\gxt_default.xml"
-            Dim xSettings As New Settings(sp)
+            Dim xSettings As New XmlSettings.Settings(sp)
             xSettings.SetValue("Twitter", "TokenSecret", oAVars.cTokenSecret)
             xSettings.SetValue("Twitter", "Token", oAVars.cToken)
             Return True

@@ -4,7 +4,6 @@ Imports System.Windows
 Imports DevExpress.XtraBars
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraTab
-Imports gx_decoder
 Imports AddIns.Interfaces
 Imports gx_UpdateEngine
 Imports NLog
@@ -30,9 +29,9 @@ Partial Public Class main
     Public WithEvents _groupExtension As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Public WithEvents mainTab As DevExpress.XtraTab.XtraTabControl
 
-    Private WithEvents Dec As gx_decoder.Decoder
-    Private WithEvents cPlayer As cPlayer
-    Private WithEvents CLW As CPULoadWatcher
+    Private WithEvents Dec As New clsDecoder
+    Private WithEvents cPlayer As New cPlayer
+    Private WithEvents CLW As New CPULoadWatcher()
 
 #Region "Security"
     Public Sub SecuritySettings()
@@ -136,7 +135,7 @@ Partial Public Class main
         End If
     End Sub
 
-    Private Sub btnSettings_Click()
+    Private Sub btnSettings_Click() Handles _btnSettings.ItemClick
         ' No double form calls!
         If isSetting Then
             Return
@@ -363,8 +362,9 @@ Partial Public Class main
         defInitObject.WriteValues()
         If MessageBox.Show("Exit?", "Confirm Closing", MessageBoxButtons.YesNo) = DialogResult.No Then
             e.Cancel = True
+        Else
+            StopCPUWatch()
         End If
-        StopCPUWatch()
     End Sub
 
     Private Sub InitGrid()

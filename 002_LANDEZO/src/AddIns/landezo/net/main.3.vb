@@ -14,10 +14,8 @@ Partial Public Class main
     Private logger As NLog.Logger = NLog.LogManager.GetLogger("main")
     Dim mFormatInterface As Interfaces.IPlugin
     Dim flgplay As Boolean
-    Dim CLW As New CPULoadWatcher(), ExitCall As Boolean = False, Tray As clsSystemTray
-    Dim panel As New WaitForm1, flgCancel As Boolean = False, scaling As XmlSettings.Settings
-    Dim Dec As New gx_decoder.Decoder, cTag As New cTag, isAbout As Boolean = False, isSetting As Boolean = False
-    Dim cPlayer As New cPlayer
+    Dim panel As New WaitForm1, scaling As XmlSettings.Settings
+    Dim cTag As New cTag
     Dim bPlugins As Dictionary(Of Integer, String) = New Dictionary(Of Integer, String)
     Delegate Sub AddFilesToList_Delegate(ByVal files As IEnumerable(Of cFile))
 
@@ -384,7 +382,7 @@ Partial Public Class main
 
     ''' <summary>
     ''' Converts each selected grid row: decode to WAV, up to two pre-processors, encode, copy the
-    ''' tags, delete the intermediate file, update the counters, an optional post-processor, and an
+    ''' tags, delete the intermediate file, update the counters, up to two post-processors, and an
     ''' optional tweet.
     ''' </summary>
     Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _btnStart.ItemClick
@@ -392,6 +390,7 @@ Partial Public Class main
         _prgAll.EditValue = 0
         _prgAll.Refresh()
         cPlayer.StopPlayer()
+        flgCancel = False
 
         Dim selCount As Long = gridFiles.SelectedRowsCount, cur As Long = 0
 
@@ -425,7 +424,7 @@ Partial Public Class main
                 _prgFile.EditValue = 0
                 Dim sFile As String = c.Filename
 
-                Dec.srcFile = sFile
+                Dec.InputFileName = sFile
                 ' Check our source file
                 Dim settings As New XmlSettings.Settings(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\GXT\gxt_default.xml")
                 Dim cTools As New cTools
@@ -434,9 +433,9 @@ Partial Public Class main
                 Dim inBytes As Int64 = CType(settings.GetValue("Info", "BytesIn"), Int64) + cTools.GetFileSize(sFile)
                 settings.SetValue("Info", "BytesIn", CStr(inBytes))
                 sDecFile = CreateDestFile(sFile, ".wav", 0)
-                Dec.desFile = sDecFile
+                Dec.OutputFileName = sDecFile
                 SetStatus("Decode : " & sFile, 0)
-                _bRet = Dec.processFile()
+                _bRet = Dec.Decode()
                 If _bRet = False Then
                 End If
                 '####################
@@ -464,13 +463,9 @@ Partial Public Class main
                     _plugin.processFile()
                 End If
                 If cmbFormat.Text = "" Then Exit Sub
-                If My.Settings.UseInputAsOutput = True Then
-                    _inter.strSourceFile = sDecFile
-                Else
-                    _inter.strSourceFile = sDecFile
-                    sDecFile = CreateDestFile(sDecFile, "." & _inter.GetSuffix(), 1)
-                    _inter.strDestinationFile = sDecFile
-                End If
+                _inter.strSourceFile = sDecFile
+                sDecFile = CreateDestFile(sFile, "." & _inter.GetSuffix(), 1)
+                _inter.strDestinationFile = sDecFile
 
                 '############################################################
                 SetStatus("Encode : " & sDecFile, 1)
@@ -505,9 +500,10 @@ Partial Public Class main
                 settings.SetValue("Info", "Files", CStr(actTime))
                 '#############################################################################
                 'Do we have a Post processor
-                If cmbPost.Text <> "None" Then
+                For Each cmbPostX In {cmbPost, cmbPost2}
+                If cmbPostX.Text <> "None" Then
                     Dim _plugin As Interfaces.IPostPlugin
-                    _plugin = CType(PluginServices.CreateInstance(PostPlugins(cmbPost.SelectedIndex - 1)), Interfaces.IPostPlugin)
+                    _plugin = CType(PluginServices.CreateInstance(PostPlugins(cmbPostX.SelectedIndex - 1)), Interfaces.IPostPlugin)
                     _plugin.Initialize(objHost)
                     _plugin.strSourceFile = sDecFile
                     ' The post-processor reads its tags from the encoded file with a separate
@@ -523,6 +519,7 @@ Partial Public Class main
                     statusBar.Update()
                     _plugin.processFile()
                 End If
+                Next
                 '#############################################################################
                 'Tweet
                 If My.Settings.UseTwitter = True Then

@@ -20,7 +20,8 @@ Namespace AddIns.landezo.net
         ''' <summary>
         ''' Builds the destination path for strFile. The extension, dot included, is swapped for
         ''' strFormat exactly as passed, at every place that text occurs in the name. iMode 0
-        ''' targets TempPath and any other value targets OutputPath.
+        ''' targets TempPath and any other value targets OutputPath (mode 1 with UseInputAsOutput: the
+        ''' folder of strFile).
         ''' </summary>
         Public Function CreateDestFile(ByVal strFile As String, ByVal strFormat As String, ByVal iMode As Integer) As String
             Dim strTemp As String
@@ -47,12 +48,12 @@ Namespace AddIns.landezo.net
                             Case "Add random number"
                                 ' Rnd with a positive argument returns the next value in [0,1), so
                                 ' the inserted text is a decimal fraction.
-                                filename = filename.Replace("." & strFormat, CStr(Rnd(1000000)) & "." & strFormat)
+                                filename = filename.Replace(strFormat, CStr(Rnd(1000000)) & strFormat)
                             Case "Add <_conv> string"
-                                filename = filename.Replace("." & strFormat, CStr("_conv") & "." & strFormat)
+                                filename = filename.Replace(strFormat, CStr("_conv") & strFormat)
                             Case "Add date string <01012007>"
                                 ' Inserts eight digits, day then month then four-digit year.
-                                filename = filename.Replace("." & strFormat, Format(Now(), "ddMMyyyy") & "." & strFormat)
+                                filename = filename.Replace(strFormat, Format(Now(), "ddMMyyyy") & strFormat)
                         End Select
                     Case 2
                         ' The tag-built name has no extension, so strFormat is appended directly.
@@ -76,10 +77,10 @@ Namespace AddIns.landezo.net
                             strTemp = My.Settings.OutputPath & filename
                         End If
                     Else
-                        If Len(My.Settings.OutputPath) > 3 Then
-                            strTemp = My.Settings.OutputPath & "\" & filename
+                        If Len(fi.DirectoryName) > 3 Then
+                            strTemp = fi.DirectoryName & "\" & filename
                         Else
-                            strTemp = My.Settings.OutputPath & filename
+                            strTemp = fi.DirectoryName & filename
                         End If
                     End If
                 Case Else
@@ -107,11 +108,11 @@ Namespace AddIns.landezo.net
                 If My.Settings.Overwrite Then
                     Select Case My.Settings.Overwrite
                         Case 1
-                            strTemp = strTemp.Replace("." & strFormat, CStr(Rnd(1000000)) & "." & strFormat)
+                            strTemp = strTemp.Replace(strFormat, CStr(Rnd(1000000)) & strFormat)
                         Case 2
-                            strTemp = strTemp.Replace("." & strFormat, CStr("_conv") & "." & strFormat)
+                            strTemp = strTemp.Replace(strFormat, CStr("_conv") & strFormat)
                         Case 3
-                            strTemp = strTemp.Replace("." & strFormat, Format(Now(), "ddMMyyyy") & "." & strFormat)
+                            strTemp = strTemp.Replace(strFormat, Format(Now(), "ddMMyyyy") & strFormat)
                     End Select
                 End If
             End If
@@ -160,21 +161,6 @@ Namespace AddIns.landezo.net
             strTemp = strTemp & My.Settings.Deli
 
 
-            Dim pat3 As String = My.Settings.Pat2
-            Select Case pat3
-                Case "Artist"
-                    strTemp = strTemp & cTag.sTag.Artist
-                Case "Album"
-                    strTemp = strTemp & cTag.sTag.Album
-                Case "Title"
-                    strTemp = strTemp & cTag.sTag.Title
-                Case "Year"
-                    strTemp = strTemp & cTag.sTag.Year
-                Case "Track"
-                    strTemp = strTemp & cTag.sTag.Track
-            End Select
-            strTemp = strTemp & My.Settings.Deli
-
             Dim pat4 As String = My.Settings.Pat3
             Select Case pat4
                 Case "Artist"
@@ -212,7 +198,7 @@ Namespace AddIns.landezo.net
         ''' Errors are ignored so a failed progress repaint never propagates back into the decoder
         ''' event.
         ''' </summary>
-        Private Sub Dec_fProgress(ByVal intProgress As Integer) Handles Dec.fProgress
+        Private Sub Dec_fProgress(ByVal intProgress As Integer) Handles Dec.Progress
             Try
                 _prgFile.EditValue = intProgress
                 _prgFile.Refresh()
@@ -318,7 +304,7 @@ Namespace AddIns.landezo.net
         ''' drops types it does not accept.
         ''' </summary>
         Private Sub btnQuickAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _btnAddQuick.ItemClick
-            If My.Settings.InputPath <> "" Then
+            If My.Settings.LastInputDir <> "" Then
                 Dim di As DirectoryInfo = New DirectoryInfo(My.Settings.LastInputDir)
                 Dim daFiles() As FileInfo = di.GetFiles()
                 Dim fiTemp As FileInfo
@@ -411,16 +397,16 @@ Namespace AddIns.landezo.net
             Me.Refresh()
         End Sub
 
-        Private Sub lvFiles_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+        Private Sub lvFiles_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles gridTagger.DragEnter
             If e.Data.GetDataPresent(DataFormats.FileDrop) Then
                 e.Effect = DragDropEffects.All
             End If
         End Sub
 
-        Private Sub lvFiles_DragDrop(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.DragObjectStartEventArgs) Handles gridFiles.DragObjectStart
+        Private Sub lvFiles_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles gridTagger.DragDrop
             Dim iCounter As Integer
-            If e.DragObject(DataFormats.FileDrop) Then
-                Dim strFiles() As String = e.DragObject.GetData(DataFormats.FileDrop)
+            If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+                Dim strFiles() As String = e.Data.GetData(DataFormats.FileDrop)
 
                 For iCounter = 0 To strFiles.Length - 1
                     AddFile(strFiles(iCounter))

@@ -1128,7 +1128,7 @@ Partial Class main
         Me.chkUseSameFolder.Properties.Caption = "Use input folder as output folder"
         Me.chkUseSameFolder.Size = New System.Drawing.Size(376, 19)
         Me.chkUseSameFolder.TabIndex = 24
-        Me.chkUseSameFolder.Visible = False
+        Me.chkUseSameFolder.Visible = True
         '
         'gridTagger
         '

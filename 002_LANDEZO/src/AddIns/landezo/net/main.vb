@@ -82,7 +82,6 @@ Partial Class main
     Public Event LanguageChanged As LanguageChangedEventHandler
 
     Dim flgCancel As Boolean
-    Dim cTag As cTag
     Public strTagFile As String
     Public isAbout As Boolean
     Public isSetting As Boolean

@@ -115,7 +115,7 @@ Public Class nAbout
 
         ' The counters are read from gxt_default.xml in a GXT folder under My Documents, a path
         ' fixed here.
-        Dim cSetting As New Settings(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\GXT\gxt_default.xml")
+        Dim cSetting As New XmlSettings.Settings(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\GXT\gxt_default.xml")
 
         ' "#,###" has no zero digit, so a count of 0 shows as an empty label, while 1234567 shows
         ' as "1,234,567".
