@@ -319,12 +319,12 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Delegate Sub GalleryItemClickEventHandler(sender As Object, e As GalleryItemClickEventArgs)
 
-    ''' <summary>A group of a ribbon page: its item links in a row, its caption below.</summary>
+    ''' <summary>A group of a ribbon page: its item links in columns (two or three to a column), its caption below.</summary>
     Public Class RibbonPageGroup
         Inherits Component
         Friend ReadOnly Box As New FlowLayoutPanel With {.FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoSize = True, .Margin = New Padding(2, 2, 8, 2)}
-        ReadOnly row As New FlowLayoutPanel With {.AutoSize = True, .WrapContents = False, .Margin = New Padding(0)}
-        ReadOnly caption As New Label With {.AutoSize = True, .ForeColor = Color.Gray}
+        ReadOnly row As New FlowLayoutPanel With {.AutoSize = True, .FlowDirection = FlowDirection.TopDown, .MaximumSize = New Size(0, 72), .Margin = New Padding(0)}
+        ReadOnly caption As New Label With {.AutoSize = True}
         Public Property Name As String
         Public Property ShowCaptionButton As Boolean = True
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection

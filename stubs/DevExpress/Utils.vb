@@ -66,7 +66,6 @@ Namespace DevExpress.Utils
     End Class
 
     ''' <summary>The designer's serialized image list; holds its images.</summary>
-    <Serializable>
     Public Class ImageCollectionStreamer
         Public ReadOnly Property Images As New List(Of Image)
     End Class
