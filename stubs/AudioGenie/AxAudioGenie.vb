@@ -380,7 +380,7 @@ Namespace AxAUDIOGENIELib
         Private Shared Function RemoveTag(ByVal FileName As String, ByVal type As TagTypes) As Boolean
             Try
                 Dim f = TagLib.File.Create(FileName)
-                f.RemoveTags(type)
+                f.RemoveTags(type Or (TagTypes.AllTags And Not f.TagTypesOnDisk)) ' not the tags TagLibSharp adds on opening
                 f.Save()
                 Return True
             Catch ex As Exception

@@ -125,7 +125,7 @@ Namespace Un4seen.Bass.AddOn.Wma
         Public Shared Function BASS_WMA_EncodeOpenFile(ByVal freq As Integer, ByVal chans As Integer, ByVal flags As BASSWMAEncode, ByVal bitrate As Integer, ByVal file As String) As Integer
             If bitrate <= 100 Then bitrate = 32000 + bitrate * 1600
             Try
-                Dim p = Process.Start(New ProcessStartInfo("ffmpeg", String.Format("-nostdin -v quiet -y -f s16le -ar {0} -ac {1} -i - -c:a wmav2 -b:a {2} -f asf ""{3}""", freq, chans, bitrate, file)) With
+                Dim p = Process.Start(New ProcessStartInfo("ffmpeg", String.Format("-nostdin -v quiet -y -f s16le -ar {0} -ac {1} -i - -c:a wmav2 -b:a {2} -f asf ""{3}""", freq, chans, bitrate, file.Replace("\"c, "/"c))) With
                                       {.UseShellExecute = False, .RedirectStandardInput = True})
                 LastHandle += 1
                 Encoders(LastHandle) = p

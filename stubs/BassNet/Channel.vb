@@ -133,7 +133,7 @@ Namespace Un4seen.Bass
             Catch ex As EndOfStreamException
             End Try
             Try
-                Dim p = Process.Start(New ProcessStartInfo("ffmpeg", "-nostdin -v quiet -i """ & file & """ -vn -acodec pcm_s16le -f wav -") With
+                Dim p = Process.Start(New ProcessStartInfo("ffmpeg", "-nostdin -v quiet -i """ & file.Replace("\"c, "/"c) & """ -vn -acodec pcm_s16le -f wav -") With
                                       {.UseShellExecute = False, .RedirectStandardOutput = True})
                 Dim ok = ReadWav(p.StandardOutput.BaseStream, c, True)
                 p.WaitForExit()

@@ -14,6 +14,8 @@ Module Codecs
     Function Main(ByVal args As String()) As Integer
         Dim name As String = Reflection.Assembly.GetEntryAssembly().Location.Split("\"c, "/"c).Last()
         name = LCase(Path.GetFileNameWithoutExtension(name))
+        ' Debian's wavpack takes a second file name as one more input: the output has to follow -o.
+        If name = "wavpack" AndAlso Not args.Contains("-o") Then args = args.Take(args.Length - 1).Concat({"-y", "-o", args.Last()}).ToArray()
         If Direct.Contains(name) Then Return Run("/usr/bin/" & name, args)
         Dim input As String = args.FirstOrDefault(Function(a) File.Exists(a))
         Dim output As String = OutputOf(args, input)
@@ -42,7 +44,7 @@ Module Codecs
     End Function
 
     Private Function Run(ByVal program As String, ByVal args As String()) As Integer
-        Dim psi As New ProcessStartInfo(program, String.Join(" ", args.Where(Function(a) a <> "").Select(Function(a) """" & a.Replace("""", "\""") & """")))
+        Dim psi As New ProcessStartInfo(program, String.Join(" ", args.Where(Function(a) a <> "").Select(Function(a) """" & a.Replace("\"c, "/"c).Replace("""", "\""") & """")))
         psi.UseShellExecute = False
         Using p As Process = Process.Start(psi)
             p.WaitForExit()

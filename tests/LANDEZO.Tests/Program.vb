@@ -28,6 +28,23 @@ Public Module Program
         item.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, Type.EmptyTypes, Nothing).Invoke(item, Nothing)
     End Sub
 
+    ' A user's click on a plain WinForms control (e.g. the file list after selecting rows).
+    Public Sub ClickControl(ByVal c As System.Windows.Forms.Control)
+        GetType(System.Windows.Forms.Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ' Runs action and answers each message box it opens with the button named answer ("Yes", "No").
+    Public Sub Answering(ByVal answer As String, ByVal action As Action)
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub() System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form)().Where(Function(f) f.Modal).SelectMany(Function(f) f.Controls.OfType(Of System.Windows.Forms.Button)()).Where(Function(b) b.Text.Replace("&", "") = answer).ToList().ForEach(Sub(b) b.PerformClick())
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Dispose()
+        End Try
+    End Sub
+
     ' Runs action and closes each modal window (message box) it opens, as the user's OK would.
     Public Sub ClosingDialogs(ByVal action As Action)
         Dim t As New System.Windows.Forms.Timer With {.Interval = 200}

@@ -6,9 +6,6 @@ Public Class WinApiTests
 
     <Fact>
     Public Sub ReadsPlsPlaylistThroughClsIni()
-        ' xunit runs a shadow copy of LANDEZO.exe, and Mono looks for the mapped library beside it.
-        Dim appDir = Path.GetDirectoryName(GetType(clsINI).Assembly.Location)
-        IO.File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "libkernel32.so"), Path.Combine(appDir, "libkernel32.so"), True)
         Dim file = Path.GetTempFileName()
         IO.File.WriteAllText(file, "[playlist]" & vbCrLf & "File1=/music/a b.mp3" & vbCrLf & "NumberOfEntries=2" & vbCrLf & "Version=2" & vbCrLf)
         Dim ini As New clsINI With {.sFilename = file, .sSection = "Playlist"}

@@ -20,6 +20,7 @@ Public Class AddDirTranscoder
         If chkDeleteList.Checked = True Then
             Main.lView.Items.Clear()
         End If
+        clsD.LoadFiles1(txtDirName.Text, "") ' the folder's own files; the call below loads only those of its subfolders
         If chkRestoreDirs.Checked = True Then
             clsD.GetSubDirectoryNodes1(txtDirName.Text, 5, -1, txtDirName.Text)
         Else

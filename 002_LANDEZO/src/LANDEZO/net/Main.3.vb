@@ -19,7 +19,7 @@ Partial Public Class Main
 
     Private Sub _tbbRemove_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _tbbRemove.Click
         Dim nLv As ListViewItem
-        For Each nLv In lView.Items
+        For Each nLv In lView.Items.Cast(Of ListViewItem)().ToArray() ' a copy: Mono's live list would skip the row after each removed one
             If nLv.Selected = True Then
                 nLv.Remove()
             End If
@@ -161,7 +161,8 @@ Partial Public Class Main
         Dim OutputPath As String = ""
         Dim inWAV As String = ""
         Dim outFile As String = ""
-        Dim intCore As Integer = 0
+        ' 2 keeps the target folder of the row (column 4); 0 would put every file in outDir.
+        Dim intCore As Integer = 2
 
         Dim nLv As ListViewItem
 
@@ -172,6 +173,7 @@ Partial Public Class Main
         ' Maximum counts only selected items, matching the number of loop passes that can advance
         ' the bar.
         Me.pgFile.Maximum = lView.SelectedItems.Count
+        Me.pgFile.Value = 0
 
 
         For Each nLv In lView.Items
@@ -235,7 +237,7 @@ Partial Public Class Main
 
                 ' SPECIAL FOR CDA ENCODING WITH MUST
                 If LCase(Mid(SourceFile, Len(SourceFile) - 2, 3)) = "cda" Then
-                    ' cda input is encoded with core 1. Other files use the initial value 0.
+                    ' cda input is encoded with core 1. Other files use the initial value 2.
                     intCore = 1
                 End If
 
@@ -262,9 +264,8 @@ Partial Public Class Main
                 ' Deletes the intermediate decoded file once the output exists.
                 Kill(inWAV)
 
-                ' Value only advances while it stays below Maximum, so it never reaches Maximum.
-                ' With 3 selected files it goes 0, 1, 2 and stays at 2 after the third file.
-                If pgFile.Value + 1 < pgFile.Maximum Then
+                ' One step per file: with 3 selected files it goes 1, 2, 3.
+                If pgFile.Value < pgFile.Maximum Then
                     pgFile.Value = pgFile.Value + 1
                 End If
 

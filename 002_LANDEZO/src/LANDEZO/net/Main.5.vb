@@ -584,7 +584,7 @@ Partial Public Class Main
 
                 If Au.ID3V2GetPictures > 0 Then
 
-                    path = My.Application.Info.DirectoryPath & "\" & "tmp\"
+                    path = IO.Path.Combine(My.Application.Info.DirectoryPath, "tmp") & IO.Path.DirectorySeparatorChar
 
                     ' Only the first picture is shown. It passes through one fixed file in the tmp
                     ' folder beside the program, overwritten each time. If that folder is missing
@@ -651,7 +651,7 @@ Partial Public Class Main
 
         Dim massItem As ListViewItem
 
-        For Each massItem In lView.Items
+        For Each massItem In lView.Items.Cast(Of ListViewItem)().ToArray() ' a copy, as in _tbbRemove_Click
             If massItem.Selected = True Then
                 massItem.Remove()
             End If

@@ -76,7 +76,7 @@ Partial Public Class Main
                         SetEvent("ID Tag or/and Extended Tag for " + track.InputFilename + " writing failed.", 1)
                     End If
 
-                    If cmbComment.Text <> "<No Change>" Then
+                    If cmbComment.Text <> "<No Change>" AndAlso strTest Is Nothing Then ' once a save, so every selected file gets the comment
                         'Erzeuge ComboLIste
                         ReDim strTest(3)
                         tmpstr = ""
@@ -123,10 +123,10 @@ Partial Public Class Main
                         For intField = 0 To 3
                             cmbComment.Items.Add(strTest(intField))
                         Next
-                        cmbComment.Text = "<No Change>"
                     End If
                 End If
             Next
+            If strTest IsNot Nothing Then cmbComment.Text = "<No Change>"
         End With
         ReReadDir()
         pgAll.Value = 0
@@ -172,7 +172,7 @@ Partial Public Class Main
         cmbComment.Text = copyTags(7)
     End Sub
 
-    Private Sub btnLoadPicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTag_AddPicture.Click
+    Private Sub btnLoadPicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTag_AddPicture.Click, contextPicSavePicture.Click
         Dim strFileName, strSourceFile As String
         Dim ret, intPicIndex, intPicType, deletePic As Integer
         Dim lItem As ListViewItem
@@ -235,7 +235,7 @@ Partial Public Class Main
         End With
     End Function
 
-    Private Sub btnDeletePicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTag_DeletePicture.Click
+    Private Sub btnDeletePicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTag_DeletePicture.Click, contextPictureRemovePicture.Click
         Dim strFileName As String
         Dim lItem As ListViewItem
         Dim intPicIndex As Integer
@@ -384,7 +384,7 @@ Partial Public Class Main
                         ' All pictures are extracted to the same temporary file, so each view
                         ' overwrites the previous one. If the extraction fails, it is caught below
                         ' and logged.
-                        Dim tmpStr As String = My.Application.Info.DirectoryPath & "\tmp\"
+                        Dim tmpStr As String = IO.Path.Combine(My.Application.Info.DirectoryPath, "tmp") & IO.Path.DirectorySeparatorChar
                         strTempPicture = tmpStr & "tmpFile"
                         Au.ID3V2GetPicture(picIndex, strTempPicture)
                         picIDTag.Load(strTempPicture)

@@ -364,7 +364,7 @@ Partial Public Class Main
     Private Sub btnSearchPicture_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnTag_SearchPicture.Click
         Dim search As Matizha.AmazonECSNet.SearchRequest = New Matizha.AmazonECSNet.SearchRequest()
         Dim searchResult As Matizha.AmazonECSNet.WebServices.Items
-        Dim TmpFolder As String = My.Application.Info.DirectoryPath & "\tmp"
+        Dim TmpFolder As String = IO.Path.Combine(My.Application.Info.DirectoryPath, "tmp")
         Dim tmpSearchKeys As String = ""
         Dim tmpTag As New clsTag
         search.SubscriptionId = "YOUR_SUBSCRIPTION_ID"
@@ -411,11 +411,11 @@ Partial Public Class Main
                     picPrev.tmpPic.Load(item.LargeImage.URL)
                     ' The cover is stored in the tmp folder under its ASIN and loaded back from
                     ' there into the image list, keyed by the same ASIN.
-                    picPrev.tmpPic.Image.Save(TmpFolder & "\" & item.ASIN & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                    picPrev.tmpPic.Image.Save(IO.Path.Combine(TmpFolder, item.ASIN & ".jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
                     picPrev.tmpPic.Height = 100
                     picPrev.tmpPic.Width = 100
                     picPrev.picView.LargeImageList = picPrev.picList
-                    picPrev.picList.Images.Add(item.ASIN, Image.FromFile(TmpFolder & "\" & item.ASIN & ".jpg"))
+                    picPrev.picList.Images.Add(item.ASIN, Image.FromFile(IO.Path.Combine(TmpFolder, item.ASIN & ".jpg")))
                     ' The preview item shows the EAN and keeps the image URL in Tag.
                     tmpItem = picPrev.picView.Items.Add(item.ItemAttributes.EAN.ToString)
                     tmpItem.Tag = item.LargeImage.URL.ToString

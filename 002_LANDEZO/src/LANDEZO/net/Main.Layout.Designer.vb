@@ -79,7 +79,6 @@ Partial Class Main
         RibbonBar(Me.RibbonBar3, "Settings", Me._tbbEncoderSettings, Me._tbbSetting, Me._tbbLanguage, Me._tbbLanguageEditor)
         RibbonBar(Me.RibbonBar5, "Help", Me._tbbHelp, Me._tbbWeb, Me._tbbAutoUpdate)
         RibbonBar(Me.RibbonBar15, "Audio device", Me.cmbAudioDevice)
-        Me.RibbonBar15.Width = 200
         '
         'Bar1: the docked windows, one tab each; the tags are the names Bar1_DockTabChange reads
         '
@@ -139,7 +138,7 @@ Partial Class Main
         Pairs(Me.PanelEx1, Me.cmbTitle, Me.Label8, Me.cmbArtist, Me.Label2, Me.cmbAlbum, Me.Label3, Me.cmbTrack, Me.Label4, Me.cmbYear, Me.Label5, Me.cmbGenre, Me.Label6, Me.cmbComment, Me.Label7)
         Pairs(Me.PanelEx8, Me.cmbPictureType, Me.Label1, Me.lblCurrentPicture, Me.Label11, Me.lblPictureCount, Me.Label9)
         Me.PanelEx8.Controls.Add(Me.picIDTag)
-        Me.picIDTag.SetBounds(108, 80, 200, 200)
+        Me.picIDTag.SetBounds(108, 96, 200, 200)
         Me.picIDTag.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         ' ID3v2 picture types in the order of their numbers; the code uses the index as the type.
         Dim picTypes() As String = Split("Other|File icon|Other file icon|Cover (front)|Cover (back)|Leaflet page|Media|Lead artist|Artist|Conductor|Band|Composer|Lyricist|Recording location|During recording|During performance|Video screen capture|Bright coloured fish|Illustration|Band logotype|Publisher logotype", "|")
@@ -157,7 +156,7 @@ Partial Class Main
         '
         Me.PanelDockContainer2.Controls.AddRange(New System.Windows.Forms.Control() {Me.SplitContainer19, Me.PanelEx14})
         Me.PanelEx14.Dock = System.Windows.Forms.DockStyle.Top
-        Me.PanelEx14.Height = 28
+        Me.PanelEx14.Height = 46
         Pairs(Me.PanelEx14, Me.txtSearch, Me.Label38)
         SplitIn(Me.SplitContainer19, System.Windows.Forms.Orientation.Horizontal, 300, Me.SplitContainer18, Me.SplitContainer20)
         SplitIn(Me.SplitContainer18, System.Windows.Forms.Orientation.Vertical, 200, Me.tvRadio, Me.lRadioList)
@@ -208,7 +207,7 @@ Partial Class Main
         Next
         Pairs(Me.PanelEx13, Me.txtDB_Search, Me.lblDB_Search)
         Me.PanelEx13.Controls.Add(Me.btnDB_Search)
-        Me.btnDB_Search.SetBounds(312, 4, 75, 23)
+        Me.btnDB_Search.SetBounds(312, 19, 75, 23)
         Me.btnDB_Search.Text = "Search"
         ' Ten bands; SetupEQ reads each slider's Tag as its centre frequency in Hz, the presets move
         ' the sliders between 0 and 30 with 15 as no change.
@@ -219,7 +218,7 @@ Partial Class Main
             eqs(i).Maximum = 30
             eqs(i).Value = 15
             eqs(i).Tag = CStr(freqs(i))
-            eqs(i).SetBounds(4 + 50 * i, 34, 45, 150)
+            eqs(i).SetBounds(4 + 50 * i, 50, 45, 150)
         Next
         Me.mixerPanel.Controls.AddRange(eqs)
         Pairs(Me.mixerPanel, Me.cmbPresets, Me.Label39)
@@ -234,6 +233,7 @@ Partial Class Main
         Me.mnuPlayer.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuPlayer_Rate1, Me.mnuPlayer_Rate2, Me.mnuPlayer_Rate3, Me.mnuPlayer_sep1, Me.mnuPlayer_Play, Me.mnuPlay_Stop, Me.mnuPlay_Prev, Me.mnPlayer_Next, Me.mnuPlayer_Sep2, Me.mnuPlayer_Remove, Me.ToolStripMenuItem4, Me.BadMoodToolStripMenuItem, Me.LowMoodToolStripMenuItem, Me.PleasantMoodToolStripMenuItem, Me.SubduedMoodToolStripMenuItem, Me.MerryMoodToolStripMenuItem})
         Me.mnuTask.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.contextWindowShow, Me.contextSep1, Me.contextPlayPlay, Me.contextPlayStop, Me.contextPlayPrev, Me.contextPlayNext, Me.contextSep2, Me.contextWindowExit})
         Me.contextMenuPicture.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.contextPicSavePicture, Me.contextPictureRemovePicture, Me.contextPicturePrint})
+        Me.contextPicSavePicture.Text = "Save picture to tag" : Me.contextPictureRemovePicture.Text = "Remove picture"
         Me.StatusStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InfoStrip, Me.StatusLine, Me.pgFile, Me.pgAll, Me.lblCPULoad})
         Me.InfoStrip.Spring = True
         Me.InfoStrip.Text = ""
@@ -313,9 +313,13 @@ Partial Class Main
 
     ''' <summary>A ribbon group, docked left and wide enough for three rows of its items.</summary>
     Private Sub RibbonBar(ByVal bar As DevComponents.DotNetBar.RibbonBar, ByVal text As String, ByVal ParamArray items() As DevComponents.DotNetBar.BaseItem)
+        Dim w As Integer = 0
+        For Each item As DevComponents.DotNetBar.BaseItem In items
+            w += System.Windows.Forms.TextRenderer.MeasureText(item.Text, bar.Font).Width + 16
+        Next
         bar.Text = text
         bar.Dock = System.Windows.Forms.DockStyle.Left
-        bar.Width = 100 * ((items.Length + 2) \ 3)
+        bar.Width = w \ 2 + 20
         bar.Items.AddRange(items)
     End Sub
 
@@ -353,8 +357,8 @@ Partial Class Main
     Private Sub Pairs(ByVal box As System.Windows.Forms.Control, ByVal ParamArray c() As System.Windows.Forms.Control)
         For i As Integer = 0 To c.Length - 1 Step 2
             c(i + 1).Text = Caption(c(i).Name)
-            c(i + 1).SetBounds(4, 7 + 12 * i, 100, 20)
-            c(i).SetBounds(108, 4 + 12 * i, 200, 21)
+            c(i + 1).SetBounds(4, 23 + 12 * i, 100, 20)
+            c(i).SetBounds(108, 20 + 12 * i, 200, 21)
             box.Controls.AddRange(New System.Windows.Forms.Control() {c(i), c(i + 1)})
         Next
     End Sub

@@ -1255,7 +1255,7 @@ Public Class clsEncoder
 
 
         'get output
-        Dim strOutputfilename As String = createOutputFileName(strInputfilename, "wma", My.Settings.outDir)
+        Dim strOutputfilename As String = createOutputFileName(strInputfilename, "wma", OutputDir)
 
         ' Device 0 starts BASS without sound output; the file is only decoded. A failure returns
         ' before the GUI is disabled.

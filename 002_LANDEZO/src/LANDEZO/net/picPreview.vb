@@ -42,16 +42,15 @@ Public Class picPreview
     Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Dim pTag As Integer
         Dim iChecker As Integer
-        Dim myPath As String = My.Application.Info.DirectoryPath & "\tmp"
+        Dim myPath As String = IO.Path.Combine(My.Application.Info.DirectoryPath, "tmp")
         Me.Cursor = Cursors.WaitCursor
         btnOK.Enabled = False
         btnCancel.Enabled = False
         btnPreview.Enabled = False
-        ' All selected files receive this one saved copy; "simage.jpg" below names the same file
-        ' since Windows paths ignore case.
-        imgPreview.Image.Save(myPath & "\sImage.jpg")
+        ' All selected files receive this one saved copy, named again below.
+        imgPreview.Image.Save(IO.Path.Combine(myPath, "sImage.jpg"))
         Dim pTagNr As Integer
-        Dim Image As String = myPath & "\simage.jpg"
+        Dim Image As String = IO.Path.Combine(myPath, "sImage.jpg")
         Dim i As Integer
         Dim iPath As String
         With Main.Au
