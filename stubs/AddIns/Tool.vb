@@ -1,8 +1,9 @@
 ' Stand-in add-ins of the transcoder: the external tool they hand the audio work to.
 Namespace StockAddIns
     Module Tool
+        ' Quoted for the command line; the program's Windows separators become the system's for ffmpeg.
         Public Function Q(ByVal path As String) As String
-            Return """" & path & """"
+            Return """" & path.Replace("\"c, IO.Path.DirectorySeparatorChar) & """"
         End Function
 
         ' Runs ffmpeg with the given arguments and waits: True when it ends without error.

@@ -253,6 +253,16 @@ Namespace DevExpress.XtraEditors
                 Text = CStr(value)
             End Set
         End Property
+
+        ''' <summary>The item the text is, -1 for a typed text of its own; setting it picks that item.</summary>
+        Public Shadows Property SelectedIndex As Integer
+            Get
+                Return Items.IndexOf(Text)
+            End Get
+            Set(value As Integer)
+                MyBase.SelectedIndex = value
+            End Set
+        End Property
     End Class
 
     Public Class PictureEdit

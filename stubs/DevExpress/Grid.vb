@@ -256,7 +256,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             GridControl.AllowUserToOrderColumns = OptionsCustomization.AllowColumnMoving
         End Sub
 
+        ' The DataGridView also reports a selection while it resets to a changed list; the view
+        ' reports one only when its rows and the list agree.
         Friend Sub OnSelectionChanged()
+            If List IsNot Nothing AndAlso GridControl.Rows.Count <> List.Count Then Return
             RaiseEvent SelectionChanged(Me, New DevExpress.Data.SelectionChangedEventArgs)
         End Sub
 

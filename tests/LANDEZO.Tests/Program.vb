@@ -45,6 +45,11 @@ Public Module Program
         End Try
     End Sub
 
+    ' A user's double-click on a WinForms control: runs its DoubleClick handlers.
+    Public Sub DoubleClick(ByVal control As System.Windows.Forms.Control)
+        GetType(System.Windows.Forms.Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
+    End Sub
+
     ' Runs action and closes each modal window (message box) it opens, as the user's OK would.
     Public Sub ClosingDialogs(ByVal action As Action)
         Dim t As New System.Windows.Forms.Timer With {.Interval = 200}

@@ -56,17 +56,18 @@ Partial Public Class Main
 
     Private Sub Main_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         Dim AutoUpdate As New cAutoUpdate
+        ' The first paint after the start looks for an update when the setting asks; AURun keeps it to once a run.
+        If My.Settings.RunAutoUpdate And Not My.Settings.AURun Then My.Settings.AURun = True : AutoUpdate.RunAutoUpdate()
     End Sub
 
     Public Sub initPath()
         Try
-            ' MkDir raises an error when the folder already exists. Any error jumps to the
-            ' handler, so later folders and the stored paths are set only if every earlier call
-            ' succeeded.
-            MkDir(My.Application.Info.DirectoryPath & "\Grabber")
-            MkDir(My.Application.Info.DirectoryPath & "\outDir")
-            MkDir(My.Application.Info.DirectoryPath & "\tempDir")
-            MkDir(My.Application.Info.DirectoryPath & "\debugDir")
+            ' CreateDirectory leaves an existing folder alone, so the stored paths follow the
+            ' program's folder on every start.
+            My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\Grabber")
+            My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\outDir")
+            My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\tempDir")
+            My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\debugDir")
 
             My.Settings.Grabber_Path = My.Application.Info.DirectoryPath & "\Grabber"
             My.Settings.outDir = My.Application.Info.DirectoryPath & "\outDir"

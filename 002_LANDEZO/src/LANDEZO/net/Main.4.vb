@@ -62,6 +62,7 @@ Partial Public Class Main
         btnRadioRecord.Enabled = False
         InitVisual()
         netPlayerActive = False
+        flgStop = False ' a Stop pressed earlier (even with nothing playing) must not keep this track from going on to the next
         Dim fi As System.IO.FileInfo
         Dim strFilter As String
         Dim arrList() As String
@@ -529,11 +530,11 @@ Partial Public Class Main
         My.Settings.Left = Me.Left
         My.Settings.Width = Me.Width
         My.Settings.Hight = Me.Height
-        My.Settings.Column0 = lView.Columns(0).Width
-        My.Settings.Column1 = lView.Columns(1).Width
-        My.Settings.Column2 = lView.Columns(2).Width
-        My.Settings.Column3 = lView.Columns(3).Width
-        My.Settings.Column4 = lView.Columns(4).Width
+        My.Settings.GridWidth1 = lView.Columns(0).Width
+        My.Settings.GridWidth2 = lView.Columns(1).Width
+        My.Settings.GridWidth3 = lView.Columns(2).Width
+        My.Settings.GridWidth4 = lView.Columns(3).Width
+        My.Settings.GridWidth5 = lView.Columns(4).Width
         ' The values are always assigned, but they are written to disk only when one of these
         ' options is on.
         If My.Settings.SavePositionOnExit = True _

@@ -136,6 +136,7 @@ Partial Public Class Main
     Private Sub getFiles(ByVal dirName As DirectoryInfo)
 
         Dim fInfo As System.IO.FileInfo() = dirName.GetFiles
+        Array.Sort(fInfo, Function(x, y) String.CompareOrdinal(x.Name, y.Name)) ' in name order, as Windows lists them (CD tracks in track order)
 
         For Each fi As System.IO.FileInfo In fInfo
             LoadFileToList(fi.FullName, "")

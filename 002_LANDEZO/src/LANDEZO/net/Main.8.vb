@@ -451,7 +451,7 @@ Partial Public Class Main
         ' once per removed row.
         lEventView.BeginUpdate()
 
-        For Each objItem In lEventView.Items
+        For Each objItem In lEventView.Items.Cast(Of ListViewItem)().ToArray() ' a copy: the removals change the list
             objItem.Remove()
         Next
 

@@ -223,6 +223,7 @@ Partial Class Main
         Me.mixerPanel.Controls.AddRange(eqs)
         Pairs(Me.mixerPanel, Me.cmbPresets, Me.Label39)
         Me.cmbPresets.Items.AddRange(New Object() {"Standard", "Full Bass", "Pop", "Rock", "Laptop / Headphone", "Dance", "Party", "Techno"})
+        Me.cmbPresets.DataBindings.Add(New System.Windows.Forms.Binding("Text", Global.My.MySettings.Default, "EQPreset", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Fill(Me.PanelDockContainer6, Me.WWW)
         Fill(Me.PanelDockContainer3, Me.lEventView)
         Columns(Me.lEventView, "Event", Me.ColumnHeader7)
@@ -232,6 +233,8 @@ Partial Class Main
         Me.mnuList.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._mnuContext_EncoderStop, Me.ToolStripMenuItem8, Me._mnuContext_Remove, Me.ToolStripMenuItem9, Me._mnuContext_SelectAll, Me._mnuContext_SelectNone, Me.ToolStripMenuItem10, Me._mnuContext_ChangeFormat, Me._mnuContext_ChangeDir, Me._mnuContext_FileInfo})
         Me.mnuPlayer.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuPlayer_Rate1, Me.mnuPlayer_Rate2, Me.mnuPlayer_Rate3, Me.mnuPlayer_sep1, Me.mnuPlayer_Play, Me.mnuPlay_Stop, Me.mnuPlay_Prev, Me.mnPlayer_Next, Me.mnuPlayer_Sep2, Me.mnuPlayer_Remove, Me.ToolStripMenuItem4, Me.BadMoodToolStripMenuItem, Me.LowMoodToolStripMenuItem, Me.PleasantMoodToolStripMenuItem, Me.SubduedMoodToolStripMenuItem, Me.MerryMoodToolStripMenuItem})
         Me.mnuTask.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.contextWindowShow, Me.contextSep1, Me.contextPlayPlay, Me.contextPlayStop, Me.contextPlayPrev, Me.contextPlayNext, Me.contextSep2, Me.contextWindowExit})
+        ' The tray icon: the window's icon, with the task menu (show, player, exit).
+        Me.niInstance.Icon = Me.Icon : Me.niInstance.Text = "LANDEZO" : Me.niInstance.ContextMenuStrip = Me.mnuTask : Me.niInstance.Visible = True
         Me.contextMenuPicture.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.contextPicSavePicture, Me.contextPictureRemovePicture, Me.contextPicturePrint})
         Me.contextPicSavePicture.Text = "Save picture to tag" : Me.contextPictureRemovePicture.Text = "Remove picture"
         Me.StatusStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InfoStrip, Me.StatusLine, Me.pgFile, Me.pgAll, Me.lblCPULoad})
@@ -268,8 +271,7 @@ Partial Class Main
     ''' </summary>
     Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim appDir As String = My.Application.Info.DirectoryPath
-        ' initPath's MkDir fails on folders that exist, so it runs while they are missing only.
-        If Not System.IO.Directory.Exists(System.IO.Path.Combine(appDir, "Grabber")) Then initPath()
+        initPath()
         System.IO.Directory.CreateDirectory(System.IO.Path.Combine(appDir, "tmp"))
         RunSettings()
         LoadLanguage(My.Settings.Language)

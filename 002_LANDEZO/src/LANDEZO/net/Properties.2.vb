@@ -234,16 +234,16 @@ Partial Public Class Properties
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         chgTempPath()
     End Sub
-    Private Sub cmdForeColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdForeColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdForeColor.Click
         chgForeColor()
     End Sub
-    Private Sub cmdBackColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdBackColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBackColor.Click
         chgBackColor()
     End Sub
-    Private Sub cmdGridFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdGridFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGridFont.Click
         chgGridFont()
     End Sub
-    Private Sub cmdTreeFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdTreeFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTreeFont.Click
         chgTreeFont()
     End Sub
 

@@ -19,7 +19,7 @@ Public Class Settings
     Public DeEncoder() As FormatEntry
 
     Private Shared ReadOnly EncoderFormats() As String = {"mp3", "flac", "mpc", "ofr", "ogg", "wv", "ape", "shn", "wav", "aac", "mp4", "tta", "mp2", "la", "pac", "als", "wma", "rka", "spx", "tak"}
-    Private Shared ReadOnly DecoderOnlyFormats() As String = {"mp1", "aiff", "mpp", "mp+", "ofs", "m4a", "apl", "cda"}
+    Private Shared ReadOnly DecoderOnlyFormats() As String = {"mp1", "aiff", "mpp", "mp+", "ofs", "m4a", "apl", "cda", "cue"}
 
     Public Sub New()
         Dim all As New List(Of FormatEntry)

@@ -39,7 +39,7 @@ Public Class clsCueParser
         For i = 0 To lTrackNum - 1
             Dim Record As ListViewItem
 
-            Record = CutterLoad.fView.Items.Add(i)
+            Record = CutterLoad.fView.Items.Add(CS(i).TrackNumber) ' the Track column; Cut names and tags by it
             Record.SubItems.Add(CS(i).TrackNumber)
             Record.SubItems.Add(CS(i).Performer)
             Record.SubItems.Add(CS(i).Title)

@@ -197,6 +197,7 @@ Public Class clsDecoder
                         End If
                         strYear = .Items.Item(intSuchen).SubItems(12).Text
                     End If
+                    If strName <> "" Then Exit For ' no CD info: the default name is already whole
 
                     ' These labels must equal the settings strings character for character,
                     ' including the double space in the Year format.

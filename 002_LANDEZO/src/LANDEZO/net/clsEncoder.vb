@@ -806,7 +806,7 @@ Public Class clsEncoder
         End Select
 
         'If File exists rename it.
-        bFileExists = FileIO.FileSystem.FileExists(OutputDir & strCleanInputFileName & "." & strFormat)
+        bFileExists = FileIO.FileSystem.FileExists(OutputDir & "\" & strCleanInputFileName & "." & strFormat)
         If bFileExists = True Then
 
             Select Case My.Settings.FileName
@@ -824,8 +824,8 @@ Public Class clsEncoder
                     strCleanInputFileName = strCleanInputFileName & "_conv." & strFormat
 
                 Case 3 'append date and time
-                    ' Now() is appended as text in the current culture's date format.
-                    strCleanInputFileName = strCleanInputFileName & Now() & "." & strFormat
+                    ' A fixed pattern: the culture's date text would bring "/" and ":" into the name.
+                    strCleanInputFileName = strCleanInputFileName & Format(Now(), "yyyy-MM-dd HH-mm-ss") & "." & strFormat
                 Case 4 'append random number
                     Randomize()
                     strRndNum = Rnd(1)

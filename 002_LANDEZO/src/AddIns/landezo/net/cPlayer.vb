@@ -174,6 +174,8 @@ Public Sub StartPlay()
         Bass.BASS_Stop()
         ' Releasing the device lets the next BASS_Init succeed.
         Bass.BASS_Free()
+        ' A stopped file is not resumed: the next Play starts the selected row.
+        isPaused = False
 
         main._prgFile.EditValue = 0
         main.Timer1.Enabled = False

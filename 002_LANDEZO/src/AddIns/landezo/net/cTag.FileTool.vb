@@ -171,7 +171,7 @@ Namespace AddIns.landezo.net
                 Case ".ofr", ".spx", ".tta", ".tak"
                     Dim strCommand As String
                     Dim strArgs As String
-                    strCommand = My.Application.Info.DirectoryPath & "\Tools\tag.exe "
+                    strCommand = Path.Combine(My.Application.Info.DirectoryPath, "Tools", "tag.exe") & " "
                     strArgs = ""
 
                     strArgs = strArgs & " --artist """ & QuoteArg(sTag.Artist) & """ "

@@ -555,7 +555,7 @@ Namespace AddIns.landezo.net
 
 
                     'save image to just get image data
-                    Dim tempFile As String = My.Computer.FileSystem.SpecialDirectories.Temp & "\cover.jpg"
+                    Dim tempFile As String = Path.Combine(My.Computer.FileSystem.SpecialDirectories.Temp, "cover.jpg")
                     ' Re-encoding as JPEG keeps the data in line with the "image/jpeg" MIME type
                     ' set in SaveAlbumArt. The same temp file is overwritten for each file.
                     album.img.Save(tempFile, System.Drawing.Imaging.ImageFormat.Jpeg)

@@ -25,7 +25,7 @@ Public Class nAbout
         _verinfo = FileVersionInfo.GetVersionInfo(My.Application.Info.DirectoryPath & "\interfaces.dll")
         lblInterfaceVersion.Text = "Interface DLL v" & _verinfo.FileVersion.ToString
 
-        _verinfo = FileVersionInfo.GetVersionInfo(My.Application.Info.DirectoryPath & "\gx_decoder.dll")
+        _verinfo = FileVersionInfo.GetVersionInfo(GetType(clsDecoder).Assembly.Location)
         lblDecoderVersion.Text = "Decoder DLL v" & _verinfo.FileVersion.ToString
 
         _verinfo = FileVersionInfo.GetVersionInfo(My.Application.Info.DirectoryPath & "\bass.net.dll")
