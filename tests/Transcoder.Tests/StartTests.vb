@@ -7,6 +7,7 @@ Imports AddIns.landezo.net
 ' shows it (main_Load runs) and prints what main_Load filled in.
 Module StartProbe
     Sub Main()
+        If Environment.GetCommandLineArgs().Length = 3 Then Program.RunInProgram(Environment.GetCommandLineArgs()(1), Environment.GetCommandLineArgs()(2))
         Dim forms = GetType(main).Assembly.GetType("My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
         Dim form = CType(forms.GetType().GetProperty("main").GetValue(forms), main)
         form.Show()

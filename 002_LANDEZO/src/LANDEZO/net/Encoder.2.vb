@@ -577,6 +577,7 @@ Partial Public Class Encoder
         LoadRKASettings()
         LoadWMASettings()
         LoadALSSettings()
+        LoadSettings()
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click

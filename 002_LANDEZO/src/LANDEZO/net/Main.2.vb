@@ -62,12 +62,13 @@ Partial Public Class Main
 
     Public Sub initPath()
         Try
-            ' CreateDirectory leaves an existing folder alone, so the stored paths follow the
-            ' program's folder on every start.
-            My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\Grabber")
-            My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\outDir")
-            My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\tempDir")
-            My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\debugDir")
+            ' MkDir raises an error when the folder already exists. Any error jumps to the
+            ' handler, so later folders and the stored paths are set only if every earlier call
+            ' succeeded.
+            MkDir(My.Application.Info.DirectoryPath & "\Grabber")
+            MkDir(My.Application.Info.DirectoryPath & "\outDir")
+            MkDir(My.Application.Info.DirectoryPath & "\tempDir")
+            MkDir(My.Application.Info.DirectoryPath & "\debugDir")
 
             My.Settings.Grabber_Path = My.Application.Info.DirectoryPath & "\Grabber"
             My.Settings.outDir = My.Application.Info.DirectoryPath & "\outDir"

@@ -316,6 +316,7 @@ Partial Public Class Main
             hdc = g.GetHdc
             Dim bReturn As Boolean
             bReturn = BassVis.BASS_SONIQUEVIS_Render(visPlugin, strm, hdc)
+            g.ReleaseHdc(hdc) ' a Graphics still holding its DC can't be freed (Mono's finalizer then ends the program)
             If bReturn = False Then SetEvent("Cant render visual", 1)
         Else
             Dim g As Graphics
@@ -324,6 +325,7 @@ Partial Public Class Main
             hdc = g.GetHdc
             Dim bReturn As Boolean
             bReturn = BassVis.BASS_SONIQUEVIS_Render(visPlugin, strm, hdc)
+            g.ReleaseHdc(hdc)
             If bReturn = False Then SetEvent("Cant render visual", 1)
         End If
     End Sub
@@ -507,6 +509,7 @@ Partial Public Class Main
         SetEvent("load color and font settings", 1)
         ' A height of zero means no layout has been saved yet, so the designer size is kept.
         If My.Settings.Hight > 0 Then
+            Me.StartPosition = FormStartPosition.Manual ' the saved place, not the centre of the screen
             Me.Top = My.Settings.Top
             Me.Left = My.Settings.Left
             Me.Height = My.Settings.Hight

@@ -10,7 +10,7 @@ Partial Class Properties
     ''' <summary>
     ''' Each control shows its setting and writes a change back to it (Save writes the settings to disk);
     ''' the option buttons of a group stand for the numbers 1, 2, ... of their setting, the colour and
-    ''' font boxes only show theirs. The language list holds the files of the Languages folder.
+    ''' font boxes show the names their buttons write. The language list holds the files of the Languages folder.
     ''' </summary>
     Private Sub Properties_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         For Each lng As String In IO.Directory.GetFiles(IO.Path.Combine(My.Application.Info.DirectoryPath, "Languages"), "*.lng")
@@ -30,9 +30,8 @@ Partial Class Properties
             Dim c As Control = Controls.Find(Split(pair, "=")(0), True)(0)
             c.DataBindings.Add(If(TypeOf c Is CheckBox, "Checked", "Text"), My.Settings, Split(pair, "=")(1), True, DataSourceUpdateMode.OnPropertyChanged)
         Next
-        For Each pair As String In Split("txtForeColor=ForeColor txtBackColor=BackColor txtGridFont=GridFont txtTreeFont=TreeFont")
-            Controls.Find(Split(pair, "=")(0), True)(0).DataBindings.Add("Text", My.Settings, Split(pair, "=")(1), True, DataSourceUpdateMode.Never)
-        Next
+        txtForeColor.Text = My.Settings.ForeColor.Name : txtBackColor.Text = My.Settings.BackColor.Name
+        txtGridFont.Text = My.Settings.GridFont.Name & ", " & My.Settings.GridFont.SizeInPoints : txtTreeFont.Text = My.Settings.TreeFont.Name & ", " & My.Settings.TreeFont.SizeInPoints
         For Each pair As String In Split("FileName=optFile1,optFile2,optFile3,optFile4 FileInfoView=optViewFileinfo,optViewTag,optViewPicture " &
                 "GrabberStartup=optGrabberStartUp_Load,optGrabberStartUp_OnlyAudioCD,optGrabberStartUp_Request,optGrabberStartUp_Not CoverSearch=optCoverSearch1,optCoverSearch2,optCoverSearch3,optCoverSearch4")
             Dim name As String = Split(pair, "=")(0), opts() As String = Split(Split(pair, "=")(1), ",")

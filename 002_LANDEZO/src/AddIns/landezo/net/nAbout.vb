@@ -28,7 +28,7 @@ Public Class nAbout
         _verinfo = FileVersionInfo.GetVersionInfo(GetType(clsDecoder).Assembly.Location)
         lblDecoderVersion.Text = "Decoder DLL v" & _verinfo.FileVersion.ToString
 
-        _verinfo = FileVersionInfo.GetVersionInfo(My.Application.Info.DirectoryPath & "\bass.net.dll")
+        _verinfo = FileVersionInfo.GetVersionInfo(My.Application.Info.DirectoryPath & "\Bass.Net.dll")
         lblBassVersion.Text = "Bass.NET DLL v" & _verinfo.FileVersion.ToString
 
         _verinfo = FileVersionInfo.GetVersionInfo(My.Application.Info.DirectoryPath & "\gxKernelBox.dll")
