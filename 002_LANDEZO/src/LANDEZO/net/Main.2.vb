@@ -194,26 +194,27 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' The web tab's browser buttons and the link buttons, which open their page in WWW.
+    ''' The web tab's browser buttons and the link buttons, which open their page in WWW (the codec
+    ''' and audio pages are those the program's credits name).
     ''' </summary>
     Private Sub btnWeb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWeb_WebHome.Click, btnWeb_Home.Click, btnWeb_Forum.Click, btnWeb_Downloads.Click, btnWeb_Audio1.Click, btnWeb_Audio2.Click, btnWeb_Audio3.Click, btn_MP3.Click, btn_MP2.Click, btn_MPC.Click, btn_FLAC.Click, btn_APE.Click, btn_WV.Click, btn_TTA.Click, btn_WMA.Click, btn_MP4ALS.Click, btn_LPAC.Click, btn_Tak.Click
         Select Case CStr(sender.Name)
             Case "btnWeb_WebHome", "btnWeb_Home" : WWW.Navigate("http://www.vendor.example")
             Case "btnWeb_Forum" : WWW.Navigate("http://www.vendor.example/forum")
             Case "btnWeb_Downloads" : WWW.Navigate("http://www.vendor.example/downloads")
-            Case "btnWeb_Audio1" : WWW.Navigate("https://hydrogenaud.io")
-            Case "btnWeb_Audio2" : WWW.Navigate("https://wiki.hydrogenaud.io")
-            Case "btnWeb_Audio3" : WWW.Navigate("https://www.un4seen.com")
-            Case "btn_MP3" : WWW.Navigate("https://lame.sourceforge.io")
-            Case "btn_MP2" : WWW.Navigate("https://www.twolame.org")
-            Case "btn_MPC" : WWW.Navigate("https://www.musepack.net")
-            Case "btn_FLAC" : WWW.Navigate("https://xiph.org/flac")
-            Case "btn_APE" : WWW.Navigate("https://www.monkeysaudio.com")
-            Case "btn_WV" : WWW.Navigate("https://www.wavpack.com")
-            Case "btn_TTA" : WWW.Navigate("https://sourceforge.net/projects/tta")
-            Case "btn_WMA" : WWW.Navigate("https://www.microsoft.com/windows/windowsmedia")
-            Case "btn_MP4ALS" : WWW.Navigate("https://en.wikipedia.org/wiki/Audio_Lossless_Coding")
-            Case "btn_LPAC" : WWW.Navigate("https://en.wikipedia.org/wiki/Lossless_Predictive_Audio_Compression")
+            Case "btnWeb_Audio1" : WWW.Navigate("http://www.un4seen.com")
+            Case "btnWeb_Audio2" : WWW.Navigate("http://www.maresweb.de")
+            Case "btnWeb_Audio3" : WWW.Navigate("http://www.xiph.org")
+            Case "btn_MP3" : WWW.Navigate("http://www.mp3dev.org")
+            Case "btn_MP2" : WWW.Navigate("http://ffmpeg.sourceforge.net")
+            Case "btn_MPC" : WWW.Navigate("http://www.personal.uni-jena.de/~pfk/mpp/index2.html")
+            Case "btn_FLAC" : WWW.Navigate("http://flac.sourceforge.net")
+            Case "btn_APE" : WWW.Navigate("http://www.monkeysaudio.com")
+            Case "btn_WV" : WWW.Navigate("http://www.wavpack.com")
+            Case "btn_TTA" : WWW.Navigate("http://www.true-audio.com")
+            Case "btn_WMA" : WWW.Navigate("http://www.microsoft.com")
+            Case "btn_MP4ALS" : WWW.Navigate("http://www.nue.tu-berlin.de/wer/liebchen/lpac.html")
+            Case "btn_LPAC" : WWW.Navigate("http://www.nue.tu-berlin.de/wer/liebchen/lpac.html")
             Case "btn_Tak" : WWW.Navigate("http://www.thbeck.de/Tak/Tak.html")
         End Select
     End Sub

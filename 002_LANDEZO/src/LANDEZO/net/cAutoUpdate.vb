@@ -11,6 +11,7 @@ Public Class cAutoUpdate
             Dim moreInfoURL As String = My.Application.Info.DirectoryPath & "\tmp\update.cfg"
             Dim batchurl As String = My.Application.Info.DirectoryPath & "\tmp\gxau.cfg"
             Dim FileExist As Boolean = False
+            ' The downloads wait up to 100 seconds (the time-out is in milliseconds).
 
             'Access batchurl
             Dim updateInfo As String = ""
@@ -21,7 +22,7 @@ Public Class cAutoUpdate
             If FileExist Then
                 Kill(batchurl)
             End If
-            My.Computer.Network.DownloadFile("http://down.updates.example/update/gxau.html", batchurl, "", "", True, 100, True)
+            My.Computer.Network.DownloadFile("http://down.updates.example/update/gxau.html", batchurl, "", "", True, 100000, True)
             FileExist = My.Computer.FileSystem.FileExists(batchurl)
             If FileExist = True Then
                 'Check
@@ -29,7 +30,7 @@ Public Class cAutoUpdate
                 listversion = My.Computer.FileSystem.ReadAllText(batchurl)
                 If myversion < listversion Then
                     'Get information
-                    My.Computer.Network.DownloadFile("http://down.updates.example/update/update.html", moreInfoURL, "", "", True, 100, True)
+                    My.Computer.Network.DownloadFile("http://down.updates.example/update/update.html", moreInfoURL, "", "", True, 100000, True)
                     FileExist = My.Computer.FileSystem.FileExists(moreInfoURL)
                     If FileExist Then
                         updateInfo = My.Computer.FileSystem.ReadAllText(moreInfoURL)
@@ -48,7 +49,7 @@ Public Class cAutoUpdate
                     End If
 
                     'Get setup.exe
-                    My.Computer.Network.DownloadFile("http://down.updates.example/update/setup.exe", setupFile, "", "", True, 100, True)
+                    My.Computer.Network.DownloadFile("http://down.updates.example/update/setup.exe", setupFile, "", "", True, 100000, True)
 
                     'Ask the user.
                     ByeBye = "Run AutoUpdate and close the GX::Transcoder?"

@@ -1,0 +1,73 @@
+Imports AddIns.landezo.net
+
+' Job B20: the auto-update and the encoder update from the ribbon, reaching stubs/WebServer on 127.0.0.1 as
+' the proxy of the code's own update site; then the version compares they rest on.
+Public Class UpdateTests
+
+    ' Starts stubs/WebServer on 127.0.0.1 serving the files given (path under www, content) as the update
+    ' site, with the program's web requests sent through it, and runs action.
+    Private Shared Sub WithUpdateSite(ByVal files As String(,), ByVal action As Action)
+        Dim root = NewDir()
+        For i = 0 To files.GetLength(0) - 1
+            Directory.CreateDirectory(Path.GetDirectoryName(Path.Combine(root, files(i, 0))))
+            File.WriteAllText(Path.Combine(root, files(i, 0)), files(i, 1))
+        Next
+        Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "WebServer", "bin", "Debug", "WebServer.exe")
+        Dim server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ 18093 """ & root & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Try
+            server.StandardOutput.ReadLine()
+            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:18093")
+            ' A first request warms Mono's web stack up, which the code's 100 ms timeout does not allow for.
+            Try
+                Call New Net.WebClient().DownloadString("http://down.updates.example/")
+            Catch ex As Net.WebException
+            End Try
+            action()
+        Finally
+            server.Kill()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AutoUpdateFetchesTheNewerSetupFromTheUpdateSite()
+        If RanInProgram(Me) Then Return
+        Dim f = MainForm(), tmp = Path.Combine(Path.GetTempPath(), "setup.exe")
+        File.Delete(tmp)
+        WithUpdateSite({{"update/gxau.html", "2"}, {"update/update.html", "Version 2 is out."}, {"update/setup.exe", "the setup"}},
+                       Sub() Assert.Equal({"Proceed?", "Question!"}, SettingsTests.Answering(Sub() Click(f._hdAutoUpdate), "Yes", "No")))
+        Assert.Equal("Version 2 is out.", SettingsTests.Texts(0))
+        Assert.Equal("the setup", File.ReadAllText(tmp))
+    End Sub
+
+    <Fact>
+    Public Sub EncoderUpdateTellsWhichEncodersHaveANewerVersion()
+        If RanInProgram(Me) Then Return
+        Dim f = MainForm()
+        WithUpdateSite({{"update/encoders.html", "gxt_addins.dll" & vbTab & "1.0.1.0" & vbLf}},
+                       Sub() Assert.Equal({"Encoder update"}, SettingsTests.Answering(Sub() Click(f._hdEncoder))))
+        Assert.Contains("StockAddIns.AacEncoder  1.0.0.0  ->  1.0.1.0 available", SettingsTests.Texts(0))
+    End Sub
+
+    ' The update site's revision against the program's (1.0.0.0: revision 0), a file that is no number and a
+    ' site that does not answer; and an encoder list with no newer version.
+    <Fact>
+    Public Sub UpdatesCompareTheVersionsAndReportFaults()
+        If RanInProgram(Me) Then Return
+        Dim texts As New List(Of String)
+        For Each revision In {"0", "v2"}
+            WithUpdateSite({{"update/gxau.html", revision}}, Sub() SettingsTests.Answering(Sub() Call New cAutoUpdate().AutoUpdate()))
+            texts.AddRange(SettingsTests.Texts)
+        Next
+        Dim encoderUpdate As Action = Sub()
+                                          SettingsTests.Answering(Sub() Activator.CreateInstance(GetType(gx_UpdateEngine.cUpdateBase)))
+                                          texts.AddRange(SettingsTests.Texts)
+                                      End Sub
+        WithUpdateSite({{"update/encoders.html", "gxt_addins.dll" & vbTab & "1.0.0.0"}}, encoderUpdate)
+        encoderUpdate()
+        Assert.Equal("No update available.", texts(0))
+        Assert.StartsWith("Error during autoupdate: ", texts(1))
+        Assert.Contains("AacEncoder  1.0.0.0  up to date", texts(2))
+        Assert.Contains("Error during encoder update: ", texts(3))
+    End Sub
+
+End Class
