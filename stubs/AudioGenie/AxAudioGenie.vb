@@ -120,6 +120,7 @@ Namespace AxAUDIOGENIELib
 
         ' TagLibSharp gives raw AAC in bit/s, the rest in kbit/s.
         Public Function AUDIOGetBitrate() As Integer
+            If InfoFrames() > 0 Then Return CInt((tf.InvariantEndPosition - tf.InvariantStartPosition) * 8 / AUDIOGetDuration() / 1000)
             Return If(TypeOf tf Is TagLib.Aac.File, Props().AudioBitrate \ 1000, Props().AudioBitrate)
         End Function
 
@@ -128,6 +129,8 @@ Namespace AxAUDIOGENIELib
         End Function
 
         Public Function AUDIOGetDuration() As Single
+            Dim h = Codec(Of TagLib.Mpeg.AudioHeader)()
+            If InfoFrames() > 0 Then Return CSng(InfoFrames() * If(h.AudioLayer = 1, 384, If(h.AudioLayer = 3 AndAlso h.Version <> TagLib.Mpeg.Version.Version1, 576, 1152)) / h.AudioSampleRate)
             Return CSng(Props().Duration.TotalSeconds)
         End Function
 
@@ -145,6 +148,15 @@ Namespace AxAUDIOGENIELib
         End Function
 
         ' ---- MPEG audio
+        ' The frame count of the "Info" header LAME writes into the first frame of a CBR file (TagLibSharp
+        ' reads only "Xing" and then takes that frame's lower bitrate for the whole file); 0 without one.
+        Private Function InfoFrames() As Integer
+            If Not TypeOf tf Is TagLib.Mpeg.AudioFile Then Return 0
+            Dim i = Find(audio, "Info")
+            If i < 0 OrElse i > FrameSync() + 40 OrElse (audio(i + 7) And 1) = 0 Then Return 0
+            Return CInt(Num(audio, i + 8, 4, True))
+        End Function
+
         Public Function MPEGGetLayer() As Integer
             Return Codec(Of TagLib.Mpeg.AudioHeader)().AudioLayer
         End Function
@@ -159,6 +171,7 @@ Namespace AxAUDIOGENIELib
 
         Public Function MPEGGetFrames() As Integer
             Dim h = Codec(Of TagLib.Mpeg.AudioHeader)()
+            If InfoFrames() > 0 Then Return InfoFrames()
             If h.XingHeader.Present Then Return CInt(h.XingHeader.TotalFrames)
             If h.VBRIHeader.Present Then Return CInt(h.VBRIHeader.TotalFrames)
             Return CInt((tf.InvariantEndPosition - tf.InvariantStartPosition) \ Math.Max(1, h.AudioFrameLength))

@@ -67,6 +67,7 @@ Partial Public Class Main
         Dim strFilter As String
         Dim arrList() As String
         If Me.dbPlayer = False Then
+            If lView.Items.Count = 0 Then StopPlayer() : Exit Sub
             If myIndex > 0 Then
                 ' A folder of three characters or fewer, such as "C:\", already ends in a
                 ' backslash. "C:\" + "a.mp3" becomes "C:\a.mp3", while "C:\Music" gets "\" added
@@ -334,6 +335,7 @@ Partial Public Class Main
     Public Sub PlayNext()
         StopPlayer()
         If Me.dbPlayer = False Then
+            If lView.Items.Count = 0 Then StopPlayer() : Exit Sub
             ' The folder list wraps around: with 4 rows, index 3 goes back to 0.
             If currPlayTrack < lView.Items.Count - 1 Then
                 currPlayTrack = currPlayTrack + 1
@@ -384,6 +386,7 @@ Partial Public Class Main
     Public Sub PlayPrevious()
         StopPlayer()
         If Me.dbPlayer = False Then
+            If lView.Items.Count = 0 Then StopPlayer() : Exit Sub
             ' Going back from the first row wraps to the last row. Play order is not consulted
             ' here.
             If currPlayTrack > 0 Then

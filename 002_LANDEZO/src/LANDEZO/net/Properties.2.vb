@@ -454,7 +454,7 @@ Partial Public Class Properties
         End If
     End Sub
     Private Sub chkAutoResizeColumns_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkAutoResizeColumns.CheckedChanged
-        If chkAutoResizeColumns.Checked Then Main.ResizeColumns()
+        If chkAutoResizeColumns.Checked And Not My.Settings.AutoSizeColumns Then Main.ResizeColumns() ' turned on by the user, not loaded
     End Sub
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         My.Settings.Save()

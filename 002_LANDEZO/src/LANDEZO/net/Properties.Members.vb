@@ -25,7 +25,7 @@ Partial Class Properties
                 "cmbGrabber_LoadCDData=Grabber_LoadCDData cmbGrabber_FilenameFormat=Grabber_FilenameFormat cmbGrabber_SubPath=Grabber_Subpath " &
                 "chkGrabber_LoadFreeDBData=Grabber_LoadFreeDBData txtDebugPath=debugDir chkInputAsOutput=InputAsOutput txtTempPath=tempDir txtOutputPath=outDir " &
                 "txtInputPath=inputDir chkStartFullScreen=StartFullScreen chkNetworkDrivesLoad=NetWorkDrivesLoad chkRunAutoUpdate=RunAutoUpdate " &
-                "txtLoadDirectory=LoadDirectory chkLoadDirectory=LoadDirectoryOnStartUp chkSavePosition=SavePositionOnExit cmbFormat=StdFormat cmbSuffix=Suffix " &
+                "txtLoadDirectory=LoadDirectory chkLoadDirectory=LoadDirectoryOnStartUp chkSavePosition=SavePositionOnExit cmbSuffix=Suffix " &
                 "chkView_Date=View_Date chkView_Audio=View_Audio chkView_Tag=View_Tag chkSaveColumnLayout=SaveColumnLayout chkAutoResizeColumns=AutoSizeColumns cmbEQPreset=EQPreset")
             Dim c As Control = Controls.Find(Split(pair, "=")(0), True)(0)
             c.DataBindings.Add(If(TypeOf c Is CheckBox, "Checked", "Text"), My.Settings, Split(pair, "=")(1), True, DataSourceUpdateMode.OnPropertyChanged)
