@@ -509,8 +509,8 @@ Partial Public Class Main
         btnRadioSave.Enabled = True
     End Sub
     Public Sub startNetRadio()
-        Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
         If lRadioList.SelectedItems.Count = 0 Then Exit Sub
+        Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
         ' Timer1 is stopped before a new station starts.
         Timer1.Enabled = False
 
@@ -748,7 +748,7 @@ Bam:    Me.Cursor = System.Windows.Forms.Cursors.Default
             ' filter value, so the value box is disabled.
             Case "Favorites"
                 Dim item As ListViewItem
-                For Each item In lRadioList.Items
+                For Each item In New ArrayList(lRadioList.Items)
                     If item.ImageIndex <> 0 Then
                         item.Remove()
                     End If

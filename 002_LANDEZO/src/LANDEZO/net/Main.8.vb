@@ -89,7 +89,7 @@ Partial Public Class Main
 
 
         Dim objDB As New cDB
-        objDB.ImportXML()
+        SetEvent(objDB.ImportXML(), 1)
     End Sub
     Private Sub btnDBPlayer_Play_Click(sender As Object, e As EventArgs) Handles btnDBPlayer_Play.Click
         Dim objDB As New cDB

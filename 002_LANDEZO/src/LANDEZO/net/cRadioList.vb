@@ -288,9 +288,8 @@ Public Class cRadioList
         End Try
     End Sub
     ''' <summary>
-    ''' Fills the filter combo with distinct genre texts. FindString matches case-insensitively on
-    ''' prefixes, so a value that begins an entry already listed is not added again. For example,
-    ''' "Rock" is skipped once "Rock Classic" is present.
+    ''' Fills the filter combo with distinct genre texts. FindStringExact matches the whole text,
+    ''' case-insensitively, so "Rock" and "Rock Classic" are both listed.
     ''' </summary>
     Public Sub CreateFilterGenre()
         Main.cmbRadioFilterValue.Items.Clear()
@@ -301,7 +300,7 @@ Public Class cRadioList
 
             strGenre = oItem.SubItems.Item(3).Text
             ' Search list box.
-            If Not Main.cmbRadioFilterValue.FindString(strGenre, 0) >= 0 Then
+            If Not Main.cmbRadioFilterValue.FindStringExact(strGenre) >= 0 Then
                 ' Found none, add item to list box.
                 Main.cmbRadioFilterValue.Items.Add(strGenre)
             End If
@@ -324,7 +323,7 @@ Public Class cRadioList
 
             strBitrate = oItem.SubItems.Item(4).Text
             ' Search list box.
-            If Not Main.cmbRadioFilterValue.FindString(strBitrate, 0) >= 0 Then
+            If Not Main.cmbRadioFilterValue.FindStringExact(strBitrate) >= 0 Then
                 ' Found none, add item to list box.
                 Main.cmbRadioFilterValue.Items.Add(strBitrate)
             End If
@@ -346,7 +345,7 @@ Public Class cRadioList
 
             strType = oItem.SubItems.Item(5).Text
             ' Search list box.
-            If Not Main.cmbRadioFilterValue.FindString(strType, 0) >= 0 Then
+            If Not Main.cmbRadioFilterValue.FindStringExact(strType) >= 0 Then
                 ' Found none, add item to list box.
                 Main.cmbRadioFilterValue.Items.Add(strType)
             End If
@@ -375,7 +374,7 @@ Public Class cRadioList
     ''' </summary>
     Public Sub FilterGenre(ByVal strGenre As String)
         Dim item As System.Windows.Forms.ListViewItem
-        For Each item In Main.lRadioList.Items
+        For Each item In New ArrayList(Main.lRadioList.Items)
             If item.SubItems(3).Text = strGenre Then
             Else
                 item.Remove()
@@ -387,7 +386,7 @@ Public Class cRadioList
     ''' </summary>
     Public Sub FilterBitrate(ByVal strBitrate As String)
         Dim item As System.Windows.Forms.ListViewItem
-        For Each item In Main.lRadioList.Items
+        For Each item In New ArrayList(Main.lRadioList.Items)
             If item.SubItems(4).Text = strBitrate Then
             Else
                 item.Remove()
@@ -399,7 +398,7 @@ Public Class cRadioList
     ''' </summary>
     Public Sub FilterType(ByVal strType As String)
         Dim item As System.Windows.Forms.ListViewItem
-        For Each item In Main.lRadioList.Items
+        For Each item In New ArrayList(Main.lRadioList.Items)
             If item.SubItems(5).Text = strType Then
             Else
                 item.Remove()
