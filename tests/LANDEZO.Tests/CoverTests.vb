@@ -1,0 +1,126 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LANDEZO.net
+
+' Jobs A18 (embedded cover: add from a file, step to the next, delete) and A19 (search cover art
+' through the ECS stand-in against stubs/WebServer and embed the chosen one), from Main's tag page.
+Public Class CoverTests
+
+    ' Runs action and picks file in the file dialog dlg that it opens, as the user would.
+    Private Shared Sub Picking(ByVal dlg As FileDialog, ByVal file As String, ByVal action As Action)
+        Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dlg)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               If Not CType(field("fileNameComboBox"), Control).Visible Then Return
+                               CType(field("fileNameComboBox"), Control).Text = file
+                               CType(field("openSaveButton"), Button).PerformClick()
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Dispose()
+        End Try
+    End Sub
+
+    Private Shared Function Picture(ByVal folder As String, ByVal name As String, ByVal size As Integer) As String
+        Directory.CreateDirectory(folder)
+        Using b As New System.Drawing.Bitmap(size, size)
+            b.Save(Path.Combine(folder, name), System.Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Return Path.Combine(folder, name)
+    End Function
+
+    <Fact>
+    Public Sub CoversAreAddedSteppedThroughAndDeleted()
+        Dim main = TagJobTests.OpenFolder({"a.mp3|-id3v2_version 3", "b.mp3|-id3v2_version 3"})
+        Dim pics = TranscodeTests.NewFolder()
+        TagJobTests.SelectRows(main, "a.mp3", "b.mp3")
+        main.cmbPictureType.SelectedIndex = 3
+        Picking(main.OpenFiles, Picture(pics, "front.jpg", 120), Sub() Program.Click(main.btnTag_AddPicture))
+        TagJobTests.SelectRows(main, "a.mp3")
+        main.cmbPictureType.SelectedIndex = 4
+        Picking(main.OpenFiles, Picture(pics, "back.jpg", 60), Sub() Program.Click(main.btnTag_AddPicture))
+
+        TagJobTests.SelectRows(main, "a.mp3")
+        Assert.Equal({"2", "1", "120", "120"}, {main.lblPictureCount.Text, main.lblCurrentPicture.Text, CStr(main.picIDTag.Image.Width), CStr(main.picTag.Image.Width)})
+        Program.Click(main.btnTag_NextPicture)
+        Assert.Equal({"2", "60"}, {main.lblCurrentPicture.Text, CStr(main.picIDTag.Image.Width)})
+
+        main.cmbPictureType.SelectedIndex = 4
+        Program.Click(main.btnTag_DeletePicture)
+        TagJobTests.SelectRows(main, "a.mp3")
+        Assert.Equal("1", main.lblPictureCount.Text)
+
+        ' The picture pane's menu: remove every picture of both files.
+        TagJobTests.SelectRows(main, "a.mp3", "b.mp3")
+        main.cmbPictureType.Text = "<All Pictures>"
+        Program.Answering("Yes", Sub() main.contextPictureRemovePicture.PerformClick())
+        TagJobTests.SelectRows(main, "b.mp3")
+        Assert.Equal("0", main.lblPictureCount.Text)
+        Assert.Null(main.picTag.Image)
+    End Sub
+
+    ' Starts stubs/WebServer on 127.0.0.1 serving root, and sends the program's web requests through it.
+    Private Shared Sub WithSearchService(ByVal root As String, ByVal action As Action)
+        Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "WebServer", "bin", "Debug", "WebServer.exe")
+        Dim server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ 18091 """ & root & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim proxy = Net.WebRequest.DefaultWebProxy
+        Try
+            server.StandardOutput.ReadLine() ' it is listening
+            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:18091")
+            action()
+        Finally
+            Net.WebRequest.DefaultWebProxy = proxy
+            server.Kill()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SearchedCoverIsEmbeddedInTheSelectedFiles()
+        Dim root = TranscodeTests.NewFolder()
+        Picture(Path.Combine(root, "covers"), "The Band - The Album.jpg", 200)
+        My.MySettings.Default.CoverSearch = 1
+        Dim main = TagJobTests.OpenFolder({"a.mp3|-id3v2_version 3 -metadata artist=""The Band"" -metadata album=""The Album""", "b.ogg|-c:a libvorbis"})
+        WithSearchService(root, Sub()
+                                    TagJobTests.SelectRows(main)
+                                    Program.Click(main.btnTag_SearchPicture)
+                                    Assert.Empty(Application.OpenForms.OfType(Of picPreview)())
+
+                                    TagJobTests.SelectRows(main, "a.mp3")
+                                    main.cmbPictureType.SelectedIndex = 3
+                                    Program.Click(main.btnTag_SearchPicture)
+                                    Dim preview = Application.OpenForms.OfType(Of picPreview)().Single()
+                                    Assert.Equal(1, preview.picView.Items.Count)
+                                    preview.picView.Items(0).Selected = True
+                                    Dim shown = Stopwatch.StartNew() ' the preview loads in the background; the user waits for it
+                                    Do While (preview.imgPreview.Image Is Nothing OrElse preview.imgPreview.Image.Width <> 200) AndAlso shown.ElapsedMilliseconds < 5000
+                                        Application.DoEvents()
+                                    Loop
+                                    preview.btnOK.PerformClick()
+                                End Sub)
+        TagJobTests.SelectRows(main, "a.mp3")
+        Assert.Equal({"1", "200"}, {main.lblPictureCount.Text, CStr(main.picIDTag.Image.Width)})
+    End Sub
+
+    ' The search words come from the first selected file's tag as the CoverSearch setting says.
+    <Theory>
+    <InlineData(1, "Found : 1 items.")>
+    <InlineData(2, "Found : 0 items.")>
+    <InlineData(3, "Found : 1 items.")>
+    <InlineData(4, "Found : 1 items.")>
+    Public Sub SearchWordsFollowTheSetting(ByVal setting As Integer, ByVal found As String)
+        Dim root = TranscodeTests.NewFolder()
+        Picture(Path.Combine(root, "covers"), "Band - Album.jpg", 50)
+        My.MySettings.Default.CoverSearch = setting
+        Dim main = TagJobTests.OpenFolder({"a.mp3|-id3v2_version 3 -metadata artist=Band -metadata album=Album -metadata title=Song"})
+        WithSearchService(root, Sub()
+                                    TagJobTests.SelectRows(main, "a.mp3")
+                                    Program.Click(main.btnTag_SearchPicture)
+                                End Sub)
+        Application.OpenForms.OfType(Of picPreview)().ToList().ForEach(Sub(f) f.Close())
+        My.MySettings.Default.CoverSearch = 1
+        Assert.Equal(found, main.lEventView.Items(main.lEventView.Items.Count - 1).Text.Trim())
+    End Sub
+
+End Class
