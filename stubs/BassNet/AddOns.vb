@@ -1,7 +1,6 @@
 ' Stand-in for the Bass.Net add-ons. Every format's StreamCreateFile gives the file's real PCM through
 ' the core (ffmpeg decodes what is not a 16-bit WAV); WMA encoding hands on to ffmpeg, tags to TagLib#.
 ' Windows-only plug-ins (Winamp input, Sonique visuals) are never found here.
-Imports System.Diagnostics
 
 Namespace Un4seen.Bass.AddOn.Flac
     Public NotInheritable Class BassFlac

@@ -1,7 +1,6 @@
 ' Stand-in for Un4seen Bass.Net (core): the BASS calls both programs make, written from their callers.
 ' There is no sound device: streams hold the real PCM of their file (WAV read directly, other formats
 ' decoded by Debian's ffmpeg), and "playing" is a clock that moves the position on until the end.
-Imports System.Diagnostics
 
 Namespace Un4seen.Bass
 

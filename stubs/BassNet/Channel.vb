@@ -1,6 +1,5 @@
 ' Stand-in for Bass.Net: one stream's state. A file stream holds the file's 16-bit PCM (a 16-bit PCM WAV
 ' is read directly, anything else is decoded by running ffmpeg); a URL stream reads an HTTP/ICY stream.
-Imports System.Diagnostics
 Imports System.Net.Sockets
 
 Namespace Un4seen.Bass

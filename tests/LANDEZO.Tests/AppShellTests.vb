@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports System.Windows.Forms
 Imports LANDEZO.net
 
 ' The main window's own jobs: the event log and its bug report, about, help, the tray icon, the colour

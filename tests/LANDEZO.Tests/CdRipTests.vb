@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 Imports LANDEZO.net
 
 ' Job A10: the CD root in the tree lists the tracks and fills them from FreeDB (stand-in CDDB server),

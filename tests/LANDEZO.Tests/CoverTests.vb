@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports System.Windows.Forms
 Imports LANDEZO.net
 
 ' Jobs A18 (embedded cover: add from a file, step to the next, delete) and A19 (search cover art

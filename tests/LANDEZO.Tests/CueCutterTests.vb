@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 Imports LANDEZO.net
 
 ' Job A23: a double-click on a .cue in the list opens CueCutter, which cuts the image into tagged MP3s;

@@ -1,5 +1,4 @@
 Imports System.Globalization
-Imports System.Windows.Forms
 Imports LANDEZO.net
 
 ' The language of the window (the ribbon's language menu, the settings dialog's language list, the

@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 
 ' The music library of LANDEZO's database player (the btnDBPlayer_* buttons, cDB, cReadDirs) on the
 ' library file gxtDB\gxPlayer.vdb3 that ships beside the program.

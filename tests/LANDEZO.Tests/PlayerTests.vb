@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports System.Windows.Forms
 Imports LANDEZO.net
 Imports Un4seen.Bass
 

@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports System.Windows.Forms
 
 ' The internet radio of LANDEZO's NetPlayer tab (cRadioList and Main's radio buttons), against the
 ' stand-in station of stubs/RadioStation that each test starts on 127.0.0.1 and stops again.

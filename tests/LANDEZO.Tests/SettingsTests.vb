@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 Imports LANDEZO.net
 
 ' The settings dialog (Properties) and the encoder settings dialog (Encoder), opened from the ribbon,

@@ -1,5 +1,4 @@
 Imports LANDEZO.net
-Imports System.Windows.Forms
 
 ' Jobs A14 (info panes), A16 (edit, copy/paste, comment history), A17 (remove tags), A20 (file names
 ' from tags) and A22 (renumber tracks), driven through Main's list, tree and ribbon buttons.

@@ -1,5 +1,4 @@
 Imports LANDEZO.net
-Imports System.Windows.Forms
 
 ' Jobs A2-A9: fill the file list and transcode it, through Main's own routines; then the naming rules.
 Public Class TranscodeTests

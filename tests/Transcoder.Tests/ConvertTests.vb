@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports System.Windows.Forms
 Imports AddIns.landezo.net
 
 ' Converting the selected rows in the running transcoder with the add-ins of stubs/AddIns (AAC encoder,

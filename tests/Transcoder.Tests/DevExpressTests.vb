@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports System.Windows.Forms
 Imports AddIns.landezo.net
 
 ' The DevExpress stand-in under main's own handlers: a click on a ribbon button reaches its ItemClick handler,

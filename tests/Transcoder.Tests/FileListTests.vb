@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports System.Windows.Forms
 Imports AddIns.landezo.net
 
 ' The file list of the running transcoder: adding (the dialog's routine, quick add, drag and drop), removing,

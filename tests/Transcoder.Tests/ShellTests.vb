@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports System.Windows.Forms
 Imports AddIns.landezo.net
 Imports DevExpress.LookAndFeel
 Imports DevExpress.XtraBars.Ribbon
