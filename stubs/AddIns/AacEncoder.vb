@@ -51,8 +51,7 @@ Namespace StockAddIns
         End Sub
 
         Public Function processFile() As Boolean Implements IPlugin.processFile
-            If String.IsNullOrEmpty(strDestinationFile) Then strDestinationFile = Path.ChangeExtension(strSourceFile, GetSuffix())
-            Return Ffmpeg("-i " & Q(strSourceFile) & " -vn -c:a aac -b:a " & Bitrate & "k " & Q(strDestinationFile))
+                Return Ffmpeg("-i " & Q(strSourceFile) & " -vn -c:a aac -b:a " & Bitrate & "k " & Q(strDestinationFile))
         End Function
     End Class
 End Namespace

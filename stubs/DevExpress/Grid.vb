@@ -69,17 +69,6 @@ Namespace DevExpress.XtraGrid
             If View IsNot Nothing AndAlso e.RowIndex >= 0 Then View.OnRowClick(New RowClickEventArgs(e, e.RowIndex))
         End Sub
 
-        Protected Overrides Sub OnDragEnter(e As DragEventArgs)
-            MyBase.OnDragEnter(e)
-            If e.Data.GetDataPresent(DataFormats.FileDrop) Then e.Effect = DragDropEffects.Copy
-        End Sub
-
-        ''' <summary>Dropped data is handed to the view's DragObjectStart.</summary>
-        Protected Overrides Sub OnDragDrop(e As DragEventArgs)
-            MyBase.OnDragDrop(e)
-            If View IsNot Nothing Then View.OnDragObjectStart(New DragObjectStartEventArgs(New DragData(e.Data)))
-        End Sub
-
         Private Sub DoBeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Private Sub DoEndInit() Implements ISupportInitialize.EndInit
@@ -94,34 +83,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         [Default]
         Never
     End Enum
-
-    ''' <summary>Dragged data: Item(format) tells whether it holds that format, GetData gives it.</summary>
-    Public Class DragData
-        ReadOnly data As IDataObject
-        Public Sub New(data As IDataObject)
-            Me.data = data
-        End Sub
-
-        Default Public ReadOnly Property Item(format As String) As Boolean
-            Get
-                Return data.GetDataPresent(format)
-            End Get
-        End Property
-
-        Public Function GetData(format As String) As Object
-            Return data.GetData(format)
-        End Function
-    End Class
-
-    Public Class DragObjectStartEventArgs
-        Inherits EventArgs
-        Public Sub New(dragObject As Object)
-            Me.DragObject = dragObject
-        End Sub
-        Public ReadOnly Property DragObject As Object
-    End Class
-
-    Public Delegate Sub DragObjectStartEventHandler(sender As Object, e As DragObjectStartEventArgs)
 
     Public Class BaseView
         Inherits Component
@@ -191,7 +152,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property OptionsView As New GridOptionsView
         Public Event SelectionChanged As DevExpress.Data.SelectionChangedEventHandler
         Public Event RowClick As RowClickEventHandler
-        Public Event DragObjectStart As DragObjectStartEventHandler
 
         Public ReadOnly Property Columns As New GridColumnCollection(Me)
 
@@ -265,10 +225,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Friend Sub OnRowClick(e As RowClickEventArgs)
             RaiseEvent RowClick(Me, e)
-        End Sub
-
-        Friend Sub OnDragObjectStart(e As DragObjectStartEventArgs)
-            RaiseEvent DragObjectStart(Me, e)
         End Sub
     End Class
 

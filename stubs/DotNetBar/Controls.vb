@@ -356,22 +356,9 @@ Namespace DevComponents.DotNetBar
         End Sub
     End Class
 
-    ''' <summary>Holds the items whose sub-items become right-click menus (SetContextMenuEx).</summary>
+    ''' <summary>Declared by the main window; holds nothing.</summary>
     Public Class ContextMenuBar
         Inherits Control
-        Public ReadOnly Property Items As SubItemsCollection
-
-        Public Sub New()
-            Items = New SubItemsCollection(Me)
-            Visible = False
-        End Sub
-
-        ''' <summary>Gives the control a right-click menu made of the item's sub-items.</summary>
-        Public Sub SetContextMenuEx(c As Control, item As BaseItem)
-            Dim menu As New ContextMenuStrip
-            BaseItem.AddViews(menu.Items, item.SubItems, True)
-            c.ContextMenuStrip = menu
-        End Sub
     End Class
 
     Public Class PanelEx

@@ -240,21 +240,9 @@ Namespace DevComponents.DotNetBar
         End Function
     End Class
 
-    ''' <summary>A button that opens a colour dialog and raises SelectedColorChanged.</summary>
+    ''' <summary>The colour picker of the style menu: a button.</summary>
     Public Class ColorPickerDropDown
         Inherits ButtonItem
-        Public Property SelectedColor As Color
-        Public Event SelectedColorChanged As EventHandler
-
-        Friend Overrides Sub OnClick()
-            MyBase.OnClick()
-            Using d As New ColorDialog With {.Color = SelectedColor}
-                If d.ShowDialog() = DialogResult.OK Then
-                    SelectedColor = d.Color
-                    RaiseEvent SelectedColorChanged(Me, EventArgs.Empty)
-                End If
-            End Using
-        End Sub
     End Class
 
     ''' <summary>A group of the ExplorerBar: its title folds its items in and out.</summary>

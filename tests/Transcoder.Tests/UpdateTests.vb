@@ -17,11 +17,6 @@ Public Class UpdateTests
         Try
             server.StandardOutput.ReadLine()
             Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:18093")
-            ' A first request warms Mono's web stack up, which the code's 100 ms timeout does not allow for.
-            Try
-                Call New Net.WebClient().DownloadString("http://down.updates.example/")
-            Catch ex As Net.WebException
-            End Try
             action()
         Finally
             server.Kill()

@@ -4,19 +4,19 @@ Namespace AddIns.landezo.net
 ''' is new, fetches the setup and runs it.
 ''' </summary>
 Public Class cAutoUpdate
-    Const UpdateSite As String = "http://down.updates.example/update/"
+    Friend Const UpdateSite As String = "http://down.updates.example/update/"
 
     Public Sub AutoUpdate()
         Dim tmp As String = My.Computer.FileSystem.SpecialDirectories.Temp & "\"
         Try
-            My.Computer.Network.DownloadFile(UpdateSite & "gxau.html", tmp & "gxau.cfg", "", "", True, 100, True)
+            My.Computer.Network.DownloadFile(UpdateSite & "gxau.html", tmp & "gxau.cfg", "", "", True, 100000, True)
             If My.Application.Info.Version.Revision >= CLng(My.Computer.FileSystem.ReadAllText(tmp & "gxau.cfg")) Then
                 MsgBox("No update available.", MsgBoxStyle.Information)
                 Exit Sub
             End If
-            My.Computer.Network.DownloadFile(UpdateSite & "update.html", tmp & "update.cfg", "", "", True, 100, True)
+            My.Computer.Network.DownloadFile(UpdateSite & "update.html", tmp & "update.cfg", "", "", True, 100000, True)
             If MsgBox(My.Computer.FileSystem.ReadAllText(tmp & "update.cfg"), MsgBoxStyle.YesNo, "Proceed?") = MsgBoxResult.No Then Exit Sub
-            My.Computer.Network.DownloadFile(UpdateSite & "setup.exe", tmp & "setup.exe", "", "", True, 100, True)
+            My.Computer.Network.DownloadFile(UpdateSite & "setup.exe", tmp & "setup.exe", "", "", True, 100000, True)
             If MsgBox("Run AutoUpdate and close the Transcoder?", MsgBoxStyle.YesNo, "Question!") = MsgBoxResult.Yes Then
                 Shell(tmp & "setup.exe", AppWinStyle.NormalFocus)
                 End

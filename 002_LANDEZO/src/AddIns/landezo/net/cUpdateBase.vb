@@ -1,4 +1,4 @@
-' Stand-in for the maker's gx_UpdateEngine library (the program only calls New): the encoder update asks
+' The maker's gx_UpdateEngine library, of which the program only calls New: the encoder update asks
 ' the update site for the newest version of each encoder add-in's DLL (encoders.html, one
 ' "file<TAB>version" a line) and tells which installed encoders have a newer one there.
 Namespace gx_UpdateEngine
@@ -7,7 +7,7 @@ Public Class cUpdateBase
         Dim found = AddIns.landezo.net.PluginServices.FindPlugins(My.Application.Info.DirectoryPath, "AddIns.Interfaces.IPlugin")
         Dim text As String = ""
         Try
-            Dim latest = New Net.WebClient().DownloadString("http://down.updates.example/update/encoders.html").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) l.Trim().Split(CChar(vbTab))).ToDictionary(Function(f) f(0).ToLower(), Function(f) New Version(f(1)))
+            Dim latest = New Net.WebClient().DownloadString(AddIns.landezo.net.cAutoUpdate.UpdateSite & "encoders.html").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) l.Trim().Split(CChar(vbTab))).ToDictionary(Function(f) f(0).ToLower(), Function(f) New Version(f(1)))
             For Each p In If(found, {})
                 Dim file = IO.Path.GetFileName(p.AssemblyPath).ToLower()
                 Dim have As New Version(FileVersionInfo.GetVersionInfo(p.AssemblyPath).FileVersion)
