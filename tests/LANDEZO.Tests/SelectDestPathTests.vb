@@ -26,7 +26,7 @@ Public Class SelectDestPathTests
             dlg.txtPath.Text = "/target"
             dlg.btnOK.PerformClick()
         End Using
-        Assert.Equal("/target\", chosen.SubItems(4).Text)
+        Assert.Equal("/target", chosen.SubItems(4).Text)
         Assert.Equal("/out", other.SubItems(4).Text)
         main.Close()
     End Sub

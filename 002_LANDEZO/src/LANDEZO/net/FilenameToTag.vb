@@ -12,7 +12,7 @@ Public Class FilenameToTag
     Private Sub FilenameToTag_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         txtSetting.Text = My.Settings.FilenameToTag
         txtReplace.Text = My.Settings.FilenameToTag_Replace
-        cmbChar.SelectedIndex = Math.Max(0, Math.Min(3, My.Settings.FilenameToTag_Char))
+        cmbChar.SelectedIndex = My.Settings.FilenameToTag_Char
         If Main.lView.SelectedItems.Count > 0 Then
             txtOldFilename.Text = Main.lView.SelectedItems(0).Text
         End If

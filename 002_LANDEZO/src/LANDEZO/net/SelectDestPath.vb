@@ -19,8 +19,6 @@ Public Class SelectDestPath
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        ' The encoder joins folder and file name directly, so the folder ends in a backslash.
-        If Not txtPath.Text.EndsWith("\") Then txtPath.Text = txtPath.Text & "\"
         For Each SelLV As ListViewItem In Main.lView.SelectedItems
             SelLV.SubItems(4).Text = txtPath.Text
         Next

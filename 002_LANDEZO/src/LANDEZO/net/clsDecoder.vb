@@ -155,7 +155,7 @@ Public Class clsDecoder
 
     ''' <summary>
     ''' Returns "" when no list row's text equals the file name without its path. When several rows
-    ''' match, the last one wins.
+    ''' match, the last one wins; a row without CD info ends the search.
     ''' </summary>
     Public Function createOutputFileNameCD(ByVal strInputFilename As String, ByVal strParameter As String) As String
         'Setzt Input File name in Output Filename um
@@ -179,6 +179,7 @@ Public Class clsDecoder
                     If .Items.Item(intSuchen).SubItems(8).Text = "" Then
                         'kein CD Info da create Default
                         strName = createOutputFileName(strInputFilename)
+                        Exit For ' the default name is already whole
                     Else
                         strTitle = .Items.Item(intSuchen).SubItems(8).Text
                         strArtist = .Items.Item(intSuchen).SubItems(9).Text
@@ -197,7 +198,6 @@ Public Class clsDecoder
                         End If
                         strYear = .Items.Item(intSuchen).SubItems(12).Text
                     End If
-                    If strName <> "" Then Exit For ' no CD info: the default name is already whole
 
                     ' These labels must equal the settings strings character for character,
                     ' including the double space in the Year format.

@@ -42,9 +42,9 @@ Public Class clsEncoder
     ''' 2 also OutputDir.
     ''' </summary>
     Public Function initEncoder(Optional ByVal cdaInit As Integer = 0) As Boolean
-        '0 from mainDialog
+        '0 to outDir (no caller)
         '1 from grabberProp
-        '2 from PipeLine
+        '2 from PipeLine, CueCutter and the main dialog
         'setting extractor path to:
         Select Case cdaInit
             Case 0
