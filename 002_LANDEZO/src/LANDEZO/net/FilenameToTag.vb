@@ -70,7 +70,7 @@ Public Class FilenameToTag
     Public Shared Function ParseFilename(ByVal strPattern As String, ByVal strFilename As String, ByVal intChar As Integer, ByVal strReplace As String) As clsTag.TagFields
         Dim result As New clsTag.TagFields
         Dim name As String = System.IO.Path.GetFileNameWithoutExtension(strFilename)
-        For Each c As Char In If(strReplace, "")
+        For Each c As Char In strReplace
             name = name.Replace(c, " "c)
         Next
         Select Case intChar
@@ -82,7 +82,6 @@ Public Class FilenameToTag
         Dim rx As String = "^"
         Dim tokens As New List(Of Char)
         Dim i As Integer = 0
-        strPattern = If(strPattern, "")
         Do While i < strPattern.Length
             If strPattern(i) = "%"c AndAlso i + 1 < strPattern.Length AndAlso "aintycg".IndexOf(Char.ToLower(strPattern(i + 1))) >= 0 Then
                 tokens.Add(Char.ToLower(strPattern(i + 1)))
