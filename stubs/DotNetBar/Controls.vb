@@ -75,32 +75,21 @@ Namespace DevComponents.DotNetBar
         Inherits Form
     End Class
 
-    ''' <summary>The ribbon: a row of tabs (and other items) above the page of the chosen tab.</summary>
-    Public Class RibbonControl
+    ''' <summary>
+    ''' A control whose items are buttons on one tool strip, beside the page of the chosen item: the
+    ''' ribbon, the docked bar, the tab control and the navigation pane.
+    ''' </summary>
+    Public MustInherit Class StripHost
         Inherits Control
         Implements IItemHost
-        Private ReadOnly _strip As ToolStrip = NewStrip(DockStyle.Top)
-        Private _selected As RibbonTabItem
+        Private ReadOnly _strip As ToolStrip
+        Friend ReadOnly Entries As SubItemsCollection
 
-        Public Event ItemClick As EventHandler
-        Public ReadOnly Property Items As SubItemsCollection
-
-        Public Sub New()
-            Items = New SubItemsCollection(Me, AddressOf Rebuild)
+        Friend Sub New(dock As DockStyle, Optional layout As ToolStripLayoutStyle = ToolStripLayoutStyle.HorizontalStackWithOverflow)
+            _strip = NewStrip(dock, layout)
+            Entries = New SubItemsCollection(Me, AddressOf Rebuild)
             Controls.Add(_strip)
         End Sub
-
-        Public Property SelectedRibbonTabItem As RibbonTabItem
-            Get
-                Return _selected
-            End Get
-            Set(value As RibbonTabItem)
-                _selected = value
-                For Each t In Items.OfType(Of RibbonTabItem)()
-                    ShowPage(Me, t, t.Panel, t Is value)
-                Next
-            End Set
-        End Property
 
         Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
             MyBase.OnControlAdded(e)
@@ -114,11 +103,49 @@ Namespace DevComponents.DotNetBar
 
         Private Sub Rebuild()
             If Not Created Then Return
-            Fill(_strip, Items)
+            Fill(_strip, Entries)
+            ShowChosen()
+        End Sub
+
+        ''' <summary>Shows the page of the chosen item, or of the first one before any choice.</summary>
+        Friend MustOverride Sub ShowChosen()
+        Friend MustOverride Sub ItemClicked(item As BaseItem) Implements IItemHost.ItemClicked
+    End Class
+
+    ''' <summary>The ribbon: a row of tabs (and other items) above the page of the chosen tab.</summary>
+    Public Class RibbonControl
+        Inherits StripHost
+        Private _selected As RibbonTabItem
+
+        Public Event ItemClick As EventHandler
+
+        Public Sub New()
+            MyBase.New(DockStyle.Top)
+        End Sub
+
+        Public ReadOnly Property Items As SubItemsCollection
+            Get
+                Return Entries
+            End Get
+        End Property
+
+        Public Property SelectedRibbonTabItem As RibbonTabItem
+            Get
+                Return _selected
+            End Get
+            Set(value As RibbonTabItem)
+                _selected = value
+                For Each t In Items.OfType(Of RibbonTabItem)()
+                    ShowPage(Me, t, t.Panel, t Is value)
+                Next
+            End Set
+        End Property
+
+        Friend Overrides Sub ShowChosen()
             SelectedRibbonTabItem = If(_selected, Items.OfType(Of RibbonTabItem)().FirstOrDefault())
         End Sub
 
-        Private Sub ItemClicked(item As BaseItem) Implements IItemHost.ItemClicked
+        Friend Overrides Sub ItemClicked(item As BaseItem)
             If TypeOf item Is RibbonTabItem AndAlso Items.Contains(item) Then SelectedRibbonTabItem = item
             RaiseEvent ItemClick(item, EventArgs.Empty)
         End Sub
@@ -174,19 +201,21 @@ Namespace DevComponents.DotNetBar
 
     ''' <summary>A docked window with tabs (DockContainerItem) along its foot; a click on a tab shows its page.</summary>
     Public Class Bar
-        Inherits Control
-        Implements IItemHost
-        Private ReadOnly _strip As ToolStrip = NewStrip(DockStyle.Bottom)
+        Inherits StripHost
         Private _selected As DockContainerItem
 
         Public Event BeforeDockTabDisplayed As EventHandler
         Public Event DockTabChange(sender As Object, e As DockTabChangeEventArgs)
-        Public ReadOnly Property Items As SubItemsCollection
 
         Public Sub New()
-            Items = New SubItemsCollection(Me, AddressOf Rebuild)
-            Controls.Add(_strip)
+            MyBase.New(DockStyle.Bottom)
         End Sub
+
+        Public ReadOnly Property Items As SubItemsCollection
+            Get
+                Return Entries
+            End Get
+        End Property
 
         Public Property SelectedDockContainerItem As DockContainerItem
             Get
@@ -200,23 +229,11 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
-        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
-            MyBase.OnControlAdded(e)
-            _strip.SendToBack()
-        End Sub
-
-        Protected Overrides Sub OnCreateControl()
-            MyBase.OnCreateControl()
-            Rebuild()
-        End Sub
-
-        Private Sub Rebuild()
-            If Not Created Then Return
-            Fill(_strip, Items)
+        Friend Overrides Sub ShowChosen()
             SelectedDockContainerItem = If(_selected, Items.OfType(Of DockContainerItem)().FirstOrDefault())
         End Sub
 
-        Private Sub ItemClicked(item As BaseItem) Implements IItemHost.ItemClicked
+        Friend Overrides Sub ItemClicked(item As BaseItem)
             If Not (TypeOf item Is DockContainerItem AndAlso Items.Contains(item)) OrElse item Is _selected Then Return
             RaiseEvent BeforeDockTabDisplayed(item, EventArgs.Empty)
             SelectedDockContainerItem = item
@@ -230,16 +247,18 @@ Namespace DevComponents.DotNetBar
 
     ''' <summary>Tabs (TabItem) along the top; a click on a tab shows its AttachedControl.</summary>
     Public Class TabControl
-        Inherits Control
-        Implements IItemHost
-        Private ReadOnly _strip As ToolStrip = NewStrip(DockStyle.Top)
+        Inherits StripHost
         Private _selected As BaseItem
-        Public ReadOnly Property Tabs As SubItemsCollection
 
         Public Sub New()
-            Tabs = New SubItemsCollection(Me, AddressOf Rebuild)
-            Controls.Add(_strip)
+            MyBase.New(DockStyle.Top)
         End Sub
+
+        Public ReadOnly Property Tabs As SubItemsCollection
+            Get
+                Return Entries
+            End Get
+        End Property
 
         Private Sub SelectTab(value As BaseItem)
             _selected = value
@@ -248,23 +267,11 @@ Namespace DevComponents.DotNetBar
             Next
         End Sub
 
-        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
-            MyBase.OnControlAdded(e)
-            _strip.SendToBack()
-        End Sub
-
-        Protected Overrides Sub OnCreateControl()
-            MyBase.OnCreateControl()
-            Rebuild()
-        End Sub
-
-        Private Sub Rebuild()
-            If Not Created Then Return
-            Fill(_strip, Tabs)
+        Friend Overrides Sub ShowChosen()
             SelectTab(If(_selected, Tabs.FirstOrDefault()))
         End Sub
 
-        Private Sub ItemClicked(item As BaseItem) Implements IItemHost.ItemClicked
+        Friend Overrides Sub ItemClicked(item As BaseItem)
             If Tabs.Contains(item) Then SelectTab(item)
         End Sub
     End Class
@@ -277,33 +284,23 @@ Namespace DevComponents.DotNetBar
 
     ''' <summary>Buttons stacked at the foot; a click shows the NavigationPanePanel whose ParentItem it is.</summary>
     Public Class NavigationPane
-        Inherits Control
-        Implements IItemHost
-        Private ReadOnly _strip As ToolStrip = NewStrip(DockStyle.Bottom, ToolStripLayoutStyle.VerticalStackWithOverflow)
-        Public ReadOnly Property Items As SubItemsCollection
+        Inherits StripHost
 
         Public Sub New()
-            Items = New SubItemsCollection(Me, AddressOf Rebuild)
-            Controls.Add(_strip)
+            MyBase.New(DockStyle.Bottom, ToolStripLayoutStyle.VerticalStackWithOverflow)
         End Sub
 
-        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
-            MyBase.OnControlAdded(e)
-            _strip.SendToBack()
-        End Sub
+        Public ReadOnly Property Items As SubItemsCollection
+            Get
+                Return Entries
+            End Get
+        End Property
 
-        Protected Overrides Sub OnCreateControl()
-            MyBase.OnCreateControl()
-            Rebuild()
-        End Sub
-
-        Private Sub Rebuild()
-            If Not Created Then Return
-            Fill(_strip, Items)
+        Friend Overrides Sub ShowChosen()
             ItemClicked(Items.FirstOrDefault())
         End Sub
 
-        Private Sub ItemClicked(item As BaseItem) Implements IItemHost.ItemClicked
+        Friend Overrides Sub ItemClicked(item As BaseItem)
             If Not Items.Contains(item) Then Return
             For Each p In Controls.OfType(Of NavigationPanePanel)().ToList()
                 ShowPage(Me, p.ParentItem, p, p.ParentItem Is item)
