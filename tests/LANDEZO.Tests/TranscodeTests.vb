@@ -16,6 +16,13 @@ Public Class TranscodeTests
         Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "ldz-" & Guid.NewGuid().ToString("N"))).FullName
     End Function
 
+    ' Main keeps its working and target folders in the settings: each test gets folders of its own,
+    ' whatever earlier tests or start-ups left there.
+    Public Sub New()
+        My.MySettings.Default.tempDir = NewFolder()
+        My.MySettings.Default.outDir = NewFolder()
+    End Sub
+
     Private Shared Function Row(ByVal main As Main, ByVal name As String) As ListViewItem
         Return main.lView.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = name)
     End Function
