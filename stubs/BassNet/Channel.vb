@@ -249,12 +249,14 @@ Namespace Un4seen.Bass
                         End While
                         Dim title = Text.Encoding.Default.GetString(block).TrimEnd(ChrW(0))
                         If title <> "" AndAlso title <> Meta Then
-                            SyncLock Me
+                            Dim fire As KeyValuePair(Of SYNCPROC, Integer)()
+                            SyncLock Me ' the title's syncs are those set before it came
                                 Meta = title
+                                fire = Syncs.ToArray()
                             End SyncLock
                             Dim address = Utils.Store({title})
-                            For i = 0 To Syncs.Count - 1
-                                Syncs(i).Key.Invoke(i + 1, Handle, address, Syncs(i).Value)
+                            For i = 0 To fire.Length - 1
+                                fire(i).Key.Invoke(i + 1, Handle, address, fire(i).Value)
                             Next
                         End If
                     End If
