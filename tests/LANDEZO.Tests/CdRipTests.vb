@@ -7,6 +7,11 @@ Imports LANDEZO.net
 ' TrackNN.cda entries Windows shows for an audio CD.
 Public Class CdRipTests
 
+    ' The ripped tracks' WAVs go to the tempDir setting: each test gets a folder of its own.
+    Public Sub New()
+        My.MySettings.Default.tempDir = TranscodeTests.NewFolder()
+    End Sub
+
     <Fact>
     Public Sub SelectingTheCdRootFillsTheTracksFromFreeDbAndEncodeRipsThem()
         TranscodeTests.CopyEncoders()
@@ -25,7 +30,6 @@ Public Class CdRipTests
         My.MySettings.Default.Grabber_FreeDBServer = "127.0.0.1 http 18882 /~cddb/cddb.cgi N000.00 W000.00 stand-in"
         My.MySettings.Default.Grabber_Path = out
         My.MySettings.Default.StdFormat = "mp3"
-        My.MySettings.Default.tempDir = TranscodeTests.NewFolder()
         My.MySettings.Default.Grabber_FilenameFormat = "<Track - Artist - Title>"
         My.MySettings.Default.Grabber_TrackFormat = "## - 01, 02 ... 11, 12"
         Dim server = CDDBServer.Start(18882, Path.Combine(work, "db"))
