@@ -261,6 +261,7 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Integer)
                 MyBase.SelectedIndex = value
+                If value >= 0 Then Text = GetItemText(Items(value)) ' shown even when the index stays as it was
             End Set
         End Property
     End Class

@@ -26,7 +26,8 @@ Public Class TagTests
         Assert.Equal("Beta 2|Band|Disc||0", Tags(b))
         Assert.Equal("Alpha|Band|Disc||0", Tags(a))
 
-        ' Many rows: each box starts on <no action>; a text is written to all, <remove> clears.
+        ' Many rows (selected twice): each box starts on <no action>; a text is written to all, <remove> clears.
+        SelectOnly(f, 0, 1)
         SelectOnly(f, 0, 1)
         Assert.Equal("<no action>", f.cmb_Album.Text)
         f.cmb_Album.Text = "Best Of"
