@@ -74,7 +74,7 @@ Namespace AxAUDIOGENIELib
 
         Private Function Id3v2Size() As Integer
             If Find(head, "ID3") <> 0 Then Return 0
-            Dim size = (head(6) << 21) Or (head(7) << 14) Or (head(8) << 7) Or head(9)
+            Dim size = (CInt(head(6)) << 21) Or (CInt(head(7)) << 14) Or (CInt(head(8)) << 7) Or head(9)
             Return size + If((head(5) And &H10) <> 0, 20, 10)
         End Function
 
@@ -120,7 +120,7 @@ Namespace AxAUDIOGENIELib
 
         ' TagLibSharp gives raw AAC in bit/s, the rest in kbit/s.
         Public Function AUDIOGetBitrate() As Integer
-            If InfoFrames() > 0 Then Return CInt((tf.InvariantEndPosition - tf.InvariantStartPosition) * 8 / AUDIOGetDuration() / 1000)
+            If InfoFrames() > 0 Then Return CInt((tf.InvariantEndPosition - tf.InvariantStartPosition - MPEGGetFrameSize()) * 8 / AUDIOGetDuration() / 1000) ' the Info frame holds no audio
             Return If(TypeOf tf Is TagLib.Aac.File, Props().AudioBitrate \ 1000, Props().AudioBitrate)
         End Function
 
@@ -423,7 +423,7 @@ Namespace AxAUDIOGENIELib
         End Function
 
         Public Function ID3V2GetPictureType(ByVal Index As Integer) As Integer
-            Return CInt(pics(Index - 1).Type)
+            Return If(Index < 1 OrElse Index > pics.Count, -1, CInt(pics(Index - 1).Type))
         End Function
 
         ' Writes the picture data to FileName.

@@ -42,14 +42,16 @@ Public Class CoverTests
         Picking(main.OpenFiles, Picture(pics, "back.jpg", 60), Sub() Program.Click(main.btnTag_AddPicture))
 
         TagJobTests.SelectRows(main, "a.mp3")
+        ' The info pane finds the audio after the tag that now holds the covers.
+        Assert.Equal({128.0, 1.0}, {Val(TagJobTests.Value(main.fileView, "Bitrate:")), Math.Round(Val(TagJobTests.Value(main.fileView, "Duration:")))})
         Assert.Equal({"2", "1", "120", "120"}, {main.lblPictureCount.Text, main.lblCurrentPicture.Text, CStr(main.picIDTag.Image.Width), CStr(main.picTag.Image.Width)})
         Program.Click(main.btnTag_NextPicture)
         Assert.Equal({"2", "60"}, {main.lblCurrentPicture.Text, CStr(main.picIDTag.Image.Width)})
 
-        main.cmbPictureType.SelectedIndex = 4
+        main.cmbPictureType.SelectedIndex = 3
         Program.Click(main.btnTag_DeletePicture)
         TagJobTests.SelectRows(main, "a.mp3")
-        Assert.Equal("1", main.lblPictureCount.Text)
+        Assert.Equal({"1", "60"}, {main.lblPictureCount.Text, CStr(main.picIDTag.Image.Width)})
 
         ' The picture pane's menu: remove every picture of both files.
         TagJobTests.SelectRows(main, "a.mp3", "b.mp3")

@@ -38,7 +38,7 @@ Public Class TagJobTests
         Return t.idTag
     End Function
 
-    Private Shared Function Value(ByVal list As ListView, ByVal name As String) As String
+    Friend Shared Function Value(ByVal list As ListView, ByVal name As String) As String
         Return list.Items.Cast(Of ListViewItem)().Where(Function(i) i.Text = name).Select(Function(i) i.SubItems(1).Text).FirstOrDefault()
     End Function
 
@@ -49,7 +49,7 @@ Public Class TagJobTests
         Assert.Equal("3", Value(main.fileView, "MPEG Layer:"))
         Assert.Equal("44100", Value(main.fileView, "Samplerate:"))
         Assert.Equal(1.0, Math.Round(Val(Value(main.fileView, "Duration:")))) ' not the rate of LAME's "Info" frame (64 kbit/s, 2 s)
-        Assert.InRange(Val(Value(main.fileView, "Bitrate:")), 120, 136)
+        Assert.Equal(128.0, Val(Value(main.fileView, "Bitrate:")))
         Assert.Equal({"ID3v2 2.3", "Alpha", "Band", "4"}, {Value(main.tagList, "Tag Type:"), Value(main.tagList, "Title:"), Value(main.tagList, "Artist:"), Value(main.tagList, "Track:")})
         Assert.Equal({"Alpha", "Band"}, {main.cmbTitle.Text, main.cmbArtist.Text})
     End Sub
