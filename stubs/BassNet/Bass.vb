@@ -79,7 +79,7 @@ Namespace Un4seen.Bass
         Friend Shared LastError As BASSErrorCode
         Friend Shared ReadOnly Channels As New Dictionary(Of Integer, Channel)
         Private Shared NextHandle As Integer = &H10000
-        Private Shared Volume As Single = 100
+        Private Shared Volume As Single = 1
         Private Shared ReadOnly Config As New Dictionary(Of Integer, Integer)
         Private Shared CpuWhen As DateTime = DateTime.UtcNow
         Private Shared CpuUsed As TimeSpan = Process.GetCurrentProcess().TotalProcessorTime

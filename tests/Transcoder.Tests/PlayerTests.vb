@@ -19,6 +19,7 @@ Public Class PlayerTests
         SelectOnly(f, 0)
         Click(f._playPlay)
         Assert.Equal("a.wav", Playing(f))
+        Assert.Equal(100.0F, CSng(f.tbVolume.EditValue))
         Assert.True(Until(Function() CInt(f._prgFile.EditValue) > 0 AndAlso CDbl(f.barLeft.EditValue) > 0 AndAlso CDbl(f.barRight.EditValue) > 0))
         Assert.Equal("1", New XmlSettings.Settings(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "GXT", "gxt_default.xml")).GetValue("Info", "Played"))
 
