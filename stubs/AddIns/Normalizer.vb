@@ -31,8 +31,11 @@ Namespace StockAddIns
         End Sub
 
         Public Function processFile() As Boolean Implements IPrePlugin.processFile
-            Dim tmp = strSourceFile & ".norm.wav"
-            If Not Ffmpeg("-i " & Q(strSourceFile) & " -af loudnorm " & Q(tmp)) Then Return False
+            Dim tmp = strSourceFile & ".norm.wav", rate As Integer
+            Using r As New BinaryReader(File.OpenRead(strSourceFile)) ' the WAV's rate, for loudnorm puts out 192 kHz
+                r.BaseStream.Position = 24 : rate = r.ReadInt32()
+            End Using
+            If Not Ffmpeg("-i " & Q(strSourceFile) & " -af loudnorm -ar " & rate & " " & Q(tmp)) Then Return False
             File.Delete(strSourceFile)
             File.Move(tmp, strSourceFile)
             Return True

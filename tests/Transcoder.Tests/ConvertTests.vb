@@ -41,6 +41,7 @@ Public Class ConvertTests
             Assert.Equal("Song b.mp3", t.Tag.Title)
             Assert.Equal("Band", t.Tag.FirstPerformer)
             Assert.InRange(t.Properties.Duration.TotalSeconds, 0.9, 1.2)
+            Assert.Equal(44100, t.Properties.AudioSampleRate)
         End Using
         ' Both post-processors ran on each file; the decoded WAVs are gone.
         Assert.Equal(4, File.ReadAllLines(Path.Combine(out, "playlist.m3u")).Count(Function(l) l.StartsWith("#EXTINF:-1,") AndAlso l.Contains(" - Song ")))
