@@ -457,6 +457,7 @@ Partial Public Class Properties
         If chkAutoResizeColumns.Checked And Not My.Settings.AutoSizeColumns Then Main.ResizeColumns() ' turned on by the user, not loaded
     End Sub
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        SaveSettings()
         My.Settings.Save()
         Main.InfoStrip.Text = "Settings saved ..."
     End Sub
