@@ -138,9 +138,9 @@ Public Class Settings
         PopulatePluginList()
 
         Dim dec As New clsDecoder
-        ' Both DLLs are read from the application folder. GetVersionInfo throws
-        ' FileNotFoundException if a file is absent, which stops the rest of Load.
-        Dim fvi As FileVersionInfo = FileVersionInfo.GetVersionInfo(My.Application.Info.DirectoryPath & "\gx_decoder.dll")
+        ' The decoder is the transcoder's own clsDecoder; bass.net.dll is read from the application folder.
+        ' GetVersionInfo throws FileNotFoundException if it is absent, which stops the rest of Load.
+        Dim fvi As FileVersionInfo = FileVersionInfo.GetVersionInfo(GetType(clsDecoder).Assembly.Location)
         lblDecoderVersion.Text = "Decoder Ver. : " & fvi.FileVersion.ToString
         fvi = FileVersionInfo.GetVersionInfo(My.Application.Info.DirectoryPath & "\bass.net.dll")
         lblDecoderVersion.Text &= ", Bass : " & fvi.FileVersion.ToString
