@@ -16,6 +16,8 @@ Module Codecs
         name = LCase(Path.GetFileNameWithoutExtension(name))
         ' Debian's wavpack takes a second file name as one more input: the output has to follow -o.
         If name = "wavpack" AndAlso Not args.Contains("-o") Then args = args.Take(args.Length - 1).Concat({"-y", "-o", args.Last()}).ToArray()
+        ' The program's ffmpeg read a bare -ab value as kbit/s (Debian's reads bit/s): "-ab 384" is 384k.
+        If name = "ffmpeg" Then args = args.Select(Function(a, i) If(i > 0 AndAlso args(i - 1) = "-ab" AndAlso IsNumeric(a), a & "k", a)).ToArray()
         If Direct.Contains(name) Then Return Run("/usr/bin/" & name, args)
         Dim input As String = args.FirstOrDefault(Function(a) File.Exists(a))
         Dim output As String = OutputOf(args, input)
