@@ -193,8 +193,7 @@ Public Class TranscodeTests
         Dim src = NewFolder(), out = NewFolder()
         Program.MakeAudio(Path.Combine(src, "song.wav"))
         main.lView.Items.Clear()
-        ' pac: the lpac_codec_api stand-in (stubs/WinApi) opens the program's "\"-joined paths as they are.
-        Dim formats = main.fSettings.DeEncoder.Where(Function(f) f.Encoder AndAlso f.Format <> "pac").Select(Function(f) f.Format).ToArray()
+        Dim formats = main.fSettings.DeEncoder.Where(Function(f) f.Encoder).Select(Function(f) f.Format).ToArray()
         For Each fmt As String In formats
             main.LoadFileToList(Path.Combine(src, "song.wav"))
             main.lView.Items(main.lView.Items.Count - 1).SubItems(3).Text = fmt
@@ -204,6 +203,7 @@ Public Class TranscodeTests
         Program.ClosingDialogs(Sub() Program.Click(main._tbbEncode))
         Dim written = Directory.GetFiles(out).Select(Function(f) LCase(Path.GetExtension(f))).ToArray()
         Assert.Equal(formats.Select(Function(f) If(f = "mp4", ".m4a", "." & f)).OrderBy(Function(f) f), written.OrderBy(Function(f) f))
+        Assert.All(Directory.GetFiles(out), Sub(f) Assert.True(New IO.FileInfo(f).Length > 1000, f & " holds no audio"))
     End Sub
 
     <Fact>
