@@ -72,8 +72,14 @@ namespace FREEDBControl
         public string GetMediaTOC(string DriveLetter) =>
             File.ReadAllText(Path.Combine(Environment.GetEnvironmentVariable("BASSCD_DRIVE") ?? "", "toc")).Trim();
 
-        // An exact match is read at once; of several matches the first is read.
+        // An exact match is read at once; of several matches the first is read. No server reached: no match.
         public uCDDBMatchCode LookupMediaByToc(string MediaTOC)
+        {
+            try { return Lookup(MediaTOC); }
+            catch (WebException) { return uCDDBMatchCode.MATCH_NONE; }
+        }
+
+        private uCDDBMatchCode Lookup(string MediaTOC)
         {
             string[] frames = MediaTOC.Trim().Split(' ');
             int tracks = frames.Length - 1;

@@ -32,11 +32,16 @@ Public Class CdRipTests
         My.MySettings.Default.StdFormat = "mp3"
         My.MySettings.Default.Grabber_FilenameFormat = "<Track - Artist - Title>"
         My.MySettings.Default.Grabber_TrackFormat = "## - 01, 02 ... 11, 12"
-        Dim server = CDDBServer.Start(18882, Path.Combine(work, "db"))
+        Dim server As Net.HttpListener = Nothing
         Dim before = Environment.CurrentDirectory
         Dim root = main.sysTree.Nodes.Add("cd\")
         Try
             Environment.CurrentDirectory = work
+            main.sysTree.SelectedNode = root ' no CDDB server answers yet: the rows stay unnamed, the window usable
+            Assert.Equal({"", ""}, main.lView.Items.Cast(Of ListViewItem)().Select(Function(r) r.SubItems(8).Text).ToArray())
+            Assert.True(main._tbbEncode.Enabled)
+            server = CDDBServer.Start(18882, Path.Combine(work, "db"))
+            main.sysTree.SelectedNode = Nothing
             main.sysTree.SelectedNode = root
             Dim rows = main.lView.Items.Cast(Of ListViewItem)().Select(Function(r) String.Join("|", {r.Text, r.SubItems(4).Text, r.SubItems(8).Text, r.SubItems(9).Text, r.SubItems(10).Text, r.SubItems(11).Text, r.SubItems(12).Text, r.SubItems(13).Text}))
             Assert.Equal({"Track01.cda|" & out & "|Opening|Band|Disc|1|2001|Rock", "Track02.cda|" & out & "|Closing|Band|Disc|2|2001|Rock"}, rows.ToArray())
@@ -46,7 +51,7 @@ Public Class CdRipTests
         Finally
             Environment.CurrentDirectory = before
             root.Remove()
-            server.Stop()
+            server?.Stop()
         End Try
         Dim ripped = Directory.GetFiles(out, "*", SearchOption.AllDirectories).OrderBy(Function(f) f).ToArray()
         Assert.Equal({Path.Combine(out, "Band", "Disc", "01 - Band - Opening.mp3"), Path.Combine(out, "Band", "Disc", "02 - Band - Closing.mp3")}, ripped.Select(Function(f) Path.ChangeExtension(f, LCase(Path.GetExtension(f)))).ToArray())
