@@ -230,10 +230,14 @@ End Namespace
 
 Namespace Un4seen.Bass.AddOn.Vis
 
-    ' Sonique visual plug-ins are Windows DLLs: none is found, so none is created or drawn.
+    ' Sonique visual plug-ins are Windows DLLs, which can't run here. Every *.svp file of the folder is
+    ' listed (LANDEZO ships the placeholder visPlugs\Levels.svp); a visual created from one draws the
+    ' channel's current left and right levels (BASS_ChannelGetLevel) as two bars in its size.
     Public NotInheritable Class BassVis
+        Private Shared ReadOnly Sizes As New List(Of Size) ' a visual's handle is its place in the list + 1
+
         Public Shared Function BASS_VIS_FindPlugins(ByVal dir As String, ByVal flags As Winamp.BASSWINAMPFindPlugin) As String()
-            Return New String() {}
+            Return Directory.GetFiles(dir.Replace("\"c, "/"c), "*.svp")
         End Function
 
         Public Shared Sub BASS_SONIQUEVIS_CreateFakeSoniqueWnd()
@@ -243,15 +247,28 @@ Namespace Un4seen.Bass.AddOn.Vis
         End Sub
 
         Public Shared Function BASS_SONIQUEVIS_CreateVis(ByVal file As String, ByVal conf As String, ByVal flags As Integer, ByVal width As Integer, ByVal height As Integer) As Integer
-            Return Bass.Fail(BASSErrorCode.BASS_ERROR_FILEOPEN)
+            If Not IO.File.Exists(file) Then Return Bass.Fail(BASSErrorCode.BASS_ERROR_FILEOPEN)
+            Sizes.Add(New Size(width, height))
+            Return Sizes.Count
         End Function
 
         Public Shared Function BASS_SONIQUEVIS_Render(ByVal handle As Integer, ByVal channel As Integer, ByVal hdc As IntPtr) As Boolean
-            Return Bass.Failed(BASSErrorCode.BASS_ERROR_HANDLE)
+            If handle < 1 OrElse handle > Sizes.Count Then Return Bass.Failed(BASSErrorCode.BASS_ERROR_HANDLE)
+            Dim area = Sizes(handle - 1), level = Math.Max(0, Bass.BASS_ChannelGetLevel(channel))
+            Using g = Graphics.FromHdc(hdc)
+                g.FillRectangle(Brushes.Black, New Rectangle(Point.Empty, area))
+                For i = 0 To 1
+                    Dim h = area.Height * ((level >> (16 * i)) And &HFFFF) \ 32768
+                    g.FillRectangle(Brushes.Lime, i * area.Width \ 2, area.Height - h, area.Width \ 2 - 1, h)
+                Next
+            End Using
+            Return True
         End Function
 
         Public Shared Function BASS_SONIQUEVIS_Resize(ByVal handle As Integer, ByVal width As Integer, ByVal height As Integer) As Boolean
-            Return Bass.Failed(BASSErrorCode.BASS_ERROR_HANDLE)
+            If handle < 1 OrElse handle > Sizes.Count Then Return Bass.Failed(BASSErrorCode.BASS_ERROR_HANDLE)
+            Sizes(handle - 1) = New Size(width, height)
+            Return True
         End Function
     End Class
 End Namespace

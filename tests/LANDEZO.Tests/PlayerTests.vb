@@ -139,17 +139,25 @@ Public Class PlayerTests
         Program.Click(main._tbbStop)
     End Sub
 
+    ' Whether the box shows, on screen, the visual stand-in's green level bars.
+    Private Shared Function Drawn(ByVal box As PictureBox) As Boolean
+        Using shot As New Bitmap(box.Width, box.Height)
+            Graphics.FromImage(shot).CopyFromScreen(box.PointToScreen(Point.Empty), Point.Empty, box.Size)
+            Return Enumerable.Range(0, box.Height).Any(Function(y) shot.GetPixel(box.Width \ 4, y).ToArgb() = Color.Lime.ToArgb())
+        End Using
+    End Function
+
     <Fact>
-    Public Sub WithoutVisualPlugInsThePanelAndWindowSaySoAndPlayGoesOn()
+    Public Sub TheChosenVisualDrawsInThePanelAndInItsWindowAndPlayGoesOn()
         Dim main = MainWith(3, "a.wav")
-        Assert.Empty(main.cmbVisuals.Items)
+        Assert.Equal({"Levels.svp"}, main.cmbVisuals.Items.Cast(Of String)().Select(Function(v) Path.GetFileName(v)))
+        Program.Click(main.fileinfo_visual)
+        main.cmbVisuals.SelectedIndex = 0
         Program.Click(main._tbbPlay)
+        Assert.True(Pump(Function() Drawn(main.picVisual)))
         Program.DoubleClick(main.picVisual)
         Dim window = Application.OpenForms.OfType(Of frmVisual)().Single()
-        Assert.True(Pump(Function() main.InfoStrip.Text.StartsWith("Elapsed: ")))
-        Dim log = main.lEventView.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToList()
-        Assert.Contains("Cant load visual plugin.", log)
-        Assert.Contains("Cant render visual", log)
+        Assert.True(Pump(Function() Drawn(window.picVisual)))
         GC.Collect() ' the drawing surfaces of the ticks can be freed (a held DC made Mono's finalizer end the program)
         GC.WaitForPendingFinalizers()
         Assert.Equal(BASSActive.BASS_ACTIVE_PLAYING, Playing(main))
