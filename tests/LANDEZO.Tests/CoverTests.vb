@@ -6,7 +6,7 @@ Imports LANDEZO.net
 Public Class CoverTests
 
     ' Runs action and picks file in the file dialog dlg that it opens, as the user would.
-    Private Shared Sub Picking(ByVal dlg As FileDialog, ByVal file As String, ByVal action As Action)
+    Friend Shared Sub Picking(ByVal dlg As FileDialog, ByVal file As String, ByVal action As Action)
         Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dlg)
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()

@@ -64,6 +64,29 @@ Public Class RadioTests
         Assert.Equal({-1, 0}, main.lRadioList.Items.Cast(Of ListViewItem)().Select(Function(i) i.ImageIndex))
     End Sub
 
+    ' After a click on a column header, Load list, Load from file (.pls) and Import still fill the
+    ' list, and Save keeps the .pls station after a sort by its last column.
+    <Fact>
+    Public Sub SortedListStillLoadsAndSavesEveryStation()
+        WriteList({"Jazz One", "u1", "Jazz", "128", "MP3"}, {"Rock Two", "u2", "Rock", "64", "AAC"})
+        Dim dir = Path.Combine(Path.GetTempPath(), "radiotest")
+        Directory.CreateDirectory(dir)
+        File.WriteAllLines(Path.Combine(dir, "more.pls"), {"[playlist]", "NumberOfEntries=1", "File1=u3", "Title1=Pls Three", "Length1=-1"})
+        File.WriteAllLines(Path.Combine(dir, "old.txt"), {"Old Four", "u4", "96", "MP3", "Pop", "N"})
+        Dim main = Program.MainForm()
+        Dim sortBy = Sub(col As Integer) GetType(ListView).GetMethod("OnColumnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(main.lRadioList, {New ColumnClickEventArgs(col)})
+        Program.Click(main.btnRadioLoadList)
+        sortBy(11)
+        Program.Click(main.btnRadioLoadList)
+        CoverTests.Picking(main.OpenFiles, Path.Combine(dir, "more.pls"), Sub() Program.Click(main.btnRadioLoadFromFile))
+        CoverTests.Picking(main.OpenFiles, Path.Combine(dir, "old.txt"), Sub() Program.Click(main.btnRadioImport))
+        sortBy(11)
+        Program.Click(main.btnRadioSave)
+        Program.Click(main.btnRadioLoadList)
+        main.lRadioList.ListViewItemSorter = Nothing
+        Assert.Equal({"Jazz One", "Old Four", "Pls Three", "Rock Two"}, Titles(main).OrderBy(Function(t) t))
+    End Sub
+
     <Fact>
     Public Sub PlayShowsTheStationAndItsChangingTitles()
         Dim station = StartStation(8111)

@@ -922,8 +922,9 @@ Class ListViewItemComparer
     End Sub
     Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements IComparer.Compare
         ' Uses culture-aware String.Compare and always sorts ascending. Numbers sort as text, so
-        ' "10" comes before "9". Both items need a sub-item at col, or this throws.
-        Return [String].Compare(CType(x, ListViewItem).SubItems(col).Text, CType(y, ListViewItem).SubItems(col).Text)
+        ' "10" comes before "9". An item without a sub-item at col yet (rows are filled one column at a
+        ' time after Items.Add) sorts as empty text.
+        Return [String].Compare(If(x.SubItems.Count > col, x.SubItems(col).Text, ""), If(y.SubItems.Count > col, y.SubItems(col).Text, ""))
     End Function
 End Class
 

@@ -435,11 +435,11 @@ Public Class cRadioList
             strTitle = GetValue(strLine)
             PLSReader.ReadLine()
 
-            ' Only the title and URL columns are created, so these items have 3 columns, not the
-            ' 12 that SaveRadioList reads.
+            ' Empty columns keep the item at 12 columns, as Import224 makes them, for SaveRadioList.
             oItem = Main.lRadioList.Items.Add("")
             oItem.SubItems.Add(strTitle)
             oItem.SubItems.Add(strFile)
+            oItem.SubItems.AddRange(New String() {"", "", "", "", "", "", "", "", ""})
 
         Next i
         PLSReader.Close()
