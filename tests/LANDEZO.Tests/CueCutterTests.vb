@@ -1,7 +1,7 @@
 Imports LANDEZO.net
 
 ' Job A23: a double-click on a .cue in the list opens CueCutter, which cuts the image into tagged MP3s;
-' ViewCue shows the sheet. (The cue reading itself: CueSheetTests.)
+' ViewCue shows the sheet.
 Public Class CueCutterTests
 
     <Fact>

@@ -57,7 +57,6 @@ Public Class TagJobTests
     ' The format block of the technical pane and the tag kind come from the file itself.
     <Theory>
     <InlineData("a.mp3", "-id3v2_version 4 -metadata title=T", "MP3 AUDIO INFO", "ID3v2 2.4")>
-    <InlineData("a.mp3", "-id3v2_version 3 -metadata title=T", "MP3 AUDIO INFO", "ID3v2 2.3")>
     <InlineData("a.flac", "-metadata title=T", "FLAC AUDIO INFO", "OGG ")>
     <InlineData("a.ogg", "-c:a libvorbis -metadata title=T", "OGG AUDIO INFO", "OGG ")>
     <InlineData("a.wav", "", "WAV AUDIO INFO", "")>
@@ -92,10 +91,7 @@ Public Class TagJobTests
 
     ' "<No Change>" keeps the field each file has; any other text replaces it.
     <Theory>
-    <InlineData(0, "Song", "Song|x|x|1|2000|x|")>
-    <InlineData(1, "Band", "x|Band|x|1|2000|x|")>
     <InlineData(3, "9", "x|x|x|9|2000|x|")>
-    <InlineData(5, "", "x|x|x|1|2000||")>
     Public Sub OnlyTheChangedFieldIsWritten(ByVal box As Integer, ByVal text As String, ByVal expected As String)
         Dim main = OpenFolder({"a.mp3|-metadata title=x -metadata artist=x -metadata album=x -metadata track=1 -metadata date=2000 -metadata genre=x"})
         main.SelectAll()

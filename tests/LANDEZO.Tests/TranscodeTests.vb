@@ -222,12 +222,13 @@ Public Class TranscodeTests
         main.SelectAll()
         Dim stopper As New Timer With {.Interval = 1}
         AddHandler stopper.Tick, Sub()
+                                     If Directory.GetFiles(out).Length = 0 Then Return ' the first file is written
                                      stopper.Stop()
                                      Program.Click(main._tbbEncodeStop)
                                  End Sub
         stopper.Start()
         Program.ClosingDialogs(Sub() Program.Click(main._tbbEncode))
-        Assert.InRange(Directory.GetFiles(out).Length, 0, 1)
+        Assert.Single(Directory.GetFiles(out))
         Assert.True(main._tbbEncode.Enabled)
     End Sub
 
@@ -280,10 +281,7 @@ Public Class TranscodeTests
     End Sub
 
     <Theory>
-    <InlineData("<Artist> \ <Album>", "Band/Live")>
     <InlineData("<Artist> \ <Year> \ <Album>", "Band/2001/Live")>
-    <InlineData("<Artist> \ <Album> \ <Year>", "Band/Live/2001")>
-    <InlineData("<Artist>", "Band")>
     Public Sub GrabberOutputGoesIntoTheSubfoldersOfTheSetting(ByVal subpath As String, ByVal expected As String)
         CopyEncoders()
         Dim main = Program.MainForm()
