@@ -139,8 +139,8 @@ Public Class LibraryTests
         Dim main = NewLibrary()
         Pick(main.lvArtistlist, "Ben")
         main.lvDBFiles.Items(0).Selected = True
-        main.MerryMoodToolStripMenuItem.PerformClick()
-        Call New LANDEZO.net.cDB().FindFilterData("Merry", "Mood")
+        main.PleasantMoodToolStripMenuItem.PerformClick()
+        Call New LANDEZO.net.cDB().FindFilterData("Pleasant", "Mood")
         Assert.Equal({"Three"}, Texts(main.lvDBFiles, 1))
     End Sub
 

@@ -848,7 +848,7 @@ Partial Public Class Main
         If lvDBFiles.SelectedItems.Count = 0 Then Exit Sub
 
         Dim strGUID As String = lvDBFiles.SelectedItems(0).SubItems(11).Text()
-        strReturn = objDB.MoodFile(strGUID, "Subdued")
+        strReturn = objDB.MoodFile(strGUID, "Pleasant")
         SetEvent(strReturn, 1)
     End Sub
     Private Sub SubduedMoodToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SubduedMoodToolStripMenuItem.Click
@@ -858,7 +858,7 @@ Partial Public Class Main
         If lvDBFiles.SelectedItems.Count = 0 Then Exit Sub
 
         Dim strGUID As String = lvDBFiles.SelectedItems(0).SubItems(11).Text()
-        strReturn = objDB.MoodFile(strGUID, "Pleasant")
+        strReturn = objDB.MoodFile(strGUID, "Subdued")
         SetEvent(strReturn, 1)
     End Sub
     Private Sub MerryMoodToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MerryMoodToolStripMenuItem.Click
