@@ -144,4 +144,20 @@ Public Class LibraryTests
         Assert.Equal({"Three"}, Texts(main.lvDBFiles, 1))
     End Sub
 
+    ' Edit (EditDBEntry) shows the entry's text as the library holds it, the comment too.
+    <Fact>
+    Public Sub EditingAnEntryKeepsItsComment()
+        Dim main = NewLibrary()
+        Pick(main.lvArtistlist, "Ben")
+        main.lvDBFiles.Items(0).Selected = True
+        Program.Click(main.btnDBPlayer_Edit)
+        Dim edit = TranscodeTests.OpenForm(Of LANDEZO.net.EditDBEntry)()
+        edit.txtComment.Text = "Live"
+        edit.btnOK.PerformClick()
+        Program.Click(main.btnDBPlayer_Edit)
+        edit = TranscodeTests.OpenForm(Of LANDEZO.net.EditDBEntry)()
+        Assert.Equal({"Three", "Live"}, {edit.txtTitle.Text, edit.txtComment.Text})
+        edit.Close()
+    End Sub
+
 End Class

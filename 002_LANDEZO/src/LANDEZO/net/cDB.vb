@@ -377,6 +377,7 @@ Public Class cDB
                     filData.Genre = Trim(table.Get("Genre").Value.ToString)
                     filData.Year = Trim(table.Get("Year").Value.ToString)
                     filData.Title = Trim(table.Get("Title").Value.ToString)
+                    filData.Comment = Trim(table.Get("Comment").Value.ToString)
                     filData.fileShort = Trim(table.Get("Fileshort").Value.ToString)
                     filData.Directory = Trim(table.Get("Directory").Value.ToString)
                     ' Rating, LastPlayed and PlayCount are read as text and converted implicitly
