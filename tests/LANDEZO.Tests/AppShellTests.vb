@@ -76,20 +76,24 @@ Public Class AppShellTests
         Assert.Equal(Drawing.Color.FromArgb(191, 219, 255), main.RibbonControl1.BackColor)
     End Sub
 
-    ' Closing the window keeps its place and the list's column widths when the layout options are on;
-    ' the next start puts them back.
+    ' Closing the window keeps its place, the list's column widths and the library's splitters when the
+    ' layout options are on; the next start puts them back.
     <Fact>
     Public Sub ClosingKeepsTheLayoutForTheNextStart()
-        SettingsTests.Keeping("SavePositionOnExit", Sub()
+        SettingsTests.Keeping("SavePositionOnExit SaveDBPlayerLayout", Sub()
             My.MySettings.Default.SavePositionOnExit = True
+            My.MySettings.Default.SaveDBPlayerLayout = True
             Dim main = Program.MainForm()
             main.SetBounds(40, 30, 900, 700)
             main.lView.Columns(0).Width = 123
+            main.conatinerDBPlayer.SplitterDistance = main.conatinerDBPlayer.Width \ 2
+            main.containerDBListsAlbum.SplitterDistance = main.containerDBListsAlbum.Width \ 4
             main.Close()
             My.MySettings.Default.Reload() ' what the next start reads from disk
             main = Program.MainForm()
             Assert.Equal(New Drawing.Rectangle(40, 30, 900, 700), main.Bounds)
             Assert.Equal(123, main.lView.Columns(0).Width)
+            Assert.Equal({50.0, 25.0}, {Math.Round(main.conatinerDBPlayer.SplitterDistance / main.conatinerDBPlayer.Width * 100), Math.Round(main.containerDBListsAlbum.SplitterDistance / main.containerDBListsAlbum.Width * 100)})
         End Sub)
     End Sub
 

@@ -526,6 +526,16 @@ Partial Public Class Main
             lView.Columns(3).Width = My.Settings.GridWidth4
             lView.Columns(4).Width = My.Settings.GridWidth5
         End If
+        ' The library's splitters at the percentages Main_FormClosing kept.
+        If My.Settings.SaveDBPlayerLayout Then
+            conatinerDBPlayer.SplitterDistance = conatinerDBPlayer.Width * My.Settings.ContainerDBPlayer / 100
+            containerDBFilelists.SplitterDistance = containerDBFilelists.Height * My.Settings.ContainerDBFileLists / 100
+            containerDBListsAlbum.SplitterDistance = containerDBListsAlbum.Width * My.Settings.ContainerDBLists_Album / 100
+            containerDBListsArtist.SplitterDistance = containerDBListsArtist.Width * My.Settings.ContainerDBLists_Artist / 100
+            containerDBListsGenre.SplitterDistance = containerDBListsGenre.Width * My.Settings.ContainerDBLists_Genre / 100
+            containerDBListsYear.SplitterDistance = containerDBListsYear.Width * My.Settings.ContainerDBLists_Year / 100
+            containerDBListsFav.SplitterDistance = containerDBListsFav.Width * My.Settings.ContainerDBLists_Fav / 100
+        End If
         BASS_SetConfig(BASS_CONFIG_CD_AUTOSPEED, My.Settings.Grabber_AutoSpeed)
         BASS_SetConfig(BASS_CONFIG_CD_RETRY, My.Settings.Grabber_Retry)
         BASS_SetConfig(BASS_CONFIG_CD_SKIPERROR, My.Settings.Grabber_SkipError)
