@@ -50,6 +50,12 @@ Public Class TagTests
         main.cmbComposer.Text = "Composer"
         main.cmbArtistURL.Text = "http://artist.example/"
         Assert.True(t.SaveExtendedTag())
+        ' A file without ID3v2 (FLAC, Ogg) is left as it is, and that is no failure.
+        For Each kind In {"flac fLaC", "ogg OggS"}
+            Dim other = Program.MakeAudio(Path.ChangeExtension(file, Split(kind)(0)))
+            Assert.True(New clsTag With {.InputFilename = other}.SaveExtendedTag())
+            Assert.Equal(Split(kind)(1), System.Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(other), 0, 4))
+        Next
 
         main.cmbComposer.Text = "<No Change>"
         main.cmbArtistURL.Text = "<No Change>"

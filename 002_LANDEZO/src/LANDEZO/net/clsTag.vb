@@ -121,7 +121,7 @@ Public Class clsTag
 
     ''' <summary>
     ''' Writes every extended field whose text is not "&lt;No Change&gt;" into the file's ID3v2 tag.
-    ''' True when nothing had to be written.
+    ''' True when nothing had to be written, or the file carries no ID3v2 tag (FLAC, Ogg).
     ''' </summary>
     Public Function SaveExtendedTag() As Boolean
         Dim changed As New List(Of KeyValuePair(Of ComboBox, String))
@@ -131,8 +131,8 @@ Public Class clsTag
         If changed.Count = 0 Then Return True
         Try
             Using f As File = File.Create(InputFilename)
-                Dim id3 As Id3v2.Tag = TryCast(f.GetTag(TagTypes.Id3v2, True), Id3v2.Tag)
-                If id3 Is Nothing Then Return False
+                Dim id3 As Id3v2.Tag = TryCast(f.GetTag(TagTypes.Id3v2, False), Id3v2.Tag)
+                If id3 Is Nothing Then Return True
                 For Each fld As KeyValuePair(Of ComboBox, String) In changed
                     SetFrame(id3, fld.Value, fld.Key.Text)
                 Next
