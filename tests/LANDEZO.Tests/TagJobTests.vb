@@ -71,8 +71,8 @@ Public Class TagJobTests
     <Fact>
     Public Sub SaveWritesTheChangedFieldsToEverySelectedFileAndCopyPasteCarriesATag()
         File.Delete(Path.Combine(Program.AppDir, "mycomments.lst"))
-        Dim main = OpenFolder({"a.mp3|-metadata title=One", "b.flac|-metadata title=Two"})
-        SelectRows(main, "a.mp3", "b.flac")
+        Dim main = OpenFolder({"a.mp3|-metadata title=One -metadata composer=Comp", "b.flac|-metadata title=Two", "c.mp3"})
+        SelectRows(main, "a.mp3", "b.flac", "c.mp3")
         Assert.Equal("<No Change>", main.cmbTitle.Text)
         main.cmbAlbum.Text = "Joint"
         main.cmbComment.Text = "shared, note"
@@ -81,6 +81,9 @@ Public Class TagJobTests
         Assert.Equal({"One", "Joint", "shared, note"}, {a.tSong, a.tAlbum, a.tComment})
         Assert.Equal({"Two", "Joint", "shared, note"}, {b.tSong, b.tAlbum, b.tComment})
         Assert.StartsWith("""shared, note""", File.ReadAllText(Path.Combine(Program.AppDir, "mycomments.lst")))
+        Assert.Equal("fLaC", System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(FileOf(main, "b.flac")), 0, 4))
+        SelectRows(main, "c.mp3")
+        Assert.Equal("<No Change>", main.cmbComposer.Text) ' a.mp3's extended fields stay in a.mp3
 
         SelectRows(main, "a.mp3")
         Program.Click(main.btnTag_Copy)

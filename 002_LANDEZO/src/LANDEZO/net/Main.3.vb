@@ -296,6 +296,7 @@ Partial Public Class Main
         cmbTrack.Text = "<No Change>"
         cmbComment.Text = "<No Change>"
         cmbGenre.Text = "<No Change>"
+        clsTag.ClearExtendedTag()
         lView.Select()
     End Sub
 

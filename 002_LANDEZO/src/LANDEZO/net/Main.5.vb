@@ -276,6 +276,7 @@ Partial Public Class Main
             cmbTrack.Text = "<No Change>"
             cmbComment.Text = "<No Change>"
             cmbGenre.Text = "<No Change>"
+            clsTag.ClearExtendedTag()
         End If
 
     End Sub

@@ -144,6 +144,13 @@ Public Class clsTag
         End Try
     End Function
 
+    ''' <summary>Sets every extended field of the tag page to "&lt;No Change&gt;", as for several files.</summary>
+    Public Shared Sub ClearExtendedTag()
+        For Each fld As ComboBox In ExtendedFields().Keys
+            fld.Text = "<No Change>"
+        Next
+    End Sub
+
     Private Shared Function NullIfEmpty(ByVal s As String) As String
         Return If(String.IsNullOrEmpty(s), Nothing, s)
     End Function
