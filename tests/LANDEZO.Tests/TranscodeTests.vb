@@ -34,7 +34,7 @@ Public Class TranscodeTests
         Dim src = NewFolder(), out = NewFolder()
         Program.MakeAudio(Path.Combine(src, "song.flac"), 1, "-metadata title=Opening -metadata artist=Band")
         main.lView.Items.Clear()
-        For Each fmt As String In {"mp3", "flac", "ogg", "wav"}
+        For Each fmt As String In {"mp3", "flac", "ogg", "wav", "tta"}
             main.LoadFileToList(Path.Combine(src, "song.flac"))
             Dim itm = main.lView.Items(main.lView.Items.Count - 1)
             itm.SubItems(3).Text = fmt
@@ -43,8 +43,8 @@ Public Class TranscodeTests
         main.SelectAll()
         Program.ClosingDialogs(Sub() Program.Click(main._tbbEncode))
 
-        Assert.Equal(4, main.pgFile.Value)
-        For Each fmt As String In {"MP3", "FLAC", "OGG", "WAV"} ' Suffix "Upper Chars - MP3"
+        Assert.Equal(5, main.pgFile.Value)
+        For Each fmt As String In {"MP3", "FLAC", "OGG", "WAV", "TTA"} ' Suffix "Upper Chars - MP3"
             Dim tag As New clsTag With {.InputFilename = Path.Combine(out, "song." & fmt)}
             Assert.True(tag.readTag(), fmt)
             Assert.Equal("Opening", tag.idTag.tSong)

@@ -45,7 +45,7 @@ Public Class clsTag
     ''' </summary>
     Public Function readTag() As Boolean
         Try
-            Using f As File = File.Create(InputFilename)
+            Using f As File = OpenFile()
                 Dim t As Tag = f.Tag
                 idTag.tSong = If(t.Title, "")
                 idTag.tArtist = If(t.FirstPerformer, "")
@@ -84,7 +84,7 @@ Public Class clsTag
     ''' <summary>Writes the seven idTag fields to InputFilename; an empty field is removed.</summary>
     Public Function saveTag() As Boolean
         Try
-            Using f As File = File.Create(InputFilename)
+            Using f As File = OpenFile()
                 Dim t As Tag = f.Tag
                 t.Title = NullIfEmpty(idTag.tSong)
                 t.Performers = If(String.IsNullOrEmpty(idTag.tArtist), New String() {}, New String() {idTag.tArtist})
@@ -107,7 +107,7 @@ Public Class clsTag
     ''' </summary>
     Public Sub ReadExtendedTag()
         Try
-            Using f As File = File.Create(InputFilename)
+            Using f As File = OpenFile()
                 Dim id3 As Id3v2.Tag = TryCast(f.GetTag(TagTypes.Id3v2, False), Id3v2.Tag)
                 If id3 Is Nothing Then Exit Sub
                 For Each fld As KeyValuePair(Of ComboBox, String) In ExtendedFields()
@@ -130,7 +130,7 @@ Public Class clsTag
         Next
         If changed.Count = 0 Then Return True
         Try
-            Using f As File = File.Create(InputFilename)
+            Using f As File = OpenFile()
                 Dim id3 As Id3v2.Tag = TryCast(f.GetTag(TagTypes.Id3v2, False), Id3v2.Tag)
                 If id3 Is Nothing Then Return True
                 For Each fld As KeyValuePair(Of ComboBox, String) In changed
@@ -150,6 +150,15 @@ Public Class clsTag
             fld.Text = "<No Change>"
         Next
     End Sub
+
+    ''' <summary>
+    ''' Opens InputFilename. TagLibSharp doesn't know TTA: a .tta is opened as a Monkey's Audio file
+    ''' whose audio header is not read, so its APEv2 tag at the end is read and written.
+    ''' </summary>
+    Private Function OpenFile() As File
+        If LCase(Right(InputFilename, 4)) = ".tta" Then Return File.Create(InputFilename, "taglib/ape", ReadStyle.None)
+        Return File.Create(InputFilename)
+    End Function
 
     Private Shared Function NullIfEmpty(ByVal s As String) As String
         Return If(String.IsNullOrEmpty(s), Nothing, s)
