@@ -56,7 +56,7 @@ Public Class LibraryTests
     End Function
 
     <Fact>
-    Public Sub FolderAddedToANewLibraryIsBrowsedByArtistAndAlbum()
+    Public Sub FolderAddedToANewLibraryIsBrowsedByArtistAndAlbumAndARecordDeleted()
         Dim main = NewLibrary()
         Assert.Equal({"Anna", "Ben"}, Texts(main.lvArtistlist))
         Assert.Equal({"Blue", "Red"}, Texts(main.lvAlbumlist))
@@ -64,6 +64,9 @@ Public Class LibraryTests
         Assert.Equal({"One", "Two"}, Texts(main.lvDBFiles, 1))
         main.tvPlayer.SelectedNode = main.tvPlayer.Nodes("tAlbum").Nodes("Red")
         Assert.Equal({"Three"}, Texts(main.lvDBFiles, 1))
+        main.lvDBFiles.Items(0).Selected = True
+        AnsweringOk(Sub() Program.Click(main.btnDBPlayer_DeleteRecord))
+        Assert.Equal({"Anna"}, Texts(main.lvArtistlist))
     End Sub
 
     <Fact>
