@@ -271,6 +271,7 @@ Partial Class Main
     ''' </summary>
     Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim appDir As String = My.Application.Info.DirectoryPath
+        My.Settings.AURun = False ' a new run: the auto-update has not looked yet (Exit's End skips the reset at closing)
         ' initPath's MkDir fails on folders that exist, so it runs while they are missing only.
         If Not System.IO.Directory.Exists(System.IO.Path.Combine(appDir, "Grabber")) Then initPath()
         System.IO.Directory.CreateDirectory(System.IO.Path.Combine(appDir, "tmp"))
