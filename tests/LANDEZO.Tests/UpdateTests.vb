@@ -33,9 +33,9 @@ Public Class UpdateTests
         SettingsTests.Keeping("RunAutoUpdate", Sub()
             My.MySettings.Default.RunAutoUpdate = True
             WithUpdateServer("0", Sub()
-                                      Program.MainForm().Close() ' the next start
-                                      Dim main = Program.MainForm()
-                                      main.Refresh() ' its first paint
+                                      Program.MainForm().Close()
+                                      My.MySettings.Default.AURun = True ' as a run left through Exit leaves it
+                                      Dim main = Program.MainForm() ' the next start
                                       Assert.Equal("0", File.ReadAllText(Path.Combine(Tmp, "gxau.cfg")))
                                       File.Delete(Path.Combine(Tmp, "gxau.cfg"))
                                       main.Refresh() ' once a run

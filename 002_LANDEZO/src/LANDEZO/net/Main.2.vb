@@ -54,9 +54,9 @@ Partial Public Class Main
     Friend WithEvents SubduedMoodToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MerryMoodToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
-    Private Sub Main_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+    Private Sub Main_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Paint, Me.Shown
         Dim AutoUpdate As New cAutoUpdate
-        ' The first paint after the start looks for an update when the setting asks; AURun keeps it to once a run.
+        ' The first paint or showing after the start looks for an update when the setting asks; AURun keeps it to once a run.
         If My.Settings.RunAutoUpdate And Not My.Settings.AURun Then My.Settings.AURun = True : AutoUpdate.RunAutoUpdate()
     End Sub
 
@@ -304,7 +304,7 @@ Partial Public Class Main
 
     ''' <summary>
     ''' End stops the process without raising FormClosing. Settings are saved here first, but the
-    ''' layout ratios and the AURun reset in Main_FormClosing are skipped on this path.
+    ''' layout ratios and the AURun reset in Main_FormClosing are skipped on this path (the next start clears AURun).
     ''' </summary>
     Private Sub _tbbExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _tbbExit.Click, btnStyle_Exit.Click, contextWindowExit.Click
         StopPlayer()
