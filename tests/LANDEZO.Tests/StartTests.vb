@@ -11,6 +11,7 @@ Public Class StartTests
             For Each folder In {"tmp", "Grabber", "outDir", "tempDir", "debugDir"}
                 Assert.True(Directory.Exists(Path.Combine(AppDir, folder)), folder)
             Next
+            Assert.All(Split("outDir inputDir tempDir debugDir LoadDirectory Grabber_Path RadioPath"), Sub(n) Assert.True(Directory.Exists(settings(n)), n & " " & settings(n)))
             Dim errors = main.lEventView.Items.Cast(Of System.Windows.Forms.ListViewItem)().Where(Function(i) i.Text.Contains("Exception"))
             Assert.False(errors.Any(), String.Join(vbLf, errors.Select(Function(i) i.Text)))
             Assert.NotEmpty(main.sysTree.Nodes)
