@@ -36,6 +36,7 @@ Public Class LanguageTests
             Assert.Equal("Englisch - English", props.cmbLanguage.Text)
             props.cmbLanguage.SelectedItem = "Deutsch - German"
             Assert.Equal("Datei", main.lView.Columns(0).Text)
+            Assert.Equal("Endungen", props.lvPlugins.Columns(2).Text) ' the last of its own texts
             Assert.Equal("Deutsch - German", My.MySettings.Default.Language)
         Finally
             props.cmbLanguage.SelectedItem = "Englisch - English"
@@ -95,15 +96,16 @@ Public Class LanguageTests
         Assert.False(File.Exists(saved))
         editor.cmbBaseLan.SelectedIndex = editor.cmbBaseLan.Items.Cast(Of Object)().ToList().FindIndex(Function(i) DirectCast(i, Control).Text = "Englisch - English")
         Assert.Equal("[Language]", editor.lvLanGrid.Items(0).Text) ' a marker, kept as it is
-        Assert.Equal("Select all files", editor.lvLanGrid.Items(15).SubItems(1).Text)
+        Assert.Equal("Select all files", editor.lvLanGrid.Items(16).SubItems(1).Text)
         editor.cmbLocalLan.SelectedItem = editor.cmbLocalLan.Items.Cast(Of Object)().First(Function(i) i.ToString().StartsWith("de-DE "))
         editor.Button1.PerformClick() ' the base texts as the start of the translation
-        editor.lvLanGrid.Items(15).Text = "Alle Dateien auswählen"
+        editor.lvLanGrid.Items(16).Text = "Alle Dateien auswählen"
         editor.btnSave.PerformClick()
-        Dim rows = File.ReadAllLines(saved).Where(Function(l) l <> "").ToArray()
-        Assert.Equal(editor.lvLanGrid.Items.Count, rows.Length)
         editor.Close()
-        Assert.Equal("Alle Dateien auswählen", rows(15))
+        main.LoadLanguage("Edit\" & Path.GetFileNameWithoutExtension(saved)) ' the saved file is a language
+        Dim tip = main._tbbSelectAll.Tooltip
+        main.LoadLanguage("Englisch - English")
+        Assert.Equal("Alle Dateien auswählen", tip)
     End Sub
 
 End Class

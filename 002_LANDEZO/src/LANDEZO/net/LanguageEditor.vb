@@ -208,9 +208,8 @@ Public Class LanguageEditor
         Dim strText As String = ""
 
         For Each li In lvLanGrid.Items
-            ' WriteLine adds its own line end after the vbLf, so a blank line follows every entry.
-            ' LoadBaseLan skips blank lines, so the file still reads back row for row.
-            writer.WriteLine(li.Text & vbLf)
+            ' One line per row, in the base file's order, so the file loads as a language read by line.
+            writer.WriteLine(li.Text)
         Next
 
         writer.Close()
