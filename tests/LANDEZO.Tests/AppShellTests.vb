@@ -55,6 +55,7 @@ Public Class AppShellTests
             Threading.Thread.Sleep(50)
         Loop
         Assert.EndsWith(Path.Combine("help", "LANDEZO.chm"), File.ReadAllText(asked).Trim())
+        Assert.True(File.Exists(File.ReadAllText(asked).Trim())) ' shipped beside the program
     End Sub
 
     <Fact>
