@@ -38,6 +38,10 @@ Public Class LanguageTests
             Assert.Equal("Datei", main.lView.Columns(0).Text)
             Assert.Equal("Endungen", props.lvPlugins.Columns(2).Text) ' the last of its own texts
             Assert.Equal("Deutsch - German", My.MySettings.Default.Language)
+            props.Close()
+            Program.Click(main._tbbSetting)
+            props = Application.OpenForms.OfType(Of Properties)().Single()
+            Assert.Equal("Endungen", props.lvPlugins.Columns(2).Text) ' the saved language, when the window opens
         Finally
             props.cmbLanguage.SelectedItem = "Englisch - English"
             props.Close()

@@ -17,6 +17,7 @@ Partial Class Properties
             cmbLanguage.Items.Add(IO.Path.GetFileNameWithoutExtension(lng))
         Next
         myLan1 = My.Settings.Language
+        LoadLanguage(myLan1)
         cmbLanguage.Text = My.Settings.Language
         chkNetRadio_LoadOnStart.Checked = My.Settings.NetRadio_LoadOnStart
         txtRadioPath.Text = My.Settings.RadioPath
