@@ -54,6 +54,43 @@ Partial Public Class Main
     Friend WithEvents SubduedMoodToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MerryMoodToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
+    ''' <summary>
+    ''' The start: working folders (and tmp\ for pictures and downloads), saved settings, language,
+    ''' visual plug-ins, encoder probes, the open-file filter, the folder tree, and the start folder,
+    ''' station list and library when their settings ask for them.
+    ''' </summary>
+    Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim appDir As String = My.Application.Info.DirectoryPath
+        ' initPath's MkDir fails on folders that exist, so it runs while they are missing only.
+        If Not System.IO.Directory.Exists(System.IO.Path.Combine(appDir, "Grabber")) Then initPath()
+        System.IO.Directory.CreateDirectory(System.IO.Path.Combine(appDir, "tmp"))
+        RunSettings()
+        LoadLanguage(My.Settings.Language)
+        LoadVisuals()
+        CheckWinAMP()
+        CheckNero()
+        CheckFAAC()
+        CheckNeroDigital()
+        Dim exts As String = ""
+        For i As Integer = 0 To fSettings.formatCount
+            exts &= "*." & fSettings.DeEncoder(i).Format & ";"
+        Next
+        strFilter = "Audio files|" & exts & "|All files|*.*"
+        FillRootTree(sysTree, False)
+        If My.Settings.LoadDirectoryOnStartUp Then LoadStartUpDirectory()
+        If My.Settings.NetRadio_LoadOnStart Then
+            Dim radio As New cRadioList
+            radio.LoadRadioList()
+            btnRadioSave.Enabled = True
+        End If
+        If My.Settings.DB_LoadAtStartup Then
+            Dim db As New cDB
+            db.ReloadDB()
+        End If
+        ' The list index is the device number BASS_Init takes: 0 is no sound, 1 the first device.
+        cmbAudioDevice.Items.AddRange(New Object() {"No sound", "Default device"})
+    End Sub
+
     Private Sub Main_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         Dim AutoUpdate As New cAutoUpdate
         ' The first paint after the start looks for an update when the setting asks; AURun keeps it to once a run.

@@ -65,6 +65,16 @@ Partial Public Class Main
 
     Public Sub New()
         InitializeComponent()
+        ' The language menu: one entry per language file, each calling _tbbLanguage_Click.
+        Dim lngDir As String = System.IO.Path.Combine(My.Application.Info.DirectoryPath, "Languages")
+        If System.IO.Directory.Exists(lngDir) Then
+            For Each lng As String In System.IO.Directory.GetFiles(lngDir, "*.lng")
+                Dim item As New DevComponents.DotNetBar.ButtonItem()
+                item.Text = System.IO.Path.GetFileNameWithoutExtension(lng)
+                AddHandler item.Click, AddressOf Me._tbbLanguage_Click
+                Me._tbbLanguage.SubItems.Add(item)
+            Next
+        End If
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _
