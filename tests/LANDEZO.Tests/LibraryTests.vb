@@ -58,7 +58,7 @@ Public Class LibraryTests
     <Fact>
     Public Sub FolderAddedToANewLibraryIsBrowsedByArtistAndAlbum()
         Dim main = NewLibrary()
-        Assert.Equal({"Anna", "Ben"}, Texts(main.lvArtistlist))
+        Assert.Equal({"Anna", "Ben"}, main.lvArtistlist.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text)) ' in the list's own order
         Assert.Equal({"Blue", "Red"}, Texts(main.lvAlbumlist))
         Pick(main.lvArtistlist, "Anna")
         Assert.Equal({"One", "Two"}, Texts(main.lvDBFiles, 1))

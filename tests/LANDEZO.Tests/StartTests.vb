@@ -19,6 +19,7 @@ Public Class StartTests
             Assert.Equal(4, main.tvRadio.Nodes.Count)
             Assert.NotEmpty(main.cmbAudioDevice.Items)
             Assert.Equal("16000", main.EQ10.Tag)
+            Assert.False(main.btnTag_Paste.Enabled) ' enabled by Copy only
         Finally
             main.Close()
         End Try

@@ -1177,6 +1177,7 @@ Partial Class Main
         '
         'btnTag_Paste
         '
+        Me.btnTag_Paste.Enabled = False
         Me.btnTag_Paste.Name = "btnTag_Paste"
         Me.btnTag_Paste.Text = "Paste"
         '
@@ -2673,6 +2674,7 @@ Partial Class Main
         Me.lvAlbumlist.HideSelection = False
         Me.lvAlbumlist.Name = "lvAlbumlist"
         Me.lvAlbumlist.Size = New System.Drawing.Size(1876, 2000)
+        Me.lvAlbumlist.Sorting = System.Windows.Forms.SortOrder.Ascending
         Me.lvAlbumlist.View = System.Windows.Forms.View.Details
         '
         'col_Album
@@ -2718,6 +2720,7 @@ Partial Class Main
         Me.lvArtistlist.HideSelection = False
         Me.lvArtistlist.Name = "lvArtistlist"
         Me.lvArtistlist.Size = New System.Drawing.Size(1876, 2000)
+        Me.lvArtistlist.Sorting = System.Windows.Forms.SortOrder.Ascending
         Me.lvArtistlist.View = System.Windows.Forms.View.Details
         '
         'ColumnHeader28
@@ -2763,6 +2766,7 @@ Partial Class Main
         Me.lvGenrelist.HideSelection = False
         Me.lvGenrelist.Name = "lvGenrelist"
         Me.lvGenrelist.Size = New System.Drawing.Size(1876, 2000)
+        Me.lvGenrelist.Sorting = System.Windows.Forms.SortOrder.Ascending
         Me.lvGenrelist.View = System.Windows.Forms.View.Details
         '
         'ColumnHeader29
@@ -2808,6 +2812,7 @@ Partial Class Main
         Me.lvYearlist.HideSelection = False
         Me.lvYearlist.Name = "lvYearlist"
         Me.lvYearlist.Size = New System.Drawing.Size(1876, 2000)
+        Me.lvYearlist.Sorting = System.Windows.Forms.SortOrder.Ascending
         Me.lvYearlist.View = System.Windows.Forms.View.Details
         '
         'ColumnHeader30
