@@ -189,6 +189,8 @@ Public Class PlayerTests
             Program.Click(main._tbbStop)
         End Try
         Assert.Equal(1, My.MySettings.Default.AudioDevice)
+        main.Close()
+        Assert.Equal(1, Program.MainForm().cmbAudioDevice.SelectedIndex) ' a restart shows the saved device
     End Sub
 
     <Theory>

@@ -89,6 +89,7 @@ Partial Public Class Main
         End If
         ' The list index is the device number BASS_Init takes: 0 is no sound, 1 the first device.
         cmbAudioDevice.Items.AddRange(New Object() {"No sound", "Default device"})
+        cmbAudioDevice.SelectedIndex = My.Settings.AudioDevice
     End Sub
 
     Private Sub Main_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
