@@ -59,14 +59,17 @@ Namespace DevComponents.DotNetBar
             BaseItem.AddViews(strip.Items, items, False)
         End Sub
 
-        ''' <summary>Marks a tab as chosen or not and shows or hides its page inside the host.</summary>
+        ''' <summary>
+        ''' Marks a tab as chosen or not and brings its page to the front of the host. The other pages stay
+        ''' laid out behind it, so their controls keep the size they show at (the program reads them while hidden).
+        ''' </summary>
         Friend Sub ShowPage(host As Control, item As BaseItem, page As Control, show As Boolean)
             item._checked = show
             item.SyncAll()
             If page Is Nothing Then Return
             If page.Parent IsNot host Then host.Controls.Add(page)
             page.Dock = DockStyle.Fill
-            page.Visible = show
+            page.Visible = True
             If show Then page.BringToFront()
         End Sub
     End Module

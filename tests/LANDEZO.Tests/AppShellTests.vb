@@ -89,12 +89,15 @@ Public Class AppShellTests
             main.lView.Columns(0).Width = 123
             main.conatinerDBPlayer.SplitterDistance = main.conatinerDBPlayer.Width \ 2
             main.containerDBListsAlbum.SplitterDistance = main.containerDBListsAlbum.Width \ 4
+            Program.Click(main.tab_Artistlist)
+            main.containerDBListsArtist.SplitterDistance = main.containerDBListsArtist.Width \ 3
             main.Close()
             My.MySettings.Default.Reload() ' what the next start reads from disk
             main = Program.MainForm()
             Assert.Equal(New Drawing.Rectangle(40, 30, 900, 700), main.Bounds)
             Assert.Equal(123, main.lView.Columns(0).Width)
-            Assert.Equal({50.0, 25.0}, {Math.Round(main.conatinerDBPlayer.SplitterDistance / main.conatinerDBPlayer.Width * 100), Math.Round(main.containerDBListsAlbum.SplitterDistance / main.containerDBListsAlbum.Width * 100)})
+            Program.Click(main.tab_Artistlist)
+            Assert.Equal({50.0, 25.0, 33.0}, {Math.Round(main.conatinerDBPlayer.SplitterDistance / main.conatinerDBPlayer.Width * 100), Math.Round(main.containerDBListsAlbum.SplitterDistance / main.containerDBListsAlbum.Width * 100), Math.Round(main.containerDBListsArtist.SplitterDistance / main.containerDBListsArtist.Width * 100)})
         End Sub)
     End Sub
 

@@ -132,15 +132,14 @@ Partial Public Class Main
     Private Sub Main_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If My.Settings.SaveDBPlayerLayout Then
             ' Splitter positions are stored as percentages of the container size. For example, a
-            ' splitter 300 pixels into a 1200-pixel container stores 25. The splitter distance is
-            ' taken, since a panel on a page Mono has not shown yet measures 0.
-            My.Settings.ContainerDBPlayer = conatinerDBPlayer.SplitterDistance / conatinerDBPlayer.Width * 100
-            My.Settings.ContainerDBFileLists = containerDBFilelists.SplitterDistance / containerDBFilelists.Height * 100
-            My.Settings.ContainerDBLists_Album = containerDBListsAlbum.SplitterDistance / containerDBListsAlbum.Width * 100
-            My.Settings.ContainerDBLists_Artist = containerDBListsArtist.SplitterDistance / containerDBListsArtist.Width * 100
-            My.Settings.ContainerDBLists_Genre = containerDBListsGenre.SplitterDistance / containerDBListsGenre.Width * 100
-            My.Settings.ContainerDBLists_Year = containerDBListsYear.SplitterDistance / containerDBListsYear.Width * 100
-            My.Settings.ContainerDBLists_Fav = containerDBListsFav.SplitterDistance / containerDBListsFav.Width * 100
+            ' 300-pixel panel in a 1200-pixel container stores 25.
+            My.Settings.ContainerDBPlayer = conatinerDBPlayer.Panel1.Width / conatinerDBPlayer.Width * 100
+            My.Settings.ContainerDBFileLists = containerDBFilelists.Panel1.Height / containerDBFilelists.Height * 100
+            My.Settings.ContainerDBLists_Album = containerDBListsAlbum.Panel1.Width / containerDBListsAlbum.Width * 100
+            My.Settings.ContainerDBLists_Artist = containerDBListsArtist.Panel1.Width / containerDBListsArtist.Width * 100
+            My.Settings.ContainerDBLists_Genre = containerDBListsGenre.Panel1.Width / containerDBListsGenre.Width * 100
+            My.Settings.ContainerDBLists_Year = containerDBListsYear.Panel1.Width / containerDBListsYear.Width * 100
+            My.Settings.ContainerDBLists_Fav = containerDBListsFav.Panel1.Width / containerDBListsFav.Width * 100
 
         End If
         ' AURun is cleared before Save so that False is what gets persisted.
