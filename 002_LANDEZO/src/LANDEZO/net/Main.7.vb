@@ -848,10 +848,15 @@ Bam:    Me.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
 
     Private Sub tvRadio_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tvRadio.DoubleClick
-        ' A value node lists the stations whose field, named by its branch, has that value.
+        ' A value node lists the stations whose field, named by its branch, has that value; the
+        ' "_vStatus" branch holds the ratings.
         If tvRadio.SelectedNode Is Nothing OrElse tvRadio.SelectedNode.Parent Is Nothing Then Exit Sub
+        Dim strSelection As String = "Rating"
+        If tvRadio.SelectedNode.Parent.Name = "_vGenre" Then strSelection = "Genre"
+        If tvRadio.SelectedNode.Parent.Name = "_vBitrate" Then strSelection = "Bitrate"
+        If tvRadio.SelectedNode.Parent.Name = "_vType" Then strSelection = "Type"
         Dim cRadio As New cRadioList
-        cRadio.LoadSelected(tvRadio.SelectedNode.Text, Replace(Mid(tvRadio.SelectedNode.Parent.Name, 3), "Status", "Rating"))
+        cRadio.LoadSelected(tvRadio.SelectedNode.Text, strSelection)
     End Sub
 
 #End Region

@@ -879,11 +879,15 @@ Partial Public Class Main
 
 #Region " Treeview1 "
     Private Sub tvPlayer_AfterSelect(sender As Object, e As System.Windows.Forms.TreeViewEventArgs) Handles tvPlayer.AfterSelect
-        ' A value node lists its files; the branch key names the field, e.g. "tAlbum" gives "Album",
-        ' and the "tFav" branch holds the ratings.
+        ' A value node lists its files; its branch names the field, and the "tFav" branch holds the ratings.
         If e.Node.Parent Is Nothing Then Exit Sub
+        Dim strType As String = "Rating"
+        If e.Node.Parent.Name = "tAlbum" Then strType = "Album"
+        If e.Node.Parent.Name = "tArtist" Then strType = "Artist"
+        If e.Node.Parent.Name = "tGenre" Then strType = "Genre"
+        If e.Node.Parent.Name = "tYear" Then strType = "Year"
         Dim objDB As New cDB
-        SetEvent(objDB.FindFilterData(e.Node.Text, Replace(Mid(e.Node.Parent.Name, 2), "Fav", "Rating")), 1)
+        SetEvent(objDB.FindFilterData(e.Node.Text, strType), 1)
     End Sub
     Private Sub lvAlbumlist_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvAlbumlist.SelectedIndexChanged, lvArtistlist.SelectedIndexChanged, lvGenrelist.SelectedIndexChanged, lvYearlist.SelectedIndexChanged, lvFavoriteslist.SelectedIndexChanged
         Dim lv As ListView = sender
