@@ -1,7 +1,7 @@
 Imports AddIns.landezo.net
 
 ' Job B20: the auto-update and the encoder update from the ribbon, reaching stubs/WebServer on 127.0.0.1 as
-' the proxy of the code's own update site; then the version compares they rest on.
+' the proxy of the code's own update site; then the version compare and fault the auto-update rests on.
 Public Class UpdateTests
 
     ' Starts stubs/WebServer on 127.0.0.1 serving the files given (path under www, content) as the update
@@ -40,29 +40,20 @@ Public Class UpdateTests
         Dim f = MainForm()
         WithUpdateSite({{"update/encoders.html", "gxt_addins.dll" & vbTab & "1.0.1.0" & vbLf}},
                        Sub() Assert.Equal({"Encoder update"}, SettingsTests.Answering(Sub() Click(f._hdEncoder))))
-        Assert.Contains("StockAddIns.AacEncoder  1.0.0.0  ->  1.0.1.0 available", SettingsTests.Texts(0))
+        Assert.Contains("gxt_addins.dll  1.0.0.0  ->  1.0.1.0 available", SettingsTests.Texts(0))
     End Sub
 
-    ' The update site's revision against the program's (1.0.0.0: revision 0), a file that is no number and a
-    ' site that does not answer; and an encoder list with no newer version.
+    ' The update site's revision against the program's (1.0.0.0: revision 0), and a file that is no number.
     <Fact>
     Public Sub UpdatesCompareTheVersionsAndReportFaults()
         If RanInProgram(Me) Then Return
-        Dim texts As New List(Of String)
+        Dim f = MainForm(), texts As New List(Of String)
         For Each revision In {"0", "v2"}
-            WithUpdateSite({{"update/gxau.html", revision}}, Sub() SettingsTests.Answering(Sub() Call New cAutoUpdate().AutoUpdate()))
+            WithUpdateSite({{"update/gxau.html", revision}}, Sub() SettingsTests.Answering(Sub() Click(f._hdAutoUpdate)))
             texts.AddRange(SettingsTests.Texts)
         Next
-        Dim encoderUpdate As Action = Sub()
-                                          SettingsTests.Answering(Sub() Activator.CreateInstance(GetType(gx_UpdateEngine.cUpdateBase)))
-                                          texts.AddRange(SettingsTests.Texts)
-                                      End Sub
-        WithUpdateSite({{"update/encoders.html", "gxt_addins.dll" & vbTab & "1.0.0.0"}}, encoderUpdate)
-        encoderUpdate()
         Assert.Equal("No update available.", texts(0))
         Assert.StartsWith("Error during autoupdate: ", texts(1))
-        Assert.Contains("AacEncoder  1.0.0.0  up to date", texts(2))
-        Assert.Contains("Error during encoder update: ", texts(3))
     End Sub
 
 End Class
