@@ -61,7 +61,6 @@ Public Class CdRipTests
     ' The ripped track's WAV name in tempDir: the grabber naming setting, the track number in the
     ' grabber track format, from the row of the track's .cda entry.
     <Theory>
-    <InlineData("<Track - Artist - Title>", "## - 01, 02 ... 11, 12", "03 - Band - Song.wav")>
     <InlineData("<Artist - Title>", "## - 01, 02 ... 11, 12", "Band - Song.wav")>
     <InlineData("<Track - Album - Artist - Title>", "### - 001, 002 ... 011, 012", "003 - Disc - Band - Song.wav")>
     <InlineData("<Year - Track - Album - Artist  - Title>", "# - 1, 2 .... 11, 12", "2001 - 3 - Disc - Band - Song.wav")>

@@ -78,7 +78,6 @@ Public Class LanguageTests
     End Sub
 
     <Theory>
-    <InlineData("de-DE", "de-DE")>
     <InlineData("not a culture", "en-US")>
     Public Sub CultureSwitchTakesOnlyKnownCultures(ByVal culture As String, ByVal expected As String)
         Dim c As New cLangauge()

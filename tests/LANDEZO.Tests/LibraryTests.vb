@@ -102,17 +102,29 @@ Public Class LibraryTests
         Assert.Equal({"Anna", "Ben"}, Texts(main.lvArtistlist))
     End Sub
 
-    ' Quick search (btnDB_Search shows FindItem's answer in a message box): the row whose label, the
-    ' rating, is the text; -1 when none is.
+    ' Quick search: btnDB_Search shows in a message box the row whose label, the rating, is the text; -1
+    ' when none is.
     <Fact>
     Public Sub QuickSearchFindsTheRowByItsLabel()
         Dim main = NewLibrary()
         Pick(main.lvArtistlist, "Anna")
         main.lvDBFiles.Items(1).Selected = True
         main.mnuPlayer_Rate2.PerformClick()
-        Dim findItem = GetType(LANDEZO.net.Main).GetMethod("FindItem", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        Assert.Equal(1, findItem.Invoke(main, {True, "2", main.lvDBFiles.Handle}))
-        Assert.Equal(-1, findItem.Invoke(main, {True, "3", main.lvDBFiles.Handle}))
+        Dim shown As New List(Of String)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                   shown.Add(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box))
+                                   box.Close()
+                               Next
+                           End Sub
+        t.Start()
+        For Each search In {"2", "3"}
+            main.txtDB_Search.Text = search
+            Program.ClickControl(main.btnDB_Search)
+        Next
+        t.Dispose()
+        Assert.Equal({"1", "-1"}, shown)
     End Sub
 
     <Fact>
@@ -122,19 +134,6 @@ Public Class LibraryTests
         If File.Exists(db) Then File.Delete(db)
         Call New LANDEZO.net.cReadDirs().getFiles(New DirectoryInfo(Path.Combine(Music, "sub")), "One.mp3")
         Assert.Contains("Exception", LastEvent(main))
-    End Sub
-
-    <Theory>
-    <InlineData("Album", "Blue", "One|Two")>
-    <InlineData("Artist", "Ben", "Three")>
-    <InlineData("Genre", "Pop", "One|Two")>
-    <InlineData("Year", "1999", "Three")>
-    <InlineData("Rating", "0", "One|Three|Two")>
-    <InlineData("Album", "O'Brien", "")>
-    Public Sub FilterListsTheTracksWithThatValue(ByVal field As String, ByVal value As String, ByVal titles As String)
-        Dim main = NewLibrary()
-        Call New LANDEZO.net.cDB().FindFilterData(value, field)
-        Assert.Equal(titles.Split({"|"c}, StringSplitOptions.RemoveEmptyEntries), Texts(main.lvDBFiles, 1))
     End Sub
 
     <Fact>

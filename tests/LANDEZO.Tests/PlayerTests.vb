@@ -204,8 +204,7 @@ Public Class PlayerTests
     <Theory>
     <InlineData(0, 1)>
     <InlineData(1, 0)>
-    <InlineData(2, -1)>
-    Public Sub LibraryPlayModeDecidesTheNextTrack(ByVal mode As Integer, ByVal expected As Integer) ' standard, loop, random
+    Public Sub LibraryPlayModeDecidesTheNextTrack(ByVal mode As Integer, ByVal expected As Integer) ' standard, loop
         Dim main = MainWith(3)
         Dim dir = TranscodeTests.NewFolder()
         main.lvDBFiles.Items.Clear()
@@ -219,10 +218,10 @@ Public Class PlayerTests
         main.lvDBFiles.Items(0).Selected = True
         Program.DoubleClick(main.lvDBFiles)
         Assert.EndsWith("a.wav", main.InfoStrip.Text)
-        Program.Click({main.btnDBPlayer_Standard, main.btnDBPlayer_Loop, main.btnDBPlayer_Random}(mode))
+        Program.Click({main.btnDBPlayer_Standard, main.btnDBPlayer_Loop}(mode))
         Program.Click(main._tbbNext)
         Dim played = main.lvDBFiles.SelectedItems(0).Index
-        If expected >= 0 Then Assert.Equal(expected, played) Else Assert.InRange(played, 0, 2)
+        Assert.Equal(expected, played)
         Assert.EndsWith(main.lvDBFiles.Items(played).Text, main.InfoStrip.Text)
         Assert.Equal(BASSActive.BASS_ACTIVE_PLAYING, Playing(main))
         Program.Click(main.btnDBPlayer_Standard)

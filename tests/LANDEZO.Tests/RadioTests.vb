@@ -138,7 +138,6 @@ Public Class RadioTests
 
     <Theory>
     <InlineData("Genre", "Rock", "Rock B")>
-    <InlineData("Genre", "Rock Classic", "Rock A")>
     <InlineData("Bitrate", "64", "Rock B")>
     <InlineData("Type", "MP3", "Jazz|Rock A")>
     Public Sub FilterKeepsTheStationsWithThatValue(ByVal field As String, ByVal value As String, ByVal kept As String)

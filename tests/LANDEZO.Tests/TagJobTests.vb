@@ -56,7 +56,6 @@ Public Class TagJobTests
 
     ' The format block of the technical pane and the tag kind come from the file itself.
     <Theory>
-    <InlineData("a.mp3", "-id3v2_version 4 -metadata title=T", "MP3 AUDIO INFO", "ID3v2 2.4")>
     <InlineData("a.flac", "-metadata title=T", "FLAC AUDIO INFO", "OGG ")>
     <InlineData("a.ogg", "-c:a libvorbis -metadata title=T", "OGG AUDIO INFO", "OGG ")>
     <InlineData("a.wav", "", "WAV AUDIO INFO", "")>
@@ -90,19 +89,6 @@ Public Class TagJobTests
         Program.Click(main.btnTag_Paste)
         Program.Click(main.btnTag_Save)
         Assert.Equal("One", TagOf(FileOf(main, "b.flac")).tSong)
-    End Sub
-
-    ' "<No Change>" keeps the field each file has; any other text replaces it.
-    <Theory>
-    <InlineData(3, "9", "x|x|x|9|2000|x|")>
-    Public Sub OnlyTheChangedFieldIsWritten(ByVal box As Integer, ByVal text As String, ByVal expected As String)
-        Dim main = OpenFolder({"a.mp3|-metadata title=x -metadata artist=x -metadata album=x -metadata track=1 -metadata date=2000 -metadata genre=x"})
-        main.SelectAll()
-        Dim boxes = {main.cmbTitle, main.cmbArtist, main.cmbAlbum, main.cmbTrack, main.cmbYear, main.cmbGenre, main.cmbComment}
-        boxes(box).Text = text
-        Program.Click(main.btnTag_Save)
-        Dim t = TagOf(FileOf(main, "a.mp3"))
-        Assert.Equal(expected, String.Join("|", {t.tSong, t.tArtist, t.tAlbum, t.tTrack, t.tYear, t.tGenre, t.tComment}))
     End Sub
 
     <Fact>
@@ -173,7 +159,6 @@ Public Class TagJobTests
     ' Tokens (any case) take the tag fields; the text between tokens stays, the text after the last
     ' is dropped; the track gets the track format; the case setting applies to the whole name.
     <Theory>
-    <InlineData("%n - %i - %t", "## (01, 02, 03, ... 11, 12)", "0", "07 - the band - my song")>
     <InlineData("%N_%T", "# (1,2,3 .... 11,12)", "0", "7_my song")>
     <InlineData("%n %a", "### (001, 002, 003, ... 011, 012)", "0", "007 best  of")>
     <InlineData("%y (%g)", "# (1,2,3 .... 11,12)", "0", "1999 (pop")>

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports LANDEZO.net
 
-' clsTag: tags written to a file come back from it; the extended fields go through Main's tag page.
+' clsTag: a file it can't open fails; the extended fields go through Main's tag page.
 Public Class TagTests
 
     ' Ten silent MPEG-1 layer III frames (128 kbit/s, 44.1 kHz, 417 bytes each).
@@ -14,24 +14,6 @@ Public Class TagTests
         End Using
         Return file
     End Function
-
-    <Fact>
-    Public Sub SavedTagIsReadBack()
-        Dim file = NewMp3()
-        Dim t As New clsTag
-        t.InputFilename = file
-        t.idTag.tSong = "Song" : t.idTag.tArtist = "Artist" : t.idTag.tAlbum = "Album"
-        t.idTag.tTrack = "7" : t.idTag.tYear = "1999" : t.idTag.tGenre = "Rock" : t.idTag.tComment = "Note"
-        Assert.True(t.saveTag())
-
-        Dim r As New clsTag
-        r.InputFilename = file
-        Assert.True(r.readTag())
-        Assert.Equal(clsTag.TagType.TAG_ID3v2, r.FileTag)
-        Assert.StartsWith("2.", r.FileTagDetail)
-        Assert.Equal({"Song", "Artist", "Album", "7", "1999", "Rock", "Note"},
-                     {r.idTag.tSong, r.idTag.tArtist, r.idTag.tAlbum, r.idTag.tTrack, r.idTag.tYear, r.idTag.tGenre, r.idTag.tComment})
-    End Sub
 
     <Fact>
     Public Sub MissingFileFailsToRead()

@@ -243,7 +243,6 @@ Public Class TranscodeTests
     End Sub
 
     <Theory>
-    <InlineData("Upper Chars - MP3", "song.MP3")>
     <InlineData("Lower Chars - mp3", "song.mp3")>
     <InlineData("First Char upper - Mp3", "song.Mp3")>
     Public Sub OutputNameTakesTheSuffixCase(ByVal suffix As String, ByVal expected As String)

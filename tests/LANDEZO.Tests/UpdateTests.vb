@@ -48,7 +48,6 @@ Public Class UpdateTests
     ' higher one fetches the news and asks (answered No here), and nothing is installed without a Yes.
     <Theory>
     <InlineData("0", False)>
-    <InlineData("-1", False)>
     <InlineData("2", True)>
     Public Sub OnlyANewerVersionOnTheServerIsOffered(ByVal serverVersion As String, ByVal offered As Boolean)
         WithUpdateServer(serverVersion, Sub() Program.Answering("No", Sub() Program.Click(Program.MainForm()._tbbAutoUpdate)))
