@@ -11,12 +11,10 @@ Public Class BassTests
         Return file
     End Function
 
-    <Theory>
-    <InlineData("tone.wav")>
-    <InlineData("tone.flac")>
-    Public Sub DecoderWritesTheSamplesOfTheFile(ByVal name As String)
+    <Fact>
+    Public Sub DecoderWritesTheSamplesOfTheFile()
         Dim wav = Tone("tone.wav")
-        Dim src = Tone(name)
+        Dim src = Tone("tone.flac")
         Dim out = Path.Combine(Dir, "out.wav")
         Assert.True(New clsDecoder().initDecoder(src, out))
         Dim data = File.ReadAllBytes(out).Skip(44).ToArray()

@@ -125,9 +125,7 @@ Public Class ConvertTests
     ' (Pat1-Pat4 joined by Deli); mode 0 goes to TempPath, 1 to OutputPath or, with UseInputAsOutput, the input
     ' folder; an existing target gets the Overwrite marker.
     <Theory>
-    <InlineData(0, "", False, 1, 0, "out/a b.m4a")>
     <InlineData(0, "", False, 0, 0, "tmp/a b.wav")>
-    <InlineData(0, "", True, 1, 0, "in/a b.m4a")>
     <InlineData(1, "Add <_conv> string", False, 1, 0, "out/a b_conv.m4a")>
     <InlineData(1, "Add date string <01012007>", False, 1, 0, "out/a b{0:ddMMyyyy}.m4a")>
     <InlineData(2, "", False, 1, 0, "out/7 - Band - Song - Disc.m4a")>

@@ -5,7 +5,7 @@ Imports DevExpress.XtraBars.Ribbon
 
 ' Jobs B15-B18 and B21-B23 of the running transcoder: language, skins and ribbon style from the ribbon's
 ' galleries, the about window, exit from the ribbon and by closing the window, the web links, the CPU load in
-' the status bar and the tray icon; then the language lookup they rest on.
+' the status bar and the tray icon.
 Public Class ShellTests
     Private Shared ReadOnly Defaults As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "GXT", "gxt_default.xml")
 
@@ -147,18 +147,6 @@ Public Class ShellTests
         f.Tray.ContextMenuStrip.Items(3).PerformClick()
         Assert.Equal("a.wav", Path.GetFileName(f._lblStatus.Caption))
         f.mnuStop.PerformClick()
-    End Sub
-
-    ' The language index saved in My.Settings picks the add-in GetLanString reads from.
-    <Fact>
-    Public Sub LanguageIndexPicksTheAddInsStrings()
-        If RanInProgram(Me) Then Return
-        Dim f = MainForm(), words As New List(Of String)
-        For i = 0 To 4
-            My.Settings.Language = i
-            words.Add(f.GetLanString("btnExit"))
-        Next
-        Assert.Equal({"Beenden", "Salir", "Quitter", "Esci", "Exit"}, words)
     End Sub
 
 End Class

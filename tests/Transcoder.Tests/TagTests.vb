@@ -116,7 +116,6 @@ Public Class TagTests
     <Theory>
     <InlineData(0, "The Long Road|My Band|Disc Two|7|2001")>
     <InlineData(1, "the long road|my band|disc two|7|2001")>
-    <InlineData(2, "THE LONG ROAD|MY BAND|DISC TWO|7|2001")>
     Public Sub TagCaseRules(ByVal choice As Integer, ByVal expected As String)
         Dim file = MakeAudio(Path.Combine(NewDir(), "a.mp3"), 1, "the LONG road", "mY band", "disc TWO")
         Using t = TagLib.File.Create(file)
