@@ -3805,7 +3805,7 @@ Partial Class Main
         Me.RibbonBar15.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.cmbAudioDevice})
         Me.RibbonBar15.Location = New System.Drawing.Point(325, 0)
         Me.RibbonBar15.Name = "RibbonBar15"
-        Me.RibbonBar15.Size = New System.Drawing.Size(28, 2000)
+        Me.RibbonBar15.Size = New System.Drawing.Size(140, 2000)
         Me.RibbonBar15.Text = "Audio device"
         '
         'cmbAudioDevice
