@@ -110,20 +110,12 @@ Public Class LibraryTests
         Pick(main.lvArtistlist, "Anna")
         main.lvDBFiles.Items(1).Selected = True
         main.mnuPlayer_Rate2.PerformClick()
-        Dim shown As New List(Of String)
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
-                                   shown.Add(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box))
-                                   box.Close()
-                               Next
-                           End Sub
-        t.Start()
-        For Each search In {"2", "3"}
-            main.txtDB_Search.Text = search
-            Program.ClickControl(main.btnDB_Search)
-        Next
-        t.Dispose()
+        Dim shown = Program.ClosingDialogs(Sub()
+                                                For Each search In {"2", "3"}
+                                                    main.txtDB_Search.Text = search
+                                                    Program.ClickControl(main.btnDB_Search)
+                                                Next
+                                            End Sub)
         Assert.Equal({"1", "-1"}, shown)
     End Sub
 

@@ -50,16 +50,25 @@ Public Module Program
         GetType(System.Windows.Forms.Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
     End Sub
 
-    ' Runs action and closes each modal window (message box) it opens, as the user's OK would.
-    Public Sub ClosingDialogs(ByVal action As Action)
+    ' Runs action and closes each modal window (message box) it opens, as the user's OK would; gives
+    ' the messages of the message boxes, in order.
+    Public Function ClosingDialogs(ByVal action As Action) As List(Of String)
+        Dim shown As New List(Of String)
         Dim t As New System.Windows.Forms.Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub() System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form)().Where(Function(f) f.Modal).ToList().ForEach(Sub(f) f.Close())
+        AddHandler t.Tick, Sub()
+                               For Each f In System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form)().Where(Function(w) w.Modal).ToList()
+                                   Dim msg = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                                   If msg IsNot Nothing Then shown.Add(CStr(msg.GetValue(f)))
+                                   f.Close()
+                               Next
+                           End Sub
         t.Start()
         Try
             action()
         Finally
             t.Dispose()
         End Try
-    End Sub
+        Return shown
+    End Function
 
 End Module
