@@ -18,6 +18,7 @@ Public Class LanguageTests
             Assert.Equal("Datei", main.lView.Columns(0).Text)
             Assert.Equal("Alle Dateien auswählen", main._tbbSelectAll.Tooltip)
             Assert.Equal("de-DE", CultureInfo.CurrentUICulture.Name)
+            Assert.Equal({"Hilfe", "Speichern", "Speichern && Beenden", "Schließen"}, EncoderCaptions(main))
             My.MySettings.Default.Reload()
             Assert.Equal("Deutsch - German", My.MySettings.Default.Language)
         Finally
@@ -25,7 +26,17 @@ Public Class LanguageTests
         End Try
         Assert.Equal("File", main.lView.Columns(0).Text)
         Assert.Equal("en-US", CultureInfo.CurrentUICulture.Name)
+        Assert.Equal({"Help", "Save", "Save && Exit", "Close"}, EncoderCaptions(main))
     End Sub
+
+    ' The captions of the Encoder window that the ribbon opens.
+    Private Shared Function EncoderCaptions(ByVal main As Main) As String()
+        Program.Click(main._tbbEncoderSettings)
+        Dim enc = Application.OpenForms.OfType(Of Encoder)().Single()
+        Dim captions = {enc.btnHelp.Text, enc.btnSave.Text, enc.btnSaveExit.Text, enc.btnClose.Text}
+        enc.btnClose.PerformClick()
+        Return captions
+    End Function
 
     <Fact>
     Public Sub SettingsDialogLanguageListSwitchesTheWindow()

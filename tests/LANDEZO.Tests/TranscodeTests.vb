@@ -334,13 +334,17 @@ Public Class TranscodeTests
         Dim main = Program.MainForm()
         Dim dir = NewFolder()
         Program.MakeAudio(Path.Combine(dir, "a.wav"))
-        Program.MakeAudio(Path.Combine(dir, "b.ogg"), 1, "-metadata title=Second")
+        Program.MakeAudio(Path.Combine(dir, "b.ogg"), 1, "-metadata title=Second -metadata artist=Band -metadata album=Record -metadata track=3 -metadata date=2001 -metadata genre=Rock")
         IO.File.WriteAllText(Path.Combine(dir, "notes.txt"), "x")
         main.lView.Items.Clear()
         ChoosingFiles(Path.Combine(dir, "b.ogg"), Sub() Program.Click(main._tbbAddFile))
         Assert.Equal({"b.ogg"}, Names(main))
         Assert.Equal({"b.ogg", dir, "ogg", My.MySettings.Default.StdFormat, My.MySettings.Default.outDir}, Row(main, "b.ogg").SubItems.Cast(Of ListViewItem.ListViewSubItem)().Take(5).Select(Function(x) x.Text))
-        Assert.Equal("Second", Row(main, "b.ogg").SubItems(8).Text)
+        Dim tags = Row(main, "b.ogg").SubItems.Cast(Of ListViewItem.ListViewSubItem)().Skip(8).Select(Function(x) x.Text).ToArray()
+        main.lView.Items.Clear()
+        main.LoadFileToList(Path.Combine(dir, "b.ogg")) ' as Add Directory adds it
+        Assert.Equal({"Second", "Band", "Record"}, tags.Take(3))
+        Assert.Equal(Row(main, "b.ogg").SubItems.Cast(Of ListViewItem.ListViewSubItem)().Skip(8).Select(Function(x) x.Text), tags)
     End Sub
 
 End Class

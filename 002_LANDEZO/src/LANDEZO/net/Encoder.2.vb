@@ -578,6 +578,7 @@ Partial Public Class Encoder
         LoadWMASettings()
         LoadALSSettings()
         LoadSettings()
+        LoadLanguage(My.Settings.Language)
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click

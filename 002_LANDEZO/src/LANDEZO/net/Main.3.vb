@@ -414,22 +414,26 @@ Partial Public Class Main
                     itm.SubItems.Add("")
                 End If
 
-                ' This path adds only two tag subitems, title and album, in columns 8 and 9. Items
-                ' added here have no columns 10 to 13.
+                ' Title, artist, album, track, year and genre in columns 8 to 13, as LoadFileToList fills them.
                 If My.Settings.View_Tag Then
                     Dim curTag As clsTag
                     curTag = New clsTag
                     curTag.InputFilename = fDlg.FileNames(i)
                     curTag.readTag()
                     itm.SubItems.Add(curTag.idTag.tSong)
+                    itm.SubItems.Add(curTag.idTag.tArtist)
                     itm.SubItems.Add(curTag.idTag.tAlbum)
-                    lView.Columns(8).Width = 60
-                    lView.Columns(9).Width = 60
+                    itm.SubItems.Add(curTag.idTag.tTrack)
+                    itm.SubItems.Add(curTag.idTag.tYear)
+                    itm.SubItems.Add(curTag.idTag.tGenre)
+                    For c As Integer = 8 To 13
+                        lView.Columns(c).Width = 60
+                    Next
                 Else
-                    itm.SubItems.Add("")
-                    itm.SubItems.Add("")
-                    lView.Columns(8).Width = 0
-                    lView.Columns(9).Width = 0
+                    For c As Integer = 8 To 13
+                        itm.SubItems.Add("")
+                        lView.Columns(c).Width = 0
+                    Next
                 End If
 
             Else
