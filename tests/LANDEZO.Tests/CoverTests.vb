@@ -1,26 +1,8 @@
-Imports System.Reflection
 Imports LANDEZO.net
 
 ' Jobs A18 (embedded cover: add from a file, step to the next, delete) and A19 (search cover art
 ' through the ECS stand-in against stubs/WebServer and embed the chosen one), from Main's tag page.
 Public Class CoverTests
-
-    ' Runs action and picks file in the file dialog dlg that it opens, as the user would.
-    Friend Shared Sub Picking(ByVal dlg As FileDialog, ByVal file As String, ByVal action As Action)
-        Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dlg)
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               If Not CType(field("fileNameComboBox"), Control).Visible Then Return
-                               CType(field("fileNameComboBox"), Control).Text = file
-                               CType(field("openSaveButton"), Button).PerformClick()
-                           End Sub
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Dispose()
-        End Try
-    End Sub
 
     Private Shared Function Picture(ByVal folder As String, ByVal name As String, ByVal size As Integer) As String
         Directory.CreateDirectory(folder)
@@ -36,10 +18,10 @@ Public Class CoverTests
         Dim pics = TranscodeTests.NewFolder()
         TagJobTests.SelectRows(main, "a.mp3", "b.mp3")
         main.cmbPictureType.SelectedIndex = 3
-        Picking(main.OpenFiles, Picture(pics, "front.jpg", 120), Sub() Program.Click(main.btnTag_AddPicture))
+        Program.ChoosingFiles(Picture(pics, "front.jpg", 120), Sub() Program.Click(main.btnTag_AddPicture))
         TagJobTests.SelectRows(main, "a.mp3")
         main.cmbPictureType.SelectedIndex = 4
-        Picking(main.OpenFiles, Picture(pics, "back.jpg", 60), Sub() Program.Click(main.btnTag_AddPicture))
+        Program.ChoosingFiles(Picture(pics, "back.jpg", 60), Sub() Program.Click(main.btnTag_AddPicture))
 
         TagJobTests.SelectRows(main, "a.mp3")
         ' The info pane finds the audio after the tag that now holds the covers.
@@ -62,28 +44,13 @@ Public Class CoverTests
         Assert.Null(main.picTag.Image)
     End Sub
 
-    ' Starts stubs/WebServer on 127.0.0.1 serving root, and sends the program's web requests through it.
-    Private Shared Sub WithSearchService(ByVal root As String, ByVal action As Action)
-        Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "WebServer", "bin", "Debug", "WebServer.exe")
-        Dim server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ 18091 """ & root & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim proxy = Net.WebRequest.DefaultWebProxy
-        Try
-            server.StandardOutput.ReadLine() ' it is listening
-            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:18091")
-            action()
-        Finally
-            Net.WebRequest.DefaultWebProxy = proxy
-            server.Kill()
-        End Try
-    End Sub
-
     <Fact>
     Public Sub SearchedCoverIsEmbeddedInTheSelectedFiles()
         Dim root = TranscodeTests.NewFolder()
         Picture(Path.Combine(root, "covers"), "The Band - The Album.jpg", 200)
         My.MySettings.Default.CoverSearch = 1
         Dim main = TagJobTests.OpenFolder({"a.mp3|-id3v2_version 3 -metadata artist=""The Band"" -metadata album=""The Album""", "b.ogg|-c:a libvorbis"})
-        WithSearchService(root, Sub()
+        Program.WithWebServer(root, 18091, Sub()
                                     TagJobTests.SelectRows(main)
                                     Program.Click(main.btnTag_SearchPicture)
                                     Assert.Empty(Application.OpenForms.OfType(Of picPreview)())
@@ -115,7 +82,7 @@ Public Class CoverTests
         Picture(Path.Combine(root, "covers"), "Band - Album.jpg", 50)
         My.MySettings.Default.CoverSearch = setting
         Dim main = TagJobTests.OpenFolder({"a.mp3|-id3v2_version 3 -metadata artist=Band -metadata album=Album -metadata title=Song"})
-        WithSearchService(root, Sub()
+        Program.WithWebServer(root, 18091, Sub()
                                     TagJobTests.SelectRows(main, "a.mp3")
                                     Program.Click(main.btnTag_SearchPicture)
                                 End Sub)

@@ -7,14 +7,7 @@ Public Class LibraryTests
 
     ' Runs action and answers each dialog it opens (the Yes/No questions, the file chooser) with OK.
     Private Shared Sub AnsweringOk(ByVal action As Action)
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList().ForEach(AddressOf PressOk)
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Dispose()
-        End Try
+        Program.WhileTicking(Sub() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList().ForEach(AddressOf PressOk), action)
     End Sub
 
     ' OK on a message box; Open on the file chooser, which keeps the FileName set before.

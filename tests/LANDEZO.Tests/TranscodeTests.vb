@@ -305,30 +305,6 @@ Public Class TranscodeTests
         End Try
     End Sub
 
-    ' Answers the open-file dialog the action shows as a user does: the names typed into its file name box, then Open.
-    Private Shared Sub ChoosingFiles(ByVal names As String, ByVal action As Action)
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               Dim dlg = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
-                               If dlg Is Nothing Then Return
-                               t.Stop()
-                               Dim all = New List(Of Control)
-                               Dim add As Action(Of Control) = Sub(c)
-                                                                   all.Add(c)
-                                                                   For Each child As Control In c.Controls : add(child) : Next
-                                                               End Sub
-                               add(dlg)
-                               all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = names
-                               all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-                           End Sub
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Dispose()
-        End Try
-    End Sub
-
     <Fact>
     Public Sub AddFileLoadsTheChosenFile()
         Dim main = Program.MainForm()
@@ -337,7 +313,7 @@ Public Class TranscodeTests
         Program.MakeAudio(Path.Combine(dir, "b.ogg"), 1, "-metadata title=Second -metadata artist=Band -metadata album=Record -metadata track=3 -metadata date=2001 -metadata genre=Rock")
         IO.File.WriteAllText(Path.Combine(dir, "notes.txt"), "x")
         main.lView.Items.Clear()
-        ChoosingFiles(Path.Combine(dir, "b.ogg"), Sub() Program.Click(main._tbbAddFile))
+        Program.ChoosingFiles(Path.Combine(dir, "b.ogg"), Sub() Program.Click(main._tbbAddFile))
         Assert.Equal({"b.ogg"}, Names(main))
         Assert.Equal({"b.ogg", dir, "ogg", My.MySettings.Default.StdFormat, My.MySettings.Default.outDir}, Row(main, "b.ogg").SubItems.Cast(Of ListViewItem.ListViewSubItem)().Take(5).Select(Function(x) x.Text))
         Dim tags = Row(main, "b.ogg").SubItems.Cast(Of ListViewItem.ListViewSubItem)().Skip(8).Select(Function(x) x.Text).ToArray()

@@ -15,17 +15,7 @@ Public Class UpdateTests
         For Each f In {"gxau.cfg", "update.cfg", "setup.exe"}
             File.Delete(Path.Combine(Tmp, f))
         Next
-        Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "WebServer", "bin", "Debug", "WebServer.exe")
-        Dim server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ 18093 """ & root & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim proxy = Net.WebRequest.DefaultWebProxy
-        Try
-            server.StandardOutput.ReadLine() ' it is listening
-            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:18093")
-            action()
-        Finally
-            Net.WebRequest.DefaultWebProxy = proxy
-            server.Kill()
-        End Try
+        Program.WithWebServer(root, 18093, action)
     End Sub
 
     <Fact>

@@ -58,7 +58,7 @@ Public Class ConvertTests
         Dim dir = NewDir(), f = Prepared(dir, "a.wav", "b.mp3")
         ' The output folder dialog starts at the saved folder; its OK keeps the folder shown.
         My.Settings.OutputPath = Directory.CreateDirectory(Path.Combine(dir, "out2")).FullName
-        Answering("OK", Sub() f._btnSelectOutputPath.PerformClick())
+        SettingsTests.Answering(Sub() f._btnSelectOutputPath.PerformClick(), "OK")
         Assert.Equal(Path.Combine(dir, "out2"), f.txtOutputPath.Text)
         f.chkUseSameFolder.Checked = True
         Assert.False(f._btnSelectOutputPath.Enabled)

@@ -56,18 +56,6 @@ Public Module Program
         GetType(System.Windows.Forms.Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    ' Runs action and answers each message box it opens with the button named answer ("Yes", "No", "OK").
-    Public Sub Answering(ByVal answer As String, ByVal action As Action)
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub() System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form)().Where(Function(w) w.Modal).SelectMany(Function(w) w.Controls.OfType(Of System.Windows.Forms.Button)()).Where(Function(b) b.Text.Replace("&", "") = answer).ToList().ForEach(Sub(b) b.PerformClick())
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Dispose()
-        End Try
-    End Sub
-
     ' Rows 0, 1, ... of the file list selected, the others not.
     Public Sub SelectOnly(ByVal f As main, ParamArray rows As Integer())
         f.gridFiles.GridControl.ClearSelection()

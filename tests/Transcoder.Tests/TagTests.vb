@@ -51,9 +51,9 @@ Public Class TagTests
         Assert.Equal("THE LONG ROAD|MY BAND|DISC||0", Tags(a))
 
         ' Track assist asks first; No leaves the files, Yes numbers them in list order.
-        Answering("No", Sub() f.btnTrackAssist.PerformClick())
+        SettingsTests.Answering(Sub() f.btnTrackAssist.PerformClick(), "No")
         Assert.Equal("0", Tags(b).Split("|"c)(4))
-        Answering("Yes", Sub() f.btnTrackAssist.PerformClick())
+        SettingsTests.Answering(Sub() f.btnTrackAssist.PerformClick(), "Yes")
         Assert.Equal({"1", "2"}, {Tags(a).Split("|"c)(4), Tags(b).Split("|"c)(4)})
     End Sub
 
