@@ -335,7 +335,7 @@ Partial Public Class Main
     Public Sub PlayNext()
         StopPlayer()
         If Me.dbPlayer = False Then
-            If lView.Items.Count = 0 Then StopPlayer() : Exit Sub
+            If lView.Items.Count = 0 Then Exit Sub
             ' The folder list wraps around: with 4 rows, index 3 goes back to 0.
             If currPlayTrack < lView.Items.Count - 1 Then
                 currPlayTrack = currPlayTrack + 1
@@ -386,7 +386,7 @@ Partial Public Class Main
     Public Sub PlayPrevious()
         StopPlayer()
         If Me.dbPlayer = False Then
-            If lView.Items.Count = 0 Then StopPlayer() : Exit Sub
+            If lView.Items.Count = 0 Then Exit Sub
             ' Going back from the first row wraps to the last row. Play order is not consulted
             ' here.
             If currPlayTrack > 0 Then
