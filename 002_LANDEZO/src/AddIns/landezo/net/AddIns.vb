@@ -5,9 +5,9 @@ Namespace AddIns.landezo.net
 Module globals
     Public Sub CheckPathAtStart()
         Try
-            ' Compares the first character of the version string with 5. End stops the whole
+            ' Compares the major part of the version string with 5. End stops the whole
             ' process at once.
-            If CType(Mid(My.Computer.Info.OSVersion.ToString, 1, 1), Integer) < 5 Then
+            If CType(My.Computer.Info.OSVersion.ToString.Split("."c)(0), Integer) < 5 Then
                 MsgBox("You need a minimum of Windows 2000 to run this application.", MsgBoxStyle.Critical, "Error")
                 End
             End If
