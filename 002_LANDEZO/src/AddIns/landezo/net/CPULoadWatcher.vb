@@ -45,6 +45,7 @@ Public Class CPULoadWatcher
         Thread.Sleep(mInterval)
       End While
 
+      PerfCounter.Dispose()
       mAbort = False
     End Sub
   End Class
