@@ -211,22 +211,19 @@ Public Class Settings
         sFolder.ShowNewFolderButton = True
         ' The dialog starts at the saved setting, not at the current text box value.
         sFolder.SelectedPath = My.Settings.OutputPath
-        sFolder.ShowDialog()
-        If sFolder.ToString.Length > 0 Then txtOutputPath.Text = sFolder.SelectedPath
+        If sFolder.ShowDialog() = System.Windows.Forms.DialogResult.OK Then txtOutputPath.Text = sFolder.SelectedPath
     End Sub
 
     Private Sub btnTempPath_Click(sender As Object, e As EventArgs) Handles btnTempPath.Click
         sFolder.ShowNewFolderButton = True
         sFolder.SelectedPath = My.Settings.TempPath
-        sFolder.ShowDialog()
-        If sFolder.ToString.Length > 0 Then txtTempPath.Text = sFolder.SelectedPath
+        If sFolder.ShowDialog() = System.Windows.Forms.DialogResult.OK Then txtTempPath.Text = sFolder.SelectedPath
     End Sub
 
     Private Sub btnInputPath_Click(sender As Object, e As EventArgs) Handles btnInputPath.Click
         sFolder.ShowNewFolderButton = True
         sFolder.SelectedPath = My.Settings.InputPath
-        sFolder.ShowDialog()
-        If sFolder.ToString.Length > 0 Then txtInputPath.Text = sFolder.SelectedPath
+        If sFolder.ShowDialog() = System.Windows.Forms.DialogResult.OK Then txtInputPath.Text = sFolder.SelectedPath
     End Sub
 
     ''' <summary>
