@@ -459,6 +459,7 @@ Public Class SpecialProgressBar
             translationMatrix.Translate(-0.5F, -0.5F)
             path.Transform(translationMatrix)
             graphics.DrawPath(borderPen, path)
+            translationMatrix.Dispose()
         End Using
 
         ' draw separators
@@ -493,6 +494,7 @@ Public Class SpecialProgressBar
             graphics.FillRectangle(hlBrush, New RectangleF(rect.X, rect.Y, rect.Width, rect.Height / 2.0F))
             graphics.ResetClip()
         End Using
+        path.Dispose()
 
 
         ' draw text
@@ -510,7 +512,9 @@ Public Class SpecialProgressBar
             ' Centered on the inner rectangle, using the measured size of the string in the
             ' control font.
             Dim stringRect As New RectangleF(rect.X + rect.Width / 2.0F - stringSize.Width / 2.0F, rect.Y + rect.Height / 2.0F - stringSize.Height / 2.0F, stringSize.Width, stringSize.Height)
-            graphics.DrawString(displayText, Me.Font, New SolidBrush(Me.ForeColor), stringRect)
+            Using textBrush As New SolidBrush(Me.ForeColor)
+                graphics.DrawString(displayText, Me.Font, textBrush, stringRect)
+            End Using
         End If
 
         MyBase.OnPaint(e)
