@@ -27,6 +27,7 @@ Public Class _Settings
         Try
             For Each ctrl As Control In Splitter.Panel2.Controls
                 Me.Splitter.Panel2.Controls.Remove(ctrl)
+                ctrl.Dispose()
             Next
         Catch ex As Exception
 
