@@ -75,7 +75,12 @@ Public Class _set_GUIPlugins
         rct = iGP.GetSettings()
         rct.Dock = DockStyle.Fill
         ' Clearing first leaves only the last chosen plugin's panel in ctlPanel.
+        Dim old(ctlPanel.Controls.Count - 1) As Control
+        ctlPanel.Controls.CopyTo(old, 0)
         ctlPanel.Controls.Clear()
+        For Each c As Control In old
+            If c IsNot rct Then c.Dispose()
+        Next
         ctlPanel.Controls.Add(rct)
 
 
