@@ -68,6 +68,7 @@ Public Class SettingsTests
         Dim paths = Page(Of _set_Path)(s, s.itemPath)
         Assert.Equal(dir, paths.txtOutputPath.Text)
         paths.txtTempPath.Text = Path.Combine(dir, "tmp")
+        Answering(Sub() paths.btnSelectTempPath.PerformClick(), "Cancel") ' leaves the typed folder
         paths.chkSaveLastUsed.Checked = True
         paths.btnSave.PerformClick()
 

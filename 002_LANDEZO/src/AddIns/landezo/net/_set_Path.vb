@@ -30,8 +30,7 @@ Public Class _set_Path
         ' The dialog opens at the saved folder, not at an unsaved choice still shown in the text
         ' box.
         sFolder.SelectedPath = My.Settings.OutputPath
-        sFolder.ShowDialog()
-        If Not sFolder.ToString.Length = 0 Then
+        If sFolder.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             txtOutputPath.Text = sFolder.SelectedPath
         End If
     End Sub
@@ -39,8 +38,7 @@ Public Class _set_Path
     Private Sub btnSelectInputPath_Click(sender As Object, e As EventArgs) Handles btnSelectInputPath.Click
         sFolder.ShowNewFolderButton = True
         sFolder.SelectedPath = My.Settings.InputPath
-        sFolder.ShowDialog()
-        If Not sFolder.ToString.Length = 0 Then
+        If sFolder.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             txtInputPath.Text = sFolder.SelectedPath
         End If
     End Sub
@@ -48,8 +46,7 @@ Public Class _set_Path
     Private Sub btnSelectTempPath_Click(sender As Object, e As EventArgs) Handles btnSelectTempPath.Click
         sFolder.ShowNewFolderButton = True
         sFolder.SelectedPath = My.Settings.TempPath
-        sFolder.ShowDialog()
-        If Not sFolder.ToString.Length = 0 Then
+        If sFolder.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             txtTempPath.Text = sFolder.SelectedPath
         End If
     End Sub
