@@ -185,6 +185,7 @@ Namespace AddIns.landezo.net
                     ' Wait is True with timeout -1, so this blocks until tag.exe exits, however
                     ' long that takes.
                     Shell(strCommand, AppWinStyle.Hide, True, -1)
+                    saveTag = True
                 Case Else
                     Dim oTagLib As TagLib.File
                     Dim oTagLibAPE As TagLib.Ape.File
@@ -322,9 +323,10 @@ Namespace AddIns.landezo.net
                                     oTagLib.Tag.Year = sTag.Year
                                     oTagLib.Save()
                                 Catch tlex As Exception
-                                    ' Errors for unlisted extensions are caught here and do not
-                                    ' reach the outer handler, so the method still returns True.
+                                    ' Errors for unlisted extensions are caught here and passed on
+                                    ' to the outer handler, so the method returns False.
                                     cerror = tlex
+                                    Throw
                                 End Try
                         End Select
 
@@ -354,7 +356,10 @@ Namespace AddIns.landezo.net
                 Dim bin As Byte() = (oTagLib.Tag.Pictures(0).Data.Data)
                 ' Only the first embedded picture is used. It is scaled to 195 by 195 whatever its
                 ' aspect ratio, so saving it back stores this small copy.
-                Dim i = System.Drawing.Image.FromStream(New MemoryStream(bin)).GetThumbnailImage(195, 195, Nothing, Nothing)
+                Dim i As System.Drawing.Image
+                Using full = System.Drawing.Image.FromStream(New MemoryStream(bin))
+                    i = full.GetThumbnailImage(195, 195, Nothing, Nothing)
+                End Using
                 iP = New SongPic
                 iP.i = i
                 ' The role is set to FrontCover whatever role the picture had in the file.
