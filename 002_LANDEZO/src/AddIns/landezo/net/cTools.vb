@@ -20,7 +20,7 @@ Namespace AddIns.landezo.net
             Dim bmp As Bitmap = New Bitmap(SystemInformation.VirtualScreen.Width, _
             SystemInformation.VirtualScreen.Height)
             Dim g As Graphics = Graphics.FromImage(bmp)
-            g.CopyFromScreen(0, 0, 0, 0, bmp.Size)
+            g.CopyFromScreen(SystemInformation.VirtualScreen.X, SystemInformation.VirtualScreen.Y, 0, 0, bmp.Size)
             g.Dispose()
             Return bmp
 
@@ -43,9 +43,9 @@ Namespace AddIns.landezo.net
             Dim FadeOutStepSize As Single = 5.0F
             Dim OpacityValue As Single = 100.0F
             Dim I As Byte
-            ' Ten steps of 5 take the opacity from 1.0 to 0.55, so the form stays visible. There
+            ' Twenty-one steps of 5 take the opacity from 1.0 down to 0.0. There
             ' is no delay, so the speed depends on Refresh.
-            For I = 0 To 9
+            For I = 0 To 20
                 'set the new opacity level 
                 FormToFadeOut.Opacity = CDbl(OpacityValue / 100.0F)
                 'do the screen refresh 
