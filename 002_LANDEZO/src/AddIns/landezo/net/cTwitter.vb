@@ -112,9 +112,9 @@ Namespace AddIns.landezo.net
 
             Dim tweet = New TwitterStatus()
             tweet = service.SendTweet(sendOptions)
+            sOut = tweet IsNot Nothing
 
-
-            Return True
+            Return sOut
         End Function
 
         ''' <summary>
