@@ -5,9 +5,9 @@ Public Class BassTests
     Private ReadOnly Dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "basstests-" & Guid.NewGuid().ToString("N"))).FullName
 
     ' A one-second 440 Hz stereo tone made by ffmpeg.
-    Private Function Tone(ByVal name As String) As String
+    Private Function Tone(ByVal name As String, Optional ByVal args As String = "") As String
         Dim file = Path.Combine(Dir, name)
-        Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("ffmpeg", "-nostdin -v quiet -y -f lavfi -i sine=frequency=440:duration=1:sample_rate=44100 -ac 2 """ & file & """") With {.UseShellExecute = False}).WaitForExit()
+        Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("ffmpeg", "-nostdin -v quiet -y -f lavfi -i sine=frequency=440:duration=1:sample_rate=44100 -ac 2 " & args & " """ & file & """") With {.UseShellExecute = False}).WaitForExit()
         Return file
     End Function
 
@@ -22,6 +22,9 @@ Public Class BassTests
         Dim original = File.ReadAllBytes(wav)
         Assert.Equal(original.Skip(original.Length - data.Length), data)
         Assert.True(data.Any(Function(b) b <> 0))
+        ' A Speex file is read to its end too.
+        Assert.True(New clsDecoder().initDecoder(Tone("tone.spx", "-ar 16000"), out))
+        Assert.InRange(New FileInfo(out).Length, 44 + 16000 * 4 * 0.9, 44 + 16000 * 4 * 1.1)
     End Sub
 
     <Fact>

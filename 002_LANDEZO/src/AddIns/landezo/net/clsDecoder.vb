@@ -22,7 +22,7 @@ Public Class clsDecoder
     End Function
     ''' <summary>
     ''' The argument is overwritten with OutputFileName, so the output path always comes from the
-    ''' instance. Returns True for every library return code.
+    ''' instance. Returns True only when the library reports success.
     ''' </summary>
     Public Function DecoderLPAC(ByVal strTempFile As String) As Boolean
 
@@ -30,7 +30,7 @@ Public Class clsDecoder
         On Error Resume Next
         Dim retVal As lpacDecoderReturn
         strTempFile = OutputFileName
-        retVal = lpacDecoderReturn.deSuccessfull
+        retVal = lpacDecoderReturn.deDecodingFailed
         retVal = modLPAC.DecodePacFile_dll(InputFileName, strTempFile)
         Select Case retVal
             Case lpacDecoderReturn.deCRCFaild
@@ -44,7 +44,7 @@ Public Class clsDecoder
             Case lpacDecoderReturn.deFileOpenFailed
 
         End Select
-        Return True
+        Return retVal = lpacDecoderReturn.deSuccessfull
     End Function
     Public Function DecoderSHN(ByVal strTempFile As String) As Boolean
         On Error GoTo 0
@@ -128,13 +128,13 @@ Public Class clsDecoder
             Case ".wma", ".wmv"
                 chan = Un4seen.Bass.AddOn.Wma.BassWma.BASS_WMA_StreamCreateFile(InputFileName, 0, 0, BASSFlag.BASS_STREAM_DECODE)
             Case ".spx"
-                chan = Un4seen.Bass.AddOn.Spx.BassSpx.BASS_SPX_StreamCreateFile(InputFileName, 0, 0, BASSFlag.BASS_DEFAULT)
+                chan = Un4seen.Bass.AddOn.Spx.BassSpx.BASS_SPX_StreamCreateFile(InputFileName, 0, 0, BASSFlag.BASS_STREAM_DECODE)
             Case ".cda"
                 chan = Un4seen.Bass.AddOn.Cd.BassCd.BASS_CD_StreamCreateFile(InputFileName, BASSFlag.BASS_STREAM_DECODE)
             ' External-tool formats write straight to tempFile and skip the BASS read/write loop.
-            ' Their result is not checked.
+            ' Only the .pac result is checked.
             Case ".pac"
-                DecoderLPAC(tempFile)
+                If Not DecoderLPAC(tempFile) Then GoTo err
                 GoTo skip
             Case ".shn"
                 DecoderSHN(tempFile)
@@ -184,8 +184,8 @@ err:
 
         Dim strCMD As String = My.Application.Info.DirectoryPath & "\Encoder\gxSpeechEnc.exe "
         strTempFile = OutputFileName
-        ' Paths go into one comma-separated argument without quotes.
-        strCMD = strCMD & "D,PCM," & InputFileName & "," & strTempFile & ",0,0,0,0,0)"
+        ' Paths go into one comma-separated argument, quoted as a whole.
+        strCMD = strCMD & """" & "D,PCM," & InputFileName & "," & strTempFile & ",0,0,0,0,0)" & """"
         Shell(strCMD, vbHide, True)
         Return True
     End Function
