@@ -56,7 +56,7 @@ Module modLPAC
 
         ' Any requested version is replaced by 6.
         If Version <> 6 Then Version = 6 ' constant
-        Dim Res As Long
+        Dim Res As Long = lpacEncoderReturn.enEncodingFailed
         Res = EncodeWaveFile_dll(strInputFile, strOutputFile, Version, CompMode, JointStereo, RA)
         EncodeLPAC = Res
     End Function
@@ -67,7 +67,7 @@ Module modLPAC
     Public Function DecoderLPAC(ByVal strInputFile As String, ByVal strOutputFile As String) As Long
         On Error Resume Next
 
-        Dim res As Long
+        Dim res As Long = lpacDecoderReturn.deDecodingFailed
         res = DecodePacFile_dll(strInputFile, strOutputFile)
         DecoderLPAC = res
     End Function
