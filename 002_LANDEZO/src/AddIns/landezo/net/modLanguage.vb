@@ -14,6 +14,7 @@ Module modLanguage
         Dim lineRead As String = ""
         Dim strarline() As String
         Dim objread As StreamReader = New StreamReader(fFile)
+        If objread Is Nothing Then Exit Sub
         ' The first five lines are skipped. The sixth must be "key=culture"; the text after "=" is
         ' applied as the culture.
         lineRead = objread.ReadLine
