@@ -117,15 +117,15 @@ Public Class nAbout
         ' fixed here.
         Dim cSetting As New XmlSettings.Settings(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\GXT\gxt_default.xml")
 
-        ' "#,###" has no zero digit, so a count of 0 shows as an empty label, while 1234567 shows
+        ' "#,##0" keeps a zero digit, so a count of 0 shows as "0", while 1234567 shows
         ' as "1,234,567".
-        _lblPlayedFiles.Text = Format(CLng(cSetting.GetValue("Info", "Played")), "#,###")
+        _lblPlayedFiles.Text = Format(CLng(cSetting.GetValue("Info", "Played")), "#,##0")
 
-        _lblBytesIn.Text = Format(CLng(cSetting.GetValue("Info", "BytesIn")), "#,###")
+        _lblBytesIn.Text = Format(CLng(cSetting.GetValue("Info", "BytesIn")), "#,##0")
 
-        _lblBytesOut.Text = Format(CLng(cSetting.GetValue("Info", "BytesOut")), "#,###")
+        _lblBytesOut.Text = Format(CLng(cSetting.GetValue("Info", "BytesOut")), "#,##0")
 
-        _lblTranscodedFiles.Text = Format(CLng(cSetting.GetValue("Info", "Files")), "#,###")
+        _lblTranscodedFiles.Text = Format(CLng(cSetting.GetValue("Info", "Files")), "#,##0")
 
     End Sub
 
