@@ -7,21 +7,22 @@ Namespace Un4seen.Bass.Misc
 
     Public Class WaveWriter
         Private ReadOnly Out As FileStream
-        Private ReadOnly Chans As Integer = 2
-        Private ReadOnly Freq As Integer = 44100
+        Private ReadOnly Chans As Integer
+        Private ReadOnly Freq As Integer
 
         Public Sub New(ByVal file As String, ByVal channel As Integer, ByVal rewrite As Boolean)
-            Me.New(file, channel, 0, 16, rewrite)
-        End Sub
-
-        Public Sub New(ByVal file As String, ByVal channel As Integer, ByVal bits As Integer, ByVal rewrite As Boolean)
-            Me.New(file, channel, 0, bits, rewrite)
+            Me.New(file, channel, 16, rewrite)
         End Sub
 
         ' The data written is the channel's 16-bit PCM, so the header takes the channel's rate and channels.
-        Public Sub New(ByVal file As String, ByVal channel As Integer, ByVal freq As Integer, ByVal bits As Integer, ByVal rewrite As Boolean)
+        Public Sub New(ByVal file As String, ByVal channel As Integer, ByVal bits As Integer, ByVal rewrite As Boolean)
+            Me.New(file, 2, 44100, bits, rewrite)
             Dim info As New BASS_CHANNELINFO
-            If Bass.BASS_ChannelGetInfo(channel, info) Then Me.Freq = info.freq : Chans = info.chans
+            If Bass.BASS_ChannelGetInfo(channel, info) Then Freq = info.freq : Chans = info.chans
+        End Sub
+
+        Public Sub New(ByVal file As String, ByVal chans As Integer, ByVal freq As Integer, ByVal bits As Integer, ByVal rewrite As Boolean)
+            Me.Chans = chans : Me.Freq = freq
             Out = New FileStream(file, FileMode.Create)
             Out.Write(New Byte(43) {}, 0, 44)
         End Sub

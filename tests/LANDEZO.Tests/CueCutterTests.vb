@@ -9,7 +9,7 @@ Public Class CueCutterTests
         TranscodeTests.CopyEncoders()
         Dim main = Program.MainForm()
         Dim dir = TranscodeTests.NewFolder(), out = TranscodeTests.NewFolder()
-        Program.MakeAudio(Path.Combine(dir, "Live Album.wav"), 4)
+        Program.MakeAudio(Path.Combine(dir, "Live Album.wav"), 4, "-ac 1 -ar 22050")
         IO.File.WriteAllText(Path.Combine(dir, "Live Album.cue"), "PERFORMER ""The Band""" & vbCrLf & "TITLE ""Live Album""" & vbCrLf &
             "FILE ""Live Album.wav"" WAVE" & vbCrLf & "  TRACK 01 AUDIO" & vbCrLf & "    TITLE ""Opening""" & vbCrLf & "    PERFORMER ""The Band""" & vbCrLf &
             "    INDEX 01 00:00:00" & vbCrLf & "  TRACK 02 AUDIO" & vbCrLf & "    TITLE ""Encore""" & vbCrLf & "    PERFORMER ""The Band""" & vbCrLf & "    INDEX 01 00:02:00" & vbCrLf)
@@ -28,7 +28,9 @@ Public Class CueCutterTests
         Dim tag As New clsTag With {.InputFilename = Path.Combine(out, "02 - The Band - Encore.MP3")}
         Assert.True(tag.readTag())
         Assert.Equal({"Encore", "The Band", "Live Album", "2"}, {tag.idTag.tSong, tag.idTag.tArtist, tag.idTag.tAlbum, tag.idTag.tTrack})
-        Assert.True(IO.File.Exists(Path.Combine(out, "01 - The Band - Opening.MP3")))
+        ' The cut wave takes the album's own channels and rate, so the track keeps its length.
+        main.Au.AUDIOAnalyzeFile(Path.Combine(out, "01 - The Band - Opening.MP3"))
+        Assert.InRange(main.Au.AUDIOGetDuration(), 2, 3) ' read in 32 KB blocks, so up to 0.75 s more
         Assert.Empty(Directory.GetFiles(out, "*.wav"))
 
         cutter.btnViewCue.PerformClick()
