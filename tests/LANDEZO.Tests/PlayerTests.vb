@@ -179,6 +179,12 @@ Public Class PlayerTests
         Assert.Equal(BASSActive.BASS_ACTIVE_PLAYING, Bass.BASS_ChannelIsActive(CInt(info.strm)))
         info.btnStop.PerformClick()
         Assert.True(info.btnPlay.Enabled)
+        ' Played to its end, the file plays again.
+        info.btnPlay.PerformClick()
+        Assert.True(Pump(Function() info.btnPlay.Enabled))
+        info.btnPlay.PerformClick()
+        Assert.Equal(BASSActive.BASS_ACTIVE_PLAYING, Bass.BASS_ChannelIsActive(CInt(info.strm)))
+        info.btnStop.PerformClick()
         info.Close()
     End Sub
 

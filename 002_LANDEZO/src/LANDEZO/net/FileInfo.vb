@@ -91,6 +91,7 @@ Public Class FileInfo
                  )
         If strm = 0 Then
             Main.InfoStrip.Text = "Error reading tag from file."
+            Bass.BASS_Free()
             Exit Function
         End If
 
@@ -172,6 +173,9 @@ Public Class FileInfo
 
         If strm = 0 Then
             Main.InfoStrip.Text = "Error during play ..."
+            Bass.BASS_Free()
+            btnStop.Enabled = False
+            btnPlay.Enabled = True
             Exit Sub
         End If
 
@@ -205,6 +209,8 @@ Public Class FileInfo
             btnStop.Enabled = False
             btnPlay.Enabled = True
             Timer1.Enabled = False
+            Bass.BASS_StreamFree(strm) ' Stream freigeben
+            Bass.BASS_Free()
         End If
 
         Dim pos, len, level As Long
@@ -218,7 +224,7 @@ Public Class FileInfo
         ' TimeLapse goes from 0 to 1 and is reset at once, so the time block runs on every 50 ms
         ' tick.
         TimeLapse = TimeLapse + 1
-        Main.InfoStrip.Text = CStr(TimeLapse)
+        Main.InfoStrip.Text = "Play file: " & Main.FileInfoString
 
         If TimeLapse = 1 Then
             TimeLapse = 0
