@@ -38,6 +38,8 @@ Public NotInheritable Class IconCache
 
     Private _icons As New Dictionary(Of String, Icon)
 
+    Private Declare Function DestroyIcon Lib "user32" (ByVal hIcon As IntPtr) As Boolean
+
     Public Function GetByExtension(ByVal key As String) As Icon
         If _icons.ContainsKey(key) Then Return _icons(key)
         Dim num As Integer = 0
@@ -53,7 +55,11 @@ Public NotInheritable Class IconCache
            Shell32.SHGFI_USEFILEATTRIBUTES Or _
            Shell32.SHGFI_SMALLICON)
         ' hIcon is held as an Integer and is widened to IntPtr here.
-        Return Icon.FromHandle(New IntPtr(lpFI.hIcon))
+        Dim hIcon As New IntPtr(lpFI.hIcon)
+        Dim ico As Icon = DirectCast(Icon.FromHandle(hIcon).Clone(), Icon)
+        DestroyIcon(hIcon)
+        _icons(key) = ico
+        Return ico
 
     End Function
 
