@@ -19,7 +19,7 @@ Public Class LanguageEditor
             Dim FileName As String = ""
             Dim pfadfile As String = My.Application.Info.DirectoryPath & "\png.txt"
 
-            Dim writer As New IO.StreamWriter(pfadfile)
+            Using writer As New IO.StreamWriter(pfadfile)
 
             Dim strTemp As String = ""
 
@@ -31,6 +31,7 @@ Public Class LanguageEditor
             Next f
 
             writer.Close()
+            End Using
         Catch ex As Exception
             Main.SetEvent(ex.Message, 1)
         End Try
