@@ -36,9 +36,13 @@ Partial Public Class Main
 
                     rootNode = New TreeNode(If(drive.Name = "/", "/.", drive.Name)) ' "/." keeps node paths such as "/.\tmp" from reading as "//tmp"
                     info = New DirectoryInfo(drive.Name)  'create information object to obtain infos from the drive
-                    ' The result is thrown away; the call only has to succeed. If it throws, the
-                    ' outer Catch ends the loop and no later drives are listed.
-                    info.GetDirectories()
+                    ' The result is thrown away; the call only has to succeed. If it throws, this
+                    ' drive is skipped and the loop goes on with the next one.
+                    Try
+                        info.GetDirectories()
+                    Catch exDrive As Exception
+                        Continue For
+                    End Try
 
                     ' CD drives appear only when GrabberStartup is 1 or 2, and network drives only
                     ' when enabled; removable drives never appear. Image index per type: 3 CD, 2
@@ -154,6 +158,7 @@ Partial Public Class Main
                     If My.Computer.Network.IsAvailable() And My.Settings.Grabber_LoadFreeDBData Then
                         Dim albumName, ArtistName, discdata, albumGenre, albumYear As String, tracks As Long, j As Integer
                         ActivateGUI(False)
+                        Try
                         SetEvent("Querry freedb server ...", 1)
                         Me.freeDB.CDDBServer = My.Settings.Grabber_FreeDBServer
                         Me.freeDB.AppName = My.Settings.Grabber_AppName
@@ -189,7 +194,9 @@ Partial Public Class Main
                                 .Items.Item(j).SubItems(4).Text = My.Settings.Grabber_Path
                             Next
                         End With
-                        ActivateGUI(True)
+                        Finally
+                            ActivateGUI(True)
+                        End Try
                     Else
                         SetEvent("No internet connction available. No freeDB Querry possible.", 1)
                     End If
