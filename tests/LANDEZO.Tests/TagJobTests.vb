@@ -142,11 +142,18 @@ Public Class TagJobTests
         My.MySettings.Default.TagToFilename = "%n - %i - %t"
         My.MySettings.Default.TrackFormat = "## (01, 02, 03, ... 11, 12)"
         My.MySettings.Default.TagCharacter = "0"
+        My.MySettings.Default.TagToFilenameReplace = "$-"
         Dim main = OpenFolder({"a.mp3|-metadata title=Intro -metadata artist=Band -metadata track=1", "b.ogg|-c:a libvorbis -metadata title=Outro -metadata artist=Band -metadata track=2"})
         Dim dir = main.lView.Items(0).SubItems(1).Text
         SelectRows(main, "a.mp3", "b.ogg")
         Program.Click(main.btnTag_TagToFilename)
         Using dlg = Application.OpenForms.OfType(Of TagToFilename)().Single()
+            ' A removed replacement is stored away at once, so the next dialog does not bring it back.
+            dlg.TabControl1.SelectedTab = dlg.TabPage3
+            dlg.lvReplace.Items(0).Selected = True
+            dlg.btnRemove.PerformClick()
+            Assert.Equal("", My.MySettings.Default.TagToFilenameReplace)
+            dlg.TabControl1.SelectedTab = dlg.TabPage1
             dlg.chkRename.Checked = True
             dlg.btnOK.PerformClick()
             Assert.True(File.Exists(Path.Combine(dir, "a.mp3")))

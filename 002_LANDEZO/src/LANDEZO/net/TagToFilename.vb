@@ -247,15 +247,15 @@ Public Class TagToFilename
 
 
         txtNewFilename.Text = strBuffer
-        Main.SetEvent("Old :" & txtOldFilename.Text, 1)
+        Main.SetEvent("Old :" & strFilename, 1)
         Main.SetEvent("New : " & strBuffer, 1)
 
         If mRename Then
             Try
-                ' A failed rename is ignored and the file keeps its old name.
+                ' A failed rename is logged and the file keeps its old name.
                 Rename(strFilename, txtNewFilename.Text)
             Catch ex As Exception
-
+                Main.SetEvent("Rename failed : " & strFilename & " : " & ex.Message, 1)
             End Try
         End If
 
@@ -422,7 +422,7 @@ Public Class TagToFilename
 
         For i = 1 To Len(strFilename)
             tmpBuffer = Mid(strFilename, i, 1)
-            If tmpBuffer = ":" Or tmpBuffer = "/" Or tmpBuffer = "\" Or tmpBuffer = "*" Or tmpBuffer = "?" Or tmpBuffer = Chr(34) Or tmpBuffer = "|" Then
+            If tmpBuffer = ":" Or tmpBuffer = "/" Or tmpBuffer = "\" Or tmpBuffer = "*" Or tmpBuffer = "?" Or tmpBuffer = Chr(34) Or tmpBuffer = "|" Or tmpBuffer = "<" Or tmpBuffer = ">" Then
                 ' The character is swapped for a space, so the length and the loop index stay
                 ' aligned.
                 strFilename = Mid(strFilename, 1, i - 1) & " " & Mid(strFilename, i + 1, Len(strFilename) - 1)
@@ -445,12 +445,16 @@ Public Class TagToFilename
             pf1 = lvData.Text
             pf2 = lvData.SubItems(1).Text
 
-            For i = 1 To Len(strFilename)
+            i = 1
+            Do While i <= Len(strFilename)
                 buf2 = Mid(strFilename, i, 1)
                 If buf2 = pf1 Then
-                    strFilename = Mid(strFilename, 1, i - 1) & pf2 & Mid(strFilename, i + 1, Len(strFilename) - 1)
+                    strFilename = Mid(strFilename, 1, i - 1) & pf2 & Mid(strFilename, i + 1)
+                    i = i + Len(pf2)
+                Else
+                    i = i + 1
                 End If
-            Next
+            Loop
 
 
         Next
@@ -480,6 +484,11 @@ Public Class TagToFilename
             Exit Sub
         End If
 
+        If Len(Buffer1) <> 1 Or Len(Buffer2) <> 1 Then
+            MsgBox("Please enter exactly one char in each field.", vbCritical, "Error")
+            Exit Sub
+        End If
+
         lvData = lvReplace.Items.Add(Buffer1)
         lvData.SubItems.Add(Buffer2)
 
@@ -494,6 +503,7 @@ Public Class TagToFilename
         For Each lvData In lvReplace.Items
             If lvData.Selected Then lvData.Remove()
         Next
+        Call saveReplace()
 
 
     End Sub
