@@ -354,7 +354,7 @@ Public Class cDB
                     Case "Year"
                         table.SetFilter("Year='" & Replace(strFilter, "'", "''") & "'")
                     Case "Fav"
-                        table.SetFilter("Fav='" & Replace(strFilter, "'", "''") & "'")
+                        table.SetFilter("Rating='" & Replace(strFilter, "'", "''") & "'")
                     ' The filter type "GUIID" selects the GUID column, and "Mood" selects Res1,
                     ' where MoodFile stores the mood. A type matching no Case sets no filter, so
                     ' every row is listed.
@@ -562,7 +562,9 @@ Public Class cDB
 
 
             Catch ex As Exception
-                MsgBox(VdbException)
+                MsgBox(NetException & ex.Message)
+                database.Close()
+                Return NetException & ex.Message
             End Try
 
             DeleteRecord = "Record " & strGUIID & " deleted."
@@ -620,7 +622,9 @@ Public Class cDB
                 End If
 
             Catch ex As Exception
-                MsgBox(VdbException)
+                MsgBox(NetException & ex.Message)
+                database.Close()
+                Return NetException & ex.Message
             End Try
 
             ReadTag = "Record " & strGUIID & " deleted."
