@@ -69,7 +69,7 @@ Class cFileDialog
         OFN_FILEMUSTEXIST = &H1000
         OFN_CREATEPROMPT = &H2000
         OFN_SHAREAWARE = &H4000
-        OFN_NOREADONLYRETURN = &HFFFF8000
+        OFN_NOREADONLYRETURN = &H8000
         OFN_NOTESTFILECREATE = &H10000
         OFN_NONETWORKBUTTON = &H20000
         OFN_NOLONGNAMES = &H40000       ' force no long names for 4.x modules
@@ -228,6 +228,7 @@ Class cFileDialog
 
         lReturn = GetOpenFileName(ofn)
         If lReturn Then
+            m_sFileTitle = TrimNull(ofn.sFileTitle)
             ' A multiselect result keeps its nulls so ParseMultiFileName can split it.
             If (ofn.flags And OFN_ALLOWMULTISELECT) Then
                 m_sFileName = ofn.sFile
@@ -276,7 +277,11 @@ Class cFileDialog
         If m_sFileName = "" Then Exit Sub
 
         'Trim the extra vbNullChar after the directory and files
-        sTempFiles = Left(m_sFileName, lIndex - 1)
+        If lIndex > 0 Then
+            sTempFiles = Left(m_sFileName, lIndex - 1)
+        Else
+            sTempFiles = m_sFileName
+        End If
 
         'Get the directory
         lIndex2 = InStr(sTempFiles, vbNullChar)
