@@ -31,8 +31,8 @@ Public Class cReadDirs
         Dim dirInfo As New IO.DirectoryInfo(fullName)
         Dim SubDir As IO.DirectoryInfo()
 
-        ' Any exception here ends this folder's walk without a message, including its remaining
-        ' subfolders.
+        ' An exception while listing this folder ends its walk without a message; a failing
+        ' subfolder is shown in the status line and the walk goes on with the next one.
         Try
             If getFileNames Then getFiles(dirInfo)
             '---- Unterordner auserkundschaften
@@ -42,11 +42,15 @@ Public Class cReadDirs
             For Each folder As IO.DirectoryInfo In SubDir
                 '---- Solange weglaufen bis maxLevel
                 If level < maxLevel Then
-                    '---- Rekursiv alle Ordner durchforsten
-                    GetSubDirectoryNodes(folder.FullName, False, level + 1)
+                    Try
+                        '---- Rekursiv alle Ordner durchforsten
+                        GetSubDirectoryNodes(folder.FullName, False, level + 1)
 
-                    '---- In jeden Order die Files auflisten
-                    getFiles(folder)
+                        '---- In jeden Order die Files auflisten
+                        getFiles(folder)
+                    Catch exFolder As Exception
+                        Main.StatusLine.Text = "Error : " & folder.FullName & " - " & exFolder.Message
+                    End Try
                 End If
             Next
 
