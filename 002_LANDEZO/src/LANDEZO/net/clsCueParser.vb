@@ -64,10 +64,14 @@ Public Class clsCueParser
         '---get Album-File Length
         Bass.BASS_Init(1, 44100, 0, 0, Nothing)
         wChan = Bass.BASS_StreamCreateFile(CutterLoad.lblAlbumFile.Text, 0, 0, 0)
-        bLength = Bass.BASS_ChannelGetLength(wChan)
-        ' fLength is an Integer, so the length is rounded to whole seconds before it is turned
-        ' into ms.
-        fLength = Bass.BASS_ChannelBytes2Seconds(wChan, bLength)
+        If wChan <> 0 Then
+            bLength = Bass.BASS_ChannelGetLength(wChan)
+            ' fLength is an Integer, so the length is rounded to whole seconds before it is turned
+            ' into ms.
+            fLength = Bass.BASS_ChannelBytes2Seconds(wChan, bLength)
+        Else
+            fLength = 0
+        End If
         Bass.BASS_Free()
 
         '---fill Fields
@@ -80,7 +84,9 @@ Public Class clsCueParser
         ' The last track has no following start, so its length is the album length minus its own
         ' start. This must run after CalcMS and after the album length is filled. With no tracks
         ' the index is -1 and this throws.
-        CutterLoad.fView.Items(CutterLoad.fView.Items.Count - 1).SubItems(5).Text = CInt(CutterLoad.lblAlbumLength.Text) - CInt(CutterLoad.fView.Items(CutterLoad.fView.Items.Count - 1).SubItems(6).Text)
+        If fLength > 0 Then
+            CutterLoad.fView.Items(CutterLoad.fView.Items.Count - 1).SubItems(5).Text = CInt(CutterLoad.lblAlbumLength.Text) - CInt(CutterLoad.fView.Items(CutterLoad.fView.Items.Count - 1).SubItems(6).Text)
+        End If
 
         CutterLoad.lblOutputDir.Text = strDir
     End Sub
