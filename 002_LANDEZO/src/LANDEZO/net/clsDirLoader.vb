@@ -30,16 +30,20 @@ Public Class clsDirLoader
         ' Get all the subdirectories for this directory.
         Dim di As DirectoryInfo = New DirectoryInfo(fullName)
 
-        ' Any exception ends the loop at this level. Remaining sibling folders and their subtrees
-        ' are then skipped without notice.
+        ' An exception while listing this directory ends this level. An exception in one subfolder
+        ' skips only that subfolder and its subtree.
         Try
             Dim dirSub As DirectoryInfo
             Dim dirSubs As DirectoryInfo() = di.GetDirectories()
 
             For Each dirSub In dirSubs
                 If (level < maxLevel) Then
-                    LoadFiles(dirSub.FullName)
-                    GetSubDirectoryNodes(dirSub.FullName, 4, level + 1)
+                    Try
+                        LoadFiles(dirSub.FullName)
+                        GetSubDirectoryNodes(dirSub.FullName, maxLevel, level + 1)
+                    Catch exSub As Exception
+                        ' Skip this folder and continue with its siblings.
+                    End Try
                 End If
             Next dirSub
         Catch ex As Exception
@@ -77,6 +81,7 @@ Public Class clsDirLoader
 
             For Each dirSub In dirSubs
                 If (level < maxLevel) Then
+                    Try
                     'Erstmal die Files der Subdirs laden   
                     If mRootDir = "" Then
                         LoadFiles1(dirSub.FullName, "")
@@ -93,10 +98,13 @@ Public Class clsDirLoader
                     End If
 
                     If mRootDir <> "" Then
-                        GetSubDirectoryNodes1(dirSub.FullName, 4, level + 1, mRootDir)
+                        GetSubDirectoryNodes1(dirSub.FullName, maxLevel, level + 1, mRootDir)
                     Else
-                        GetSubDirectoryNodes1(dirSub.FullName, 4, level + 1, "")
+                        GetSubDirectoryNodes1(dirSub.FullName, maxLevel, level + 1, "")
                     End If
+                    Catch exSub As Exception
+                        ' Skip this folder and continue with its siblings.
+                    End Try
 
                 End If
             Next dirSub
