@@ -41,11 +41,11 @@ Module modLPAC
     Declare Function DecodePacFile_dll Lib "lpac_codec_api.dll" Alias "DecodePacFile" (ByVal strInputFile As String, ByVal strOutputFile As String) As Long
 
     Public Function EncodeLPAC(ByVal strInputFile As String, ByVal strOutputFile As String, ByVal Version As Integer, ByVal CompMode As Integer, ByVal JointStereo As Integer, ByVal RA As Integer) As Integer
-        ' Any exception from the native call is swallowed, and the return value is left at 0.
+        ' Any exception from the native call is swallowed, and the return value is left at enEncodingFailed.
         On Error Resume Next
         ' The encoder is always called with version 6, whatever the caller passes.
         If Version <> 6 Then Version = 6
-        Dim Encoder As Long
+        Dim Encoder As Long = lpacEncoderReturn.enEncodingFailed
         ' Declare without Unicode or Auto marshals the file names as ANSI strings.
         Encoder = EncodeWaveFile_dll(strInputFile, strOutputFile, Version, CompMode, JointStereo, RA)
         Return Encoder
@@ -53,7 +53,7 @@ Module modLPAC
 
     Public Function DecoderLPAC(ByVal strInputFile As String, ByVal strOutputFile As String) As Long
         On Error Resume Next
-        Dim Decoder As Long
+        Dim Decoder As Long = lpacDecoderReturn.deDecodingFailed
         Decoder = DecodePacFile_dll(strInputFile, strOutputFile)
         Return Decoder
     End Function
