@@ -35,7 +35,7 @@ Public Class clsDecoder
         'strTempFile=Ziel Name
 
         On Error Resume Next
-        Dim decoderResult As lpacDecoderReturn
+        Dim decoderResult As lpacDecoderReturn = lpacDecoderReturn.deDecodingFailed
         strTempFile = Me.createOutputFileName(Me.InputFileName)
         Main.SetEvent("Decode: " & Me.InputFileName & " to : " & strTempFile, 1)
         Main.Update()
@@ -307,7 +307,7 @@ Public Class clsDecoder
             Case ".wma", ".wmv"
                 handle = Un4seen.Bass.AddOn.Wma.BassWma.BASS_WMA_StreamCreateFile(Me.InputFileName, 0, 0, Un4seen.Bass.BASSStream.BASS_STREAM_DECODE)
             Case ".spx"
-                handle = Un4seen.Bass.AddOn.Spx.BassSpx.BASS_SPX_StreamCreateFile(Me.InputFileName, 0, 0, Un4seen.Bass.BASSStream.BASS_DEFAULT)
+                handle = Un4seen.Bass.AddOn.Spx.BassSpx.BASS_SPX_StreamCreateFile(Me.InputFileName, 0, 0, Un4seen.Bass.BASSStream.BASS_STREAM_DECODE)
             Case ".la"
                 handle = Un4seen.Bass.AddOn.Winamp.BassWinamp.BASS_WINAMP_StreamCreate(Me.InputFileName, Un4seen.Bass.BASSStream.BASS_DEFAULT)
             Case ".cda"

@@ -257,7 +257,7 @@ Public Class clsEncoder
             bRandomAccess = 0
         End If
 
-        Dim lpacReturn As lpacEncoderReturn
+        Dim lpacReturn As lpacEncoderReturn = lpacEncoderReturn.enEncodingFailed
 
         lpacReturn = EncodeWaveFile_dll(strInputFilename, strOutputFile, wT, nCompression, bIndependentStereoCoding, bRandomAccess)
         ' Return codes not listed here log nothing.
