@@ -2,7 +2,7 @@ Namespace LANDEZO.net
 Public Class AddDirTranscoder
     Private Sub btnSelecrDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelecrDir.Click
         Main.selectFolder.ShowNewFolderButton = True
-        Main.selectFolder.ShowDialog()
+        If Main.selectFolder.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         If Len(Main.selectFolder.SelectedPath) = 0 Then
             MsgBox("Select a valid path first.", MsgBoxStyle.Critical, "Error")
             Exit Sub

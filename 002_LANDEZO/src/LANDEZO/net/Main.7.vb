@@ -488,8 +488,7 @@ Partial Public Class Main
 #Region "Standard Functions"
     'New Directory root FileLoader
     Private Sub _tbbAddDirectory_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Me.selectFolder.ShowDialog()
-        If Len(selectFolder.SelectedPath) > 0 Then
+        If Me.selectFolder.ShowDialog() = Windows.Forms.DialogResult.OK AndAlso Len(selectFolder.SelectedPath) > 0 Then
             Dim tmp As New clsDirLoader
             ' The file list is cleared before the new folder is loaded.
             Me.lView.Items.Clear()

@@ -13,8 +13,7 @@ Public Class cReadDirs
     ''' Einen neunen Stamm-Order raussuchen
     ''' </summary>
     Public Sub SelectRootDir()
-        Main.selectFolder.ShowDialog()
-        If Main.selectFolder.SelectedPath.Length Then
+        If Main.selectFolder.ShowDialog() = Windows.Forms.DialogResult.OK AndAlso Main.selectFolder.SelectedPath.Length Then
             ' Level starts at 5 against maxLevel 10, so the walk goes at most five folder levels
             ' below the chosen folder.
             GetSubDirectoryNodes(Main.selectFolder.SelectedPath, True, 5)
