@@ -60,6 +60,10 @@ Public Class ConvertTests
         My.Settings.OutputPath = Directory.CreateDirectory(Path.Combine(dir, "out2")).FullName
         SettingsTests.Answering(Sub() f._btnSelectOutputPath.PerformClick(), "OK")
         Assert.Equal(Path.Combine(dir, "out2"), f.txtOutputPath.Text)
+        ' Its Cancel leaves the folder the user typed.
+        f.txtOutputPath.Text = Path.Combine(dir, "out")
+        SettingsTests.Answering(Sub() f._btnSelectOutputPath.PerformClick(), "Cancel")
+        Assert.Equal(Path.Combine(dir, "out"), f.txtOutputPath.Text)
         f.chkUseSameFolder.Checked = True
         Assert.False(f._btnSelectOutputPath.Enabled)
         ' The user's click on Stop is taken while the first file is being converted.

@@ -268,7 +268,7 @@ Namespace AddIns.landezo.net
             oFolder.SelectedPath = My.Settings.OutputPath
             oFolder.ShowNewFolderButton = True
             oFolder.Description = GetLanString("_SelectOutputFolder")
-            oFolder.ShowDialog(Me)
+            If oFolder.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
             If oFolder.SelectedPath <> "" Then
                 txtOutputPath.Text = oFolder.SelectedPath
                 My.Settings.OutputPath = oFolder.SelectedPath
