@@ -1,6 +1,6 @@
 Imports LANDEZO.net
 
-' Job A10: the CD root in the tree lists the tracks and fills them from FreeDB (stand-in CDDB server),
+' The CD root in the tree lists the tracks and fills them from FreeDB (stand-in CDDB server),
 ' then Encode rips them (BassCd on the stand-in drive $BASSCD_DRIVE) into the grabber folder.
 ' Here no drive letters reach the tree, so the test adds the CD's root node as FillRootTree adds a
 ' drive ("D:\"): a three-character folder path ("cd\", beside the working folder) holding the

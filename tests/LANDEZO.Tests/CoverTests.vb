@@ -1,6 +1,6 @@
 Imports LANDEZO.net
 
-' Jobs A18 (embedded cover: add from a file, step to the next, delete) and A19 (search cover art
+' The embedded cover (add from a file, step to the next, delete) and the cover art search
 ' through the ECS stand-in against stubs/WebServer and embed the chosen one), from Main's tag page.
 Public Class CoverTests
 

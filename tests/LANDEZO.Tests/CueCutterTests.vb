@@ -1,6 +1,6 @@
 Imports LANDEZO.net
 
-' Job A23: a double-click on a .cue in the list opens CueCutter, which cuts the image into tagged MP3s;
+' A double-click on a .cue in the list opens CueCutter, which cuts the image into tagged MP3s;
 ' ViewCue shows the sheet.
 Public Class CueCutterTests
 

@@ -1,6 +1,6 @@
 Imports LANDEZO.net
 
-' Job A14 on an OptimFROG file: a click on its row shows the header values Main.ReadOFR reads.
+' On an OptimFROG file, a click on its row shows the header values Main.ReadOFR reads.
 Public Class OptimFrogTests
 
     <Fact>

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports LANDEZO.net
 Imports Un4seen.Bass
 
-' Jobs A11-A13, A15, A35: the list player on the Bass.Net stand-in's clock, its equalizer, the
+' The list player on the Bass.Net stand-in's clock, its equalizer, the
 ' visual panel, the file-info dialog and the output device, through Main's own handlers.
 Public Class PlayerTests
 

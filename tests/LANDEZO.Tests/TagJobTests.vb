@@ -1,7 +1,7 @@
 Imports LANDEZO.net
 
-' Jobs A14 (info panes), A16 (edit, copy/paste, comment history), A17 (remove tags), A20 (file names
-' from tags) and A22 (renumber tracks), driven through Main's list, tree and ribbon buttons.
+' The info panes, tag editing (copy/paste, comment history), tag removal, file names from tags and
+' renumbering tracks, driven through Main's list, tree and ribbon buttons.
 Public Class TagJobTests
 
     ' Shows folder dir in the tree as the user opens it, which lists its files (and lets the jobs re-read it).

@@ -1,6 +1,6 @@
 Imports LANDEZO.net
 
-' Jobs A2-A9: fill the file list and transcode it, through Main's own routines; then the naming rules.
+' Fill the file list and transcode it, through Main's own routines; then the naming rules.
 Public Class TranscodeTests
 
     ' The encoder programs of the built LANDEZO's Encoder\ folder, put beside the program the tests run.

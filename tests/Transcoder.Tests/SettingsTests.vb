@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports AddIns.landezo.net
 Imports DevExpress.XtraNavBar
 
-' Job B14: the settings window from the ribbon, each of its pages, the values they load from and save to
+' The settings window from the ribbon, each of its pages, the values they load from and save to
 ' My.Settings (read back from the saved file), and the window opening again after it closed.
 Public Class SettingsTests
 

@@ -3,7 +3,7 @@ Imports AddIns.landezo.net
 Imports DevExpress.LookAndFeel
 Imports DevExpress.XtraBars.Ribbon
 
-' Jobs B15-B18 and B21-B23 of the running transcoder: language, skins and ribbon style from the ribbon's
+' The running transcoder's language, skins and ribbon style from the ribbon's
 ' galleries, the about window, exit from the ribbon and by closing the window, the web links, the CPU load in
 ' the status bar and the tray icon.
 Public Class ShellTests

@@ -1,6 +1,6 @@
 Imports AddIns.landezo.net
 
-' Job B19: the tweet after each converted file and the authorisation on the settings' Social page, through
+' The tweet after each converted file and the authorisation on the settings' Social page, through
 ' the TweetSharp stand-in (which posts nowhere); then the rules of the tokens and of the tweet's text.
 Public Class SocialTests
 

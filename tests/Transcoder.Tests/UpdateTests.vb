@@ -1,6 +1,6 @@
 Imports AddIns.landezo.net
 
-' Job B20: the auto-update and the encoder update from the ribbon, reaching stubs/WebServer on 127.0.0.1 as
+' The auto-update and the encoder update from the ribbon, reaching stubs/WebServer on 127.0.0.1 as
 ' the proxy of the code's own update site; then the version compare and fault the auto-update rests on.
 Public Class UpdateTests
 
