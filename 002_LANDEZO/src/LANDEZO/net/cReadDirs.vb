@@ -77,7 +77,7 @@ Public Class cReadDirs
             InPath = MyFile.DirectoryName
             InFile = MyFile.Name
             Dim or_Format As String
-            Dim spam As clsTag
+            Dim fileTag As clsTag
             Dim fSize As Integer
             Dim resu As String
 
@@ -92,14 +92,14 @@ Public Class cReadDirs
             Next i
 
             If exists Then
-                spam = New clsTag
+                fileTag = New clsTag
                 Main.StatusLine.Text = "Add : " & MyFile.FullName
                 ' DoEvents lets the status line repaint while the scan is running.
                 My.Application.DoEvents()
 
                 '---- get all that wonderly tags
-                spam.InputFilename = MyFile.ToString()
-                spam.readTag()
+                fileTag.InputFilename = MyFile.ToString()
+                fileTag.readTag()
 
                 With db.filData 'ADD records to database
                     '--- read audio-info     
@@ -110,18 +110,18 @@ Public Class cReadDirs
                     .FileLong = MyFile.ToString()
                     .fileShort = MyFile.Name
                     .Directory = MyFile.DirectoryName
-                    .Album = spam.idTag.tAlbum
-                    .Artist = spam.idTag.tArtist
-                    .Genre = spam.idTag.tGenre
-                    .Title = spam.idTag.tSong
-                    .Track = spam.idTag.tTrack
+                    .Album = fileTag.idTag.tAlbum
+                    .Artist = fileTag.idTag.tArtist
+                    .Genre = fileTag.idTag.tGenre
+                    .Title = fileTag.idTag.tSong
+                    .Track = fileTag.idTag.tTrack
                     .Type = UCase(MyFile.Extension)
                     ' New records start with no plays and a fixed last-played date.
                     .PlayCount = 0
                     .LastPlayed = "01.01.1980"
                     .Add = Date.Now
-                    .Year = spam.idTag.tYear
-                    .Comment = spam.idTag.tComment
+                    .Year = fileTag.idTag.tYear
+                    .Comment = fileTag.idTag.tComment
                     resu = db.AddRecords
 
                     Main.SetEvent(resu, 1L)
