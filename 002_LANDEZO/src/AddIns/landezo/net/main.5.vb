@@ -105,7 +105,7 @@ Partial Public Class main
         End If
     End Sub
 
-    Private Sub mainTab_TabIndexChanged(sender As Object, e As EventArgs) Handles mainTab.Click
+    Private Sub mainTab_Click(sender As Object, e As EventArgs) Handles mainTab.Click
         ' This compares the tab caption exactly, so renaming the tab stops the ribbon switch.
         If mainTab.SelectedTabPage.Text = "Transcoder" Then
             ribbonMain.SelectedPage = _ribControl
