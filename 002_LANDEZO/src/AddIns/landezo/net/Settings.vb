@@ -190,8 +190,7 @@ Public Class Settings
         lblDel3.Text = My.Settings.Deli
 
         Dim Clas As New cTwitter()
-        Dim tempOAuthVars As New cTwitter.oAuthVars
-        tempOAuthVars = Clas.ReadTW()
+        Dim tempOAuthVars As cTwitter.oAuthVars = Clas.ReadTW()
         ' A token shorter than 4 characters counts as not authorized, and posting is forced off.
         ' Setting Checked also raises CheckedChanged, which disables the Twitter group.
         If tempOAuthVars.cToken.Length < 4 Then
@@ -300,8 +299,7 @@ Public Class Settings
         My.Settings.Deli = lblDel1.Text
 
         Dim Clas As New cTwitter()
-        Dim tempOAuthVars As New cTwitter.oAuthVars
-        tempOAuthVars = Clas.ReadTW()
+        Dim tempOAuthVars As cTwitter.oAuthVars = Clas.ReadTW()
         ' The token is read again here, so an authorization done with btnAuth while this dialog is
         ' open is picked up. Without a token, UseTwitter can never be saved as True.
         If tempOAuthVars.cToken.Length < 4 Then

@@ -71,7 +71,6 @@ Public Class _set_GUIPlugins
         ' Tag holds the plugin's index from PopulatePluginList, so the rescan above must list
         ' plugins in the same order, or another plugin's settings are shown.
         iGP = PluginServices.CreateInstance(GUIPlugins(sender.tag))
-        rct = New Control
         rct = iGP.GetSettings()
         rct.Dock = DockStyle.Fill
         ' Clearing first leaves only the last chosen plugin's panel in ctlPanel.

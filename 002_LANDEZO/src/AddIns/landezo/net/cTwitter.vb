@@ -94,8 +94,7 @@ Namespace AddIns.landezo.net
             Dim mStr As String = CreatePost(twVar)
 
             Dim sendOptions As SendTweetOptions
-            Dim tOAuth As New oAuthVars
-            tOAuth = ReadTW()
+            Dim tOAuth As oAuthVars = ReadTW()
 
             ' Because of ReadTW's pairing, this checks the value stored under TokenSecret.
             If tOAuth.cToken.Length < 4 Then
@@ -110,8 +109,7 @@ Namespace AddIns.landezo.net
             sendOptions = New SendTweetOptions()
             sendOptions.Status = mStr
 
-            Dim tweet = New TwitterStatus()
-            tweet = service.SendTweet(sendOptions)
+            Dim tweet = service.SendTweet(sendOptions)
             sOut = tweet IsNot Nothing
 
             Return sOut

@@ -44,7 +44,6 @@ Public NotInheritable Class IconCache
         If _icons.ContainsKey(key) Then Return _icons(key)
         Dim num As Integer = 0
         Dim lpFI As New Shell32.SHFILEINFO
-        lpFI = New LANDEZO.net.Helpers.Shell32.SHFILEINFO()
 
         ' SHGFI_USEFILEATTRIBUTES makes the shell choose the icon from the name or extension
         ' alone, so the file need not exist.
