@@ -1,6 +1,0 @@
-Namespace LANDEZO.net
-Partial Class Encoder
-    Inherits System.Windows.Forms.Form
-
-End Class
-End Namespace
