@@ -1,4 +1,4 @@
-/* Stand-in for the Windows DLL user32.dll: SendMessageA with LVM_FINDITEM, as FindItem (Main.8.vb)
+/* Stand-in for the Windows DLL user32.dll: SendMessageA with LVM_FINDITEM, as FindItem (Main.Library.vb)
    sends it to a list view. Mono's list view has no window behind its handle, so the search asks the
    managed ListView itself through the Mono runtime that loaded this library:
    Control.FromHandle(hwnd).FindItemWithText(psz, False, 0, partial).Index, or -1. */
