@@ -169,7 +169,7 @@ Public Class CueCutter
         My.Application.DoEvents()
 
         ' ...until the end position is reached or no more data could be written
-        While ((Bass.BASS_ChannelGetPosition(mStream) <= EndPosition) And (Bass.BASS_ChannelIsActive(mStream) <> 0))
+        While ((Bass.BASS_ChannelGetPosition(mStream) <= EndPosition) And (Bass.BASS_ChannelIsActive(mStream) <> BASSActive.BASS_ACTIVE_STOPPED))
 
             ' Get some samples
             Returnedbytes = Bass.BASS_ChannelGetData(mStream, m_Buffer(0), 32768)

@@ -159,7 +159,7 @@ Partial Public Class Main
         btnPlay.Enabled = False
         btnPlayStop.Enabled = True
 
-        If Not Bass.BASS_Init(My.Settings.AudioDevice, 44100, 0, 0, Nothing) Then
+        If Not Bass.BASS_Init(My.Settings.AudioDevice, 44100, BASSInit.BASS_DEVICE_DEFAULT, IntPtr.Zero, Nothing) Then
             SetEvent("Error init device.", 1L)
             Exit Sub
         End If

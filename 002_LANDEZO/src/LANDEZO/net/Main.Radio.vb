@@ -530,7 +530,7 @@ Partial Public Class Main
 
         ' BASS is freed and initialised again for each station, so the audio device saved in
         ' My.Settings.AudioDevice is used at 44100 Hz.
-        bRet = Un4seen.Bass.Bass.BASS_Init(My.Settings.AudioDevice, 44100, 0, 0, Nothing)
+        bRet = Un4seen.Bass.Bass.BASS_Init(My.Settings.AudioDevice, 44100, Un4seen.Bass.BASSInit.BASS_DEVICE_DEFAULT, IntPtr.Zero, Nothing)
         If bRet = False Then
             SetEvent("Error during audio device init", 1)
             Exit Sub

@@ -29,7 +29,7 @@ Public Class clsAudio
 
                 ' Device 0 is the no-sound device. Decoding needs BASS started, but no output is
                 ' needed.
-                Bass.BASS_Init(0, 44100, 0, 0, 0)
+                Bass.BASS_Init(0, 44100, BASSInit.BASS_DEVICE_DEFAULT, IntPtr.Zero, 0)
                 ' With BASS_STREAM_DECODE nothing plays aloud. Data only flows when ChannelGetData
                 ' pulls it, and each pull feeds the encoder.
                 chan = Bass.BASS_StreamCreateFile(strInFile, 0, 0, BASSStream.BASS_STREAM_DECODE)
@@ -74,7 +74,7 @@ Public Class clsAudio
                     Bass.BASS_ChannelPlay(chan, False)
                     ' The loop ends when decoding finishes or when the position reaches the bar
                     ' maximum.
-                    Do While Bass.BASS_ChannelIsActive(chan) <> 0
+                    Do While Bass.BASS_ChannelIsActive(chan) <> BASSActive.BASS_ACTIVE_STOPPED
                         Result = Bass.BASS_ChannelGetData(chan, b(0), 32768)
                         ' Checking against Maximum keeps Value in range, since a larger Value
                         ' would throw.

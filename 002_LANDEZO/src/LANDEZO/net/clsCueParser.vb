@@ -62,8 +62,8 @@ Public Class clsCueParser
         End If
 
         '---get Album-File Length
-        Bass.BASS_Init(1, 44100, 0, 0, Nothing)
-        wChan = Bass.BASS_StreamCreateFile(CutterLoad.lblAlbumFile.Text, 0, 0, 0)
+        Bass.BASS_Init(1, 44100, BASSInit.BASS_DEVICE_DEFAULT, IntPtr.Zero, Nothing)
+        wChan = Bass.BASS_StreamCreateFile(CutterLoad.lblAlbumFile.Text, 0, 0, BASSStream.BASS_DEFAULT)
         If wChan <> 0 Then
             bLength = Bass.BASS_ChannelGetLength(wChan)
             ' fLength is an Integer, so the length is rounded to whole seconds before it is turned

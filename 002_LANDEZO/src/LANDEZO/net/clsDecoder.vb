@@ -362,7 +362,7 @@ Public Class clsDecoder
 Loop_File:
         ' Reading stops when the channel ends or the position reaches the progress maximum.
         ' DoEvents keeps the form repainting during the loop.
-        Do While Un4seen.Bass.Bass.BASS_ChannelIsActive(handle) <> 0
+        Do While Un4seen.Bass.Bass.BASS_ChannelIsActive(handle) <> Un4seen.Bass.BASSActive.BASS_ACTIVE_STOPPED
             len = Un4seen.Bass.Bass.BASS_ChannelGetData(handle, ret16(0), 32768) ' decode some samples
             writer.Write(ret16, len) ' write the samples
             If Un4seen.Bass.Bass.BASS_ChannelGetPosition(handle) < Main.pgAll.Maximum Then

@@ -1533,7 +1533,7 @@ Public Class clsEncoder
         Dim tmpout As Boolean = False
 
         'Init Bass
-        Bass.BASS_Init(0, 44100, 0, 0, Nothing)
+        Bass.BASS_Init(0, 44100, BASSInit.BASS_DEVICE_DEFAULT, IntPtr.Zero, Nothing)
 
         Select Case strFormat
             Case "mp3", "mp2", "mp1", "ogg", "aiff", "aifc", "wav"
