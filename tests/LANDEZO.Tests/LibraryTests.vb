@@ -72,6 +72,7 @@ Public Class LibraryTests
         Program.Click(main.btnDBPlayer_Play)
         Assert.Equal("1", main.lvDBFiles.Items(0).SubItems(8).Text)
         Program.Click(main.btnDBPlayer_Stop)
+        Assert.True(PlayerTests.Pump(Function() Not main.Timer1.Enabled)) ' its tick frees BASS, so it must not fall into the next test
         Program.Click(main.btnDBPlayer_Refresh)
         Assert.Contains("3", Texts(main.lvFavoriteslist))
         Pick(main.lvFavoriteslist, "3")

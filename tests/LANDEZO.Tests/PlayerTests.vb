@@ -19,7 +19,7 @@ Public Class PlayerTests
     End Function
 
     ' Lets the window's timers run until done() holds or the time is up.
-    Private Shared Function Pump(ByVal done As Func(Of Boolean), Optional ByVal seconds As Double = 5) As Boolean
+    Friend Shared Function Pump(ByVal done As Func(Of Boolean), Optional ByVal seconds As Double = 5) As Boolean
         Dim untilTime = DateTime.Now.AddSeconds(seconds)
         While Not done() AndAlso DateTime.Now < untilTime
             Application.DoEvents()
