@@ -320,7 +320,7 @@ Partial Public Class Main
         Dim strImg As String
         ' Sub-item 10 is the folder and sub-item 9 the file name. A folder longer than three
         ' characters gets a backslash between the two, while a shorter one is appended directly.
-        If lvDBFiles.SelectedItems(0).SubItems(10).Text().ToString.Length > 3 Then
+        If lvDBFiles.SelectedItems(0).SubItems(10).Text().Length > 3 Then
             strImg = lvDBFiles.SelectedItems(0).SubItems(10).Text + "\" + lvDBFiles.SelectedItems(0).SubItems(9).Text()
         Else
             strImg = lvDBFiles.SelectedItems(0).SubItems(10).Text & lvDBFiles.SelectedItems(0).SubItems(9).Text()

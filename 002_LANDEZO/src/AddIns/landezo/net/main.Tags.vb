@@ -50,7 +50,7 @@ Namespace AddIns.landezo.net
                                 ' the inserted text is a decimal fraction.
                                 filename = filename.Replace(strFormat, CStr(Rnd(1000000)) & strFormat)
                             Case "Add <_conv> string"
-                                filename = filename.Replace(strFormat, CStr("_conv") & strFormat)
+                                filename = filename.Replace(strFormat, "_conv" & strFormat)
                             Case "Add date string <01012007>"
                                 ' Inserts eight digits, day then month then four-digit year.
                                 filename = filename.Replace(strFormat, Format(Now(), "ddMMyyyy") & strFormat)
@@ -110,7 +110,7 @@ Namespace AddIns.landezo.net
                         Case 1
                             strTemp = strTemp.Replace(strFormat, CStr(Rnd(1000000)) & strFormat)
                         Case 2
-                            strTemp = strTemp.Replace(strFormat, CStr("_conv") & strFormat)
+                            strTemp = strTemp.Replace(strFormat, "_conv" & strFormat)
                         Case 3
                             strTemp = strTemp.Replace(strFormat, Format(Now(), "ddMMyyyy") & strFormat)
                     End Select
