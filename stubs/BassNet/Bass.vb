@@ -292,12 +292,6 @@ Namespace Un4seen.Bass
             Return True
         End Function
 
-        ' Nothing when the handle is no channel.
-        Public Shared Function BASS_ChannelGetInfo(ByVal handle As Integer) As BASS_CHANNELINFO
-            Dim info As New BASS_CHANNELINFO
-            Return If(BASS_ChannelGetInfo(handle, info), info, Nothing)
-        End Function
-
         Public Shared Function BASS_ChannelGetAttributes(ByVal handle As Integer, ByRef freq As Integer, ByRef volume As Integer, ByRef pan As Integer) As Boolean
             Dim c = GetChannel(handle)
             If c Is Nothing Then Return False

@@ -7,8 +7,8 @@ Namespace Un4seen.Bass.Misc
 
     Public Class WaveWriter
         Private ReadOnly Out As FileStream
-        Private ReadOnly Chans As Integer
-        Private ReadOnly Freq As Integer
+        Private ReadOnly Chans As Integer = 2
+        Private ReadOnly Freq As Integer = 44100
 
         Public Sub New(ByVal file As String, ByVal channel As Integer, ByVal rewrite As Boolean)
             Me.New(file, channel, 16, rewrite)
@@ -16,13 +16,8 @@ Namespace Un4seen.Bass.Misc
 
         ' The data written is the channel's 16-bit PCM, so the header takes the channel's rate and channels.
         Public Sub New(ByVal file As String, ByVal channel As Integer, ByVal bits As Integer, ByVal rewrite As Boolean)
-            Me.New(file, 2, 44100, bits, rewrite)
             Dim info As New BASS_CHANNELINFO
             If Bass.BASS_ChannelGetInfo(channel, info) Then Freq = info.freq : Chans = info.chans
-        End Sub
-
-        Public Sub New(ByVal file As String, ByVal chans As Integer, ByVal freq As Integer, ByVal bits As Integer, ByVal rewrite As Boolean)
-            Me.Chans = chans : Me.Freq = freq
             Out = New FileStream(file, FileMode.Create)
             Out.Write(New Byte(43) {}, 0, 44)
         End Sub

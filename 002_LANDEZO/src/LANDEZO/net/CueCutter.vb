@@ -156,8 +156,7 @@ Public Class CueCutter
         End If
 
         ' Creates a WaveWriter an output to a .wav file
-        Dim chInfo As BASS_CHANNELINFO = Bass.BASS_ChannelGetInfo(mStream)
-        Dim waveWriter As WaveWriter = New WaveWriter(lblOutputDir.Text & outputFile, chInfo.chans, chInfo.freq, 16, True)
+        Dim waveWriter As WaveWriter = New WaveWriter(lblOutputDir.Text & outputFile, mStream, 16, True)
 
         ' Fill a buffer with zeros
         ReDim m_Buffer(32768)

@@ -78,7 +78,7 @@ Public Class _set_GUIPlugins
         ctlPanel.Controls.CopyTo(old, 0)
         ctlPanel.Controls.Clear()
         For Each c As Control In old
-            If c IsNot rct Then c.Dispose()
+            c.Dispose()
         Next
         ctlPanel.Controls.Add(rct)
 
