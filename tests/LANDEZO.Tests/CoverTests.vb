@@ -42,6 +42,11 @@ Public Class CoverTests
         TagJobTests.SelectRows(main, "b.mp3")
         Assert.Equal("0", main.lblPictureCount.Text)
         Assert.Null(main.picTag.Image)
+
+        ' Cancel on the picture dialog adds nothing, though a picture was chosen there before.
+        Program.ClosingDialogs(Sub() Program.Click(main.btnTag_AddPicture))
+        TagJobTests.SelectRows(main, "b.mp3")
+        Assert.Equal("0", main.lblPictureCount.Text)
     End Sub
 
     <Fact>

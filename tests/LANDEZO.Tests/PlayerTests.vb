@@ -117,6 +117,21 @@ Public Class PlayerTests
         Program.Click(main._tbbStop)
     End Sub
 
+    ' A TAK file, which no stream of the player opens (its plug-ins are absent), after a played track.
+    <Fact>
+    Public Sub AFileThatNothingOpensIsReportedAfterAPlayedTrack()
+        Dim main = MainWith(3, "a.wav")
+        Dim tak = Path.Combine(main.lView.Items(0).SubItems(1).Text, "b.tak")
+        File.Copy(Path.Combine(main.lView.Items(0).SubItems(1).Text, "a.wav"), tak)
+        main.LoadFileToList(tak)
+        Program.Click(main._tbbPlay)
+        main.lView.Items(0).Selected = False
+        main.lView.Items(1).Selected = True
+        Program.DoubleClick(main.lView)
+        Assert.Equal("Error during play ...", main.InfoStrip.Text)
+        Assert.True(main.btnPlay.Enabled)
+    End Sub
+
     <Fact>
     Public Sub EqualizerPresetsAndSlidersSetTheBandGainsOfThePlayingStream()
         Dim main = MainWith(3, "a.wav")

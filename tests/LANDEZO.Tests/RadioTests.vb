@@ -72,6 +72,7 @@ Public Class RadioTests
         Dim dir = Path.Combine(Path.GetTempPath(), "radiotest")
         Directory.CreateDirectory(dir)
         File.WriteAllLines(Path.Combine(dir, "more.pls"), {"[playlist]", "NumberOfEntries=1", "File1=u3", "Title1=Pls Three", "Length1=-1"})
+        File.WriteAllLines(Path.Combine(dir, "end.pls"), {"[playlist]", "File1=u5", "Title1=Pls Five", "Length1=-1", "NumberOfEntries=1", "Version=2"})
         File.WriteAllLines(Path.Combine(dir, "old.txt"), {"Old Four", "u4", "96", "MP3", "Pop", "N"})
         Dim main = Program.MainForm()
         Dim sortBy = Sub(col As Integer) GetType(ListView).GetMethod("OnColumnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(main.lRadioList, {New ColumnClickEventArgs(col)})
@@ -79,12 +80,13 @@ Public Class RadioTests
         sortBy(11)
         Program.Click(main.btnRadioLoadList)
         Program.ChoosingFiles(Path.Combine(dir, "more.pls"), Sub() Program.Click(main.btnRadioLoadFromFile))
+        Program.ChoosingFiles(Path.Combine(dir, "end.pls"), Sub() Program.Click(main.btnRadioLoadFromFile)) ' the count after the entries
         Program.ChoosingFiles(Path.Combine(dir, "old.txt"), Sub() Program.Click(main.btnRadioImport))
         sortBy(11)
         Program.Click(main.btnRadioSave)
         Program.Click(main.btnRadioLoadList)
         main.lRadioList.ListViewItemSorter = Nothing
-        Assert.Equal({"Jazz One", "Old Four", "Pls Three", "Rock Two"}, Titles(main).OrderBy(Function(t) t))
+        Assert.Equal({"Jazz One", "Old Four", "Pls Five", "Pls Three", "Rock Two"}, Titles(main).OrderBy(Function(t) t))
     End Sub
 
     <Fact>
@@ -102,6 +104,36 @@ Public Class RadioTests
         Finally
             station.Kill()
         End Try
+    End Sub
+
+    ' A station that answers and then sends nothing for 3 s: while the player waits for its buffer, the
+    ' window still takes its messages (its timer ticks) and shows the buffering.
+    <Fact>
+    Public Sub BufferingKeepsTheWindowLive()
+        Dim server As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 8115)
+        server.Start()
+        Threading.Tasks.Task.Run(Sub()
+                                     Using c = server.AcceptTcpClient(), s = c.GetStream()
+                                         Dim head = Text.Encoding.ASCII.GetBytes("ICY 200 OK" & vbCrLf & "icy-br:128" & vbCrLf & vbCrLf)
+                                         s.Write(head, 0, head.Length)
+                                         Threading.Thread.Sleep(3000)
+                                     End Using
+                                 End Sub)
+        WriteList({"Still", "http://127.0.0.1:8115/", "Pop", "128", "MP3"})
+        Dim main = Program.MainForm()
+        Program.Click(main.btnRadioLoadList)
+        main.lRadioList.Items(0).Selected = True
+        Dim seen = ""
+        Dim ticker As New Timer With {.Interval = 100}
+        AddHandler ticker.Tick, Sub() seen = main.txtNetRadio_Info.Text
+        ticker.Start()
+        Try
+            Program.Click(main.btnRadioPlay)
+        Finally
+            ticker.Stop()
+            server.Stop()
+        End Try
+        Assert.StartsWith("buffering... ", seen)
     End Sub
 
     <Fact>

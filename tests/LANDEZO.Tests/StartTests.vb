@@ -6,6 +6,9 @@ Public Class StartTests
         Dim settings = CType(GetType(LANDEZO.net.Main).Assembly.GetType("My.MySettings").GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
         settings("Language") = "Englisch - English"
         MainForm().Close() ' a fresh window, so its start-up runs now
+        For Each gone In {"Grabber", "debugDir"} ' outDir and tempDir stay: their folders exist
+            If Directory.Exists(Path.Combine(AppDir, gone)) Then Directory.Delete(Path.Combine(AppDir, gone), True)
+        Next
         Dim main As LANDEZO.net.Main = MainForm()
         Try
             For Each folder In {"tmp", "Grabber", "outDir", "tempDir", "debugDir"}

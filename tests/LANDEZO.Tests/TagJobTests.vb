@@ -95,7 +95,7 @@ Public Class TagJobTests
     Public Sub TheCommentHistoryKeepsTheLastFourNewestFirst()
         File.Delete(Path.Combine(Program.AppDir, "mycomments.lst"))
         Dim main = OpenFolder({"a.ogg|-c:a libvorbis"})
-        For Each note In {"c1", "c2", "c3", "c4", "c5"}
+        For Each note In {"c1 ""quoted""", "c2", "c3", "c4", "c5"} ' a double quote reads back as one value more
             SelectRows(main, "a.ogg")
             main.cmbComment.Text = note
             Program.Click(main.btnTag_Save)

@@ -204,6 +204,45 @@ Public Class TranscodeTests
         Dim written = Directory.GetFiles(out).Select(Function(f) LCase(Path.GetExtension(f))).ToArray()
         Assert.Equal(formats.Select(Function(f) If(f = "mp4", ".m4a", "." & f)).OrderBy(Function(f) f), written.OrderBy(Function(f) f))
         Assert.All(Directory.GetFiles(out), Sub(f) Assert.True(New IO.FileInfo(f).Length > 1000, f & " holds no audio"))
+        ' WMA holds the source's second, not the rest of the encoder's last block as well.
+        main.Au.AUDIOAnalyzeFile(Directory.GetFiles(out).Single(Function(f) LCase(f).EndsWith(".wma")))
+        Assert.InRange(main.Au.AUDIOGetDuration(), 0.9, 1.08)
+    End Sub
+
+    ' The MP3 frequency and the standard preset of the encoder settings go into lame's command line.
+    <Fact>
+    Public Sub Mp3FrequencyAndStandardPresetReachTheEncoder()
+        SettingsTests.Keeping("Frequency UsePreset PresetType", Sub()
+            My.MySettings.Default.Frequency = 32
+            My.MySettings.Default.UsePreset = True
+            My.MySettings.Default.PresetType = 3
+            CopyEncoders()
+            Dim main = Program.MainForm()
+            Dim out = NewFolder()
+            main.lView.Items.Clear()
+            main.LoadFileToList(Program.MakeAudio(Path.Combine(NewFolder(), "song.wav")))
+            main.lView.Items(0).SubItems(3).Text = "mp3"
+            main.lView.Items(0).SubItems(4).Text = out
+            main.SelectAll()
+            Program.ClosingDialogs(Sub() Program.Click(main._tbbEncode))
+            main.Au.AUDIOAnalyzeFile(Directory.GetFiles(out).Single())
+            Assert.Equal(32000, main.Au.AUDIOGetSampleRate())
+        End Sub)
+    End Sub
+
+    ' A file that its encoder refuses (mpcenc takes no 22.05 kHz) ends the batch with the error.
+    <Fact>
+    Public Sub EncoderFailureEndsTheBatchWithTheError()
+        CopyEncoders()
+        Dim main = Program.MainForm()
+        main.lView.Items.Clear()
+        main.LoadFileToList(Program.MakeAudio(Path.Combine(NewFolder(), "low.wav"), 1, "-ar 22050"))
+        main.lView.Items(0).SubItems(3).Text = "mpc"
+        main.lView.Items(0).SubItems(4).Text = NewFolder()
+        main.SelectAll()
+        Dim shown = Program.ClosingDialogs(Sub() Program.Click(main._tbbEncode))
+        Assert.Equal("Error during encode.", main.lEventView.Items(main.lEventView.Items.Count - 1).Text)
+        Assert.DoesNotContain("Operation done.", shown)
     End Sub
 
     <Fact>

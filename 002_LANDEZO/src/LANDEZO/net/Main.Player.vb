@@ -167,6 +167,7 @@ Partial Public Class Main
         fi = My.Computer.FileSystem.GetFileInfo(FileInfoString)
         ' The extension is lower-cased so that ".MP3" and ".mp3" take the same Case below.
         strLowerExt = LCase(fi.Extension)
+        strm = 0 ' the previous track's handle, freed by StopPlayer, must not count as opened
 
         Select Case strLowerExt
             Case ".mp3", ".mp2", ".mp1", ".wav", ".aiff", ".ogg"
@@ -318,6 +319,7 @@ Partial Public Class Main
             Dim bReturn As Boolean
             bReturn = BassVis.BASS_SONIQUEVIS_Render(visPlugin, strm, hdc)
             g.ReleaseHdc(hdc) ' a Graphics still holding its DC can't be freed (Mono's finalizer then ends the program)
+            g.Dispose()
             If bReturn = False Then SetEvent("Cant render visual", 1)
         Else
             Dim g As Graphics
@@ -327,6 +329,7 @@ Partial Public Class Main
             Dim bReturn As Boolean
             bReturn = BassVis.BASS_SONIQUEVIS_Render(visPlugin, strm, hdc)
             g.ReleaseHdc(hdc)
+            g.Dispose()
             If bReturn = False Then SetEvent("Cant render visual", 1)
         End If
     End Sub

@@ -567,6 +567,7 @@ Partial Public Class Main
                 Exit While
             End If
             Me.txtNetRadio_Info.Text = ("buffering... " & progress & "%")
+            Application.DoEvents() ' the window stays live and shows the progress while the station buffers
         End While
         ' The ICY tags are a run of null-terminated ANSI strings ended by an empty one. Each step
         ' moves p1 past the string and its terminating null.

@@ -62,7 +62,7 @@ Partial Public Class Main
     Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim appDir As String = My.Application.Info.DirectoryPath
         My.Settings.AURun = False ' a new run: the auto-update has not looked yet (Exit's End skips the reset at closing)
-        ' initPath's MkDir fails on folders that exist, so it runs while they are missing only.
+        ' initPath points the four path settings at the program's folders, so it runs while they are missing only.
         If Not System.IO.Directory.Exists(System.IO.Path.Combine(appDir, "Grabber")) Then initPath()
         System.IO.Directory.CreateDirectory(System.IO.Path.Combine(appDir, "tmp"))
         RunSettings()
@@ -101,13 +101,12 @@ Partial Public Class Main
 
     Public Sub initPath()
         Try
-            ' MkDir raises an error when the folder already exists. Any error jumps to the
-            ' handler, so later folders and the stored paths are set only if every earlier call
-            ' succeeded.
-            MkDir(My.Application.Info.DirectoryPath & "\Grabber")
-            MkDir(My.Application.Info.DirectoryPath & "\outDir")
-            MkDir(My.Application.Info.DirectoryPath & "\tempDir")
-            MkDir(My.Application.Info.DirectoryPath & "\debugDir")
+            ' CreateDirectory passes over a folder that already exists, so the rest are made and
+            ' the stored paths set whichever of them are there.
+            My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\Grabber")
+            My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\outDir")
+            My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\tempDir")
+            My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\debugDir")
 
             My.Settings.Grabber_Path = My.Application.Info.DirectoryPath & "\Grabber"
             My.Settings.outDir = My.Application.Info.DirectoryPath & "\outDir"

@@ -91,8 +91,9 @@ Partial Public Class Main
                             FileOpen(intFile, My.Application.Info.DirectoryPath + "\mycomments.lst", OpenMode.Input, OpenAccess.Default, OpenShare.Shared)
                             ' Holds at most four entries, because this method always rewrites the
                             ' file with exactly four values. Write quotes each value, so Input
-                            ' reads commas inside a comment back as one value.
-                            Do While Not EOF(intFile)
+                            ' reads commas inside a comment back as one value; a comment holding a
+                            ' double quote reads back as more values, and only the first four fit.
+                            Do While Not EOF(intFile) And i <= 3
                                 Input(intFile, tmpstr)
                                 strTest(i) = tmpstr
                                 i = i + 1
@@ -179,10 +180,9 @@ Partial Public Class Main
 
         OpenFiles.InitialDirectory = My.Settings.inputDir
         OpenFiles.Filter = "PNG Graphics|*.png;*.jpg|JPEG Graphics|*.jpg|GIF Graphics|*.gif"
-        OpenFiles.ShowDialog(Me)
+        If OpenFiles.ShowDialog(Me) = Windows.Forms.DialogResult.Cancel Then Exit Sub
 
         strSourceFile = OpenFiles.FileName
-        ' An empty file name means the dialog was left without choosing a file.
         If strSourceFile = "" Then Exit Sub
         With Au
             For Each lItem In lView.Items

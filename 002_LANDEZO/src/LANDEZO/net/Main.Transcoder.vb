@@ -249,6 +249,12 @@ Partial Public Class Main
                 outFile = Encoder.OutputFileName
                 Encoder = Nothing
 
+                If retParam = False Then
+                    Call SetEvent("Error during encode.")
+                    ' As after a failed decode, the batch ends here.
+                    Return
+                End If
+
                 ' Write Tag
                 On Error Resume Next
                 doTag.InputFilename = outFile
@@ -263,6 +269,7 @@ Partial Public Class Main
 
                 ' Deletes the intermediate decoded file once the output exists.
                 Kill(inWAV)
+                On Error GoTo 0 ' the next file's steps raise their errors again, as the first file's do
 
                 ' One step per file: with 3 selected files it goes 1, 2, 3.
                 If pgFile.Value < pgFile.Maximum Then

@@ -427,9 +427,11 @@ Public Class cRadioList
             Exit Sub
         End If
         strLine = PLSReader.ReadLine
-        j = GetValue(strLine)
+        ' Many players write NumberOfEntries after the entries; then line two is already File1.
+        Dim countAtEnd As Boolean = LCase(strLine).StartsWith("file")
+        j = GetValue(If(countAtEnd, Array.Find(System.IO.File.ReadAllLines(strPlaylist), Function(l) LCase(l).StartsWith("numberofentries=")), strLine))
         For i = 1 To j
-            strLine = PLSReader.ReadLine
+            If i > 1 Or Not countAtEnd Then strLine = PLSReader.ReadLine
             strFile = GetValue(strLine)
             strLine = PLSReader.ReadLine
             strTitle = GetValue(strLine)

@@ -117,7 +117,8 @@ Public Class clsEncoder
             Case "tak"
                 EncoderTAK(InputFileName, OutputDir)
         End Select
-
+        ' Whether the encoder wrote its file: most encoder functions return True whatever their program did.
+        Return My.Computer.FileSystem.FileExists(OutputFileName)
 
     End Function
 
@@ -958,7 +959,7 @@ Public Class clsEncoder
             Select Case My.Settings.PresetType
                 Case 1 : CBR = " --vbr-new --preset medium "
                 Case 2 : CBR = " --vbr-new --preset fast standard "
-                Case 3 : CBR = " --vbr-new --standard "
+                Case 3 : CBR = " --vbr-new --preset standard "
                 Case 4 : CBR = " --vbr-new --preset fast extreme "
                 Case 5 : CBR = " --vbr-new --preset extreme "
                 Case 6 : CBR = " --vbr-new --preset insane "
@@ -975,7 +976,7 @@ Public Class clsEncoder
         If My.Settings.MarkAsCopyright Then MarkAsCopyright = " -c "
         If My.Settings.NonOriginal Then NonOriginal = " -o "
 
-        Dim Output As String = Channels & CBR & StrictMinBitrate & DisabelVBRTag & StrictISO & DisableShortBlocks & KeepAllFrequencies & CRCErrorProtection & MarkAsCopyright & NonOriginal
+        Dim Output As String = Channels & ResampleCalc & CBR & StrictMinBitrate & DisabelVBRTag & StrictISO & DisableShortBlocks & KeepAllFrequencies & CRCErrorProtection & MarkAsCopyright & NonOriginal
         Return Output
     End Function
 
@@ -1337,8 +1338,9 @@ Public Class clsEncoder
             If Bass.BASS_ChannelGetPosition(lStream) < Main.pgAll.Maximum Then
                 Main.pgAll.Value = Bass.BASS_ChannelGetPosition(lStream)
             End If
-            Bass.BASS_ChannelGetData(lStream, data(0), 32768)
-            BassWma.BASS_WMA_EncodeWrite(Encode, data, 32768)
+            Dim len As Integer = Bass.BASS_ChannelGetData(lStream, data(0), 32768)
+            ' The last block of a file is shorter: only the bytes read are written.
+            If len > 0 Then BassWma.BASS_WMA_EncodeWrite(Encode, data, len)
             My.Application.DoEvents()
         End While
 
