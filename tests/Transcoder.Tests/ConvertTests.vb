@@ -80,6 +80,21 @@ Public Class ConvertTests
         Assert.Empty(Directory.GetFiles(Path.Combine(dir, "out")))
     End Sub
 
+    ' Rows whose file is damaged or gone fail to decode: they are left out (no output, not counted) and
+    ' the other row converts.
+    <Fact>
+    Public Sub RowThatFailsToDecodeIsLeftOut()
+        If RanInProgram(Me) Then Return
+        Dim dir = NewDir(), f = Prepared(dir, "a.wav", "b.wav", "c.wav")
+        Dim files = Counter("Files")
+        File.WriteAllText(Path.Combine(dir, "a.wav"), "no audio")
+        File.Delete(Path.Combine(dir, "c.wav"))
+        Click(f._btnSelectAll)
+        Click(f._btnStart)
+        Assert.Equal({"b.m4a"}, Directory.GetFiles(Path.Combine(dir, "out")).Select(Function(p) Path.GetFileName(p)))
+        Assert.Equal(files + 1, Counter("Files"))
+    End Sub
+
     <Fact>
     Public Sub ConvertWithNoRowSelectedWritesNothing()
         If RanInProgram(Me) Then Return

@@ -91,6 +91,7 @@ Public Class clsDecoder
         ' The extension is lowercased, so ".MP3" and ".mp3" take the same Case.
         strFileType = LCase(objFile.Extension)
         Dim FileLen As Long
+        If Not objFile.Exists Then Return False ' moved or deleted since it was listed: Length would throw
         FileLen = objFile.Length
         ' init Output Device = -1 (default device)
         'Init BassDevice

@@ -114,7 +114,7 @@ Partial Public Class main
         End If
         oFile.Multiselect = True
         oFile.FileName = "*.*"
-        oFile.ShowDialog()
+        If oFile.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         Try
             Dim files As String() = DirectCast(oFile.FileNames, String())
             For Each curFile In files

@@ -437,6 +437,9 @@ Partial Public Class main
                 SetStatus("Decode : " & sFile, 0)
                 _bRet = Dec.Decode()
                 If _bRet = False Then
+                    ' No decoded file: the file is left out, and the batch goes on with the next.
+                    SetStatus("Error during decode : " & sFile, 2)
+                    Continue For
                 End If
                 '####################
                 'Check if pre-encoder
