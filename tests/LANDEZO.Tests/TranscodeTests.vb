@@ -245,6 +245,27 @@ Public Class TranscodeTests
         Assert.DoesNotContain("Operation done.", shown)
     End Sub
 
+    ' A WMA encode with neither VBR nor CBR set fails, and leaves BASS free for the file info.
+    <Fact>
+    Public Sub WmaWithNoModeFailsAndLeavesTheFileInfoReadable()
+        SettingsTests.Keeping("WMA_VBR WMA_CBR", Sub()
+            My.MySettings.Default.WMA_VBR = False
+            My.MySettings.Default.WMA_CBR = False
+            Dim main = Program.MainForm()
+            Dim out = NewFolder()
+            main.lView.Items.Clear()
+            main.LoadFileToList(Program.MakeAudio(Path.Combine(NewFolder(), "song.wav")))
+            main.lView.Items(0).SubItems(3).Text = "wma"
+            main.lView.Items(0).SubItems(4).Text = out
+            main.SelectAll()
+            Program.ClosingDialogs(Sub() Program.Click(main._tbbEncode))
+            Assert.Empty(Directory.GetFiles(out))
+            main._mnuContext_FileInfo.PerformClick()
+            Assert.Equal("44100", OpenForm(Of LANDEZO.net.FileInfo)().lblFrequency.Text)
+            OpenForm(Of LANDEZO.net.FileInfo)().Close()
+        End Sub)
+    End Sub
+
     <Fact>
     Public Sub EncodeStopEndsTheBatchAfterTheCurrentFile()
         CopyEncoders()

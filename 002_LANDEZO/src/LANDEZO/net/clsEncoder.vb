@@ -1321,8 +1321,10 @@ Public Class clsEncoder
         '************************************************************************************
         If Encode = 0 Then
             ' Encode is still 0 when neither VBR nor CBR is set or the file could not be opened.
-            ' The GUI is re-enabled before leaving.
+            ' The decode stream and BASS are freed and the GUI is re-enabled before leaving.
             Main.SetEvent("Error during encode ...", 1)
+            Bass.BASS_StreamFree(lStream)
+            Bass.BASS_Free()
             Main.ActivateGUI(True)
             Return False
         End If
